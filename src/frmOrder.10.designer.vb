@@ -1,0 +1,570 @@
+Partial Class frmOrder
+	Inherits System.Windows.Forms.Form
+
+#Region "Windows フォーム デザイナーで生成されたコード "
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart5()
+		fraList.Controls.Add(cmdWari)
+		fraList.Controls.Add(cmdHai)
+		fraList.Controls.Add(txtHai)
+		fraList.Controls.Add(cmdPoi)
+		fraList.Controls.Add(chkTime)
+		fraList.Controls.Add(cboSitei)
+		fraList.Controls.Add(cboStaff)
+		fraList.Controls.Add(lblPoint)
+		fraList.Controls.Add(lblWariKin)
+		fraList.Controls.Add(_lblPoi_1)
+		fraList.Controls.Add(_lblKei_7)
+		fraList.Controls.Add(_lblKei_8)
+		fraList.Controls.Add(_lblKei_11)
+		fraList.Controls.Add(_lblKei_10)
+		fraList.Controls.Add(_lblKei_9)
+		fraList.Controls.Add(_lblKei_5)
+		fraList.Controls.Add(_lblKei_6)
+		fraList.Controls.Add(_lblKei_4)
+		fraList.Controls.Add(_lblPoi_0)
+		fraList.ForeColor = System.Drawing.Color.FromArgb(&HC0, &H0, &H0)
+		fraList.Location = New System.Drawing.Point(416, 274)
+		fraList.Name = "fraList"
+		fraList.Padding = New System.Windows.Forms.Padding(0)
+		fraList.RightToLeft = System.Windows.Forms.RightToLeft.No
+		fraList.Size = New System.Drawing.Size(386, 217)
+		fraList.TabIndex = 145
+		fraList.TabStop = False
+		dtpTime.CustomFormat = "yyyy/MM/dd HH:mm"
+		dtpTime.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		dtpTime.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+		dtpTime.Location = New System.Drawing.Point(158, 116)
+		dtpTime.Name = "dtpTime"
+		dtpTime.Size = New System.Drawing.Size(174, 25)
+		dtpTime.TabIndex = 15
+		chkPoi.BackColor = System.Drawing.Color.FromArgb(&HE0, &HE0, &HE0)
+		chkPoi.Cursor = System.Windows.Forms.Cursors.Default
+		chkPoi.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		chkPoi.ForeColor = System.Drawing.SystemColors.ControlText
+		chkPoi.Location = New System.Drawing.Point(285, 80)
+		chkPoi.Name = "chkPoi"
+		chkPoi.RightToLeft = System.Windows.Forms.RightToLeft.No
+		chkPoi.Size = New System.Drawing.Size(33, 25)
+		chkPoi.TabIndex = 12
+		chkPoi.Text = "P"
+		chkPoi.UseVisualStyleBackColor = False
+		cmdFun.BackColor = System.Drawing.SystemColors.Control
+		cmdFun.Cursor = System.Windows.Forms.Cursors.Default
+		cmdFun.Enabled = False
+		cmdFun.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		cmdFun.ForeColor = System.Drawing.SystemColors.ControlText
+		cmdFun.Location = New System.Drawing.Point(334, 115)
+		cmdFun.Name = "cmdFun"
+		cmdFun.RightToLeft = System.Windows.Forms.RightToLeft.No
+		cmdFun.Size = New System.Drawing.Size(49, 26)
+		cmdFun.TabIndex = 16
+		cmdFun.Text = "設定"
+		cmdFun.UseVisualStyleBackColor = False
+		chkKake.BackColor = System.Drawing.Color.FromArgb(&HE0, &HE0, &HE0)
+		chkKake.Cursor = System.Windows.Forms.Cursors.Default
+		chkKake.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		chkKake.ForeColor = System.Drawing.SystemColors.ControlText
+		chkKake.Location = New System.Drawing.Point(328, 80)
+		chkKake.Name = "chkKake"
+		chkKake.RightToLeft = System.Windows.Forms.RightToLeft.No
+		chkKake.Size = New System.Drawing.Size(41, 25)
+		chkKake.TabIndex = 13
+		chkKake.Text = "掛"
+		chkKake.UseVisualStyleBackColor = False
+		cmdWari.BackColor = System.Drawing.SystemColors.Control
+		cmdWari.Cursor = System.Windows.Forms.Cursors.Default
+		cmdWari.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		cmdWari.ForeColor = System.Drawing.SystemColors.ControlText
+		cmdWari.Location = New System.Drawing.Point(93, 149)
+		cmdWari.Name = "cmdWari"
+		cmdWari.RightToLeft = System.Windows.Forms.RightToLeft.No
+		cmdWari.Size = New System.Drawing.Size(64, 26)
+		cmdWari.TabIndex = 17
+		cmdWari.Text = "金額..."
+		cmdWari.UseVisualStyleBackColor = False
+		cmdHai.BackColor = System.Drawing.SystemColors.Control
+		cmdHai.Cursor = System.Windows.Forms.Cursors.Default
+		cmdHai.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		cmdHai.ForeColor = System.Drawing.SystemColors.ControlText
+		cmdHai.Location = New System.Drawing.Point(191, 15)
+		cmdHai.Name = "cmdHai"
+		cmdHai.RightToLeft = System.Windows.Forms.RightToLeft.No
+		cmdHai.Size = New System.Drawing.Size(96, 26)
+		cmdHai.TabIndex = 9
+		cmdHai.Text = "配達料追加"
+		cmdHai.UseVisualStyleBackColor = False
+		txtHai.AcceptsReturn = True
+		txtHai.BackColor = System.Drawing.SystemColors.Window
+		txtHai.Cursor = System.Windows.Forms.Cursors.IBeam
+		txtHai.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		txtHai.ForeColor = System.Drawing.SystemColors.WindowText
+		txtHai.ImeMode = System.Windows.Forms.ImeMode.Disable
+		txtHai.Location = New System.Drawing.Point(93, 16)
+		txtHai.MaxLength = 5
+		txtHai.Name = "txtHai"
+		txtHai.RightToLeft = System.Windows.Forms.RightToLeft.No
+		txtHai.Size = New System.Drawing.Size(57, 23)
+		txtHai.TabIndex = 8
+		txtHai.Text = "0"
+		txtHai.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		cmdPoi.BackColor = System.Drawing.SystemColors.Control
+		cmdPoi.Cursor = System.Windows.Forms.Cursors.Default
+		cmdPoi.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		cmdPoi.ForeColor = System.Drawing.SystemColors.ControlText
+		cmdPoi.Location = New System.Drawing.Point(93, 182)
+		cmdPoi.Name = "cmdPoi"
+		cmdPoi.RightToLeft = System.Windows.Forms.RightToLeft.No
+		cmdPoi.Size = New System.Drawing.Size(64, 26)
+		cmdPoi.TabIndex = 18
+		cmdPoi.Tag = "0"
+		cmdPoi.Text = "割引..."
+		cmdPoi.UseVisualStyleBackColor = False
+		chkTime.Appearance = System.Windows.Forms.Appearance.Button
+		chkTime.BackColor = System.Drawing.SystemColors.Control
+		chkTime.Cursor = System.Windows.Forms.Cursors.Default
+		chkTime.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		chkTime.ForeColor = System.Drawing.SystemColors.ControlText
+		chkTime.Location = New System.Drawing.Point(93, 115)
+		chkTime.Name = "chkTime"
+		chkTime.RightToLeft = System.Windows.Forms.RightToLeft.No
+		chkTime.Size = New System.Drawing.Size(64, 26)
+		chkTime.TabIndex = 14
+		chkTime.Text = "有..."
+		chkTime.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+		chkTime.UseVisualStyleBackColor = False
+		cboSitei.BackColor = System.Drawing.SystemColors.Window
+		cboSitei.Cursor = System.Windows.Forms.Cursors.Default
+		cboSitei.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		cboSitei.ForeColor = System.Drawing.SystemColors.WindowText
+		cboSitei.ImeMode = System.Windows.Forms.ImeMode.Hiragana
+		cboSitei.Location = New System.Drawing.Point(93, 48)
+		cboSitei.Name = "cboSitei"
+		cboSitei.RightToLeft = System.Windows.Forms.RightToLeft.No
+		cboSitei.Size = New System.Drawing.Size(269, 24)
+		cboSitei.TabIndex = 10
+		cboSitei.Text = "Combo1"
+		cboStaff.BackColor = System.Drawing.SystemColors.Window
+		cboStaff.Cursor = System.Windows.Forms.Cursors.Default
+		cboStaff.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+		cboStaff.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		cboStaff.ForeColor = System.Drawing.SystemColors.WindowText
+		cboStaff.Location = New System.Drawing.Point(93, 80)
+		cboStaff.Name = "cboStaff"
+		cboStaff.RightToLeft = System.Windows.Forms.RightToLeft.No
+		cboStaff.Size = New System.Drawing.Size(173, 24)
+		cboStaff.TabIndex = 11
+		lblPoint.BackColor = System.Drawing.Color.Transparent
+		lblPoint.Cursor = System.Windows.Forms.Cursors.Default
+		lblPoint.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		lblPoint.ForeColor = System.Drawing.SystemColors.ControlText
+		lblPoint.Location = New System.Drawing.Point(215, 151)
+		lblPoint.Name = "lblPoint"
+		lblPoint.RightToLeft = System.Windows.Forms.RightToLeft.No
+		lblPoint.Size = New System.Drawing.Size(168, 23)
+		lblPoint.TabIndex = 271
+		lblPoint.Text = "現在のポイント：100000P"
+		lblPoint.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+		lblWariKin.BackColor = System.Drawing.SystemColors.Control
+		lblWariKin.Cursor = System.Windows.Forms.Cursors.Default
+		lblWariKin.ForeColor = System.Drawing.SystemColors.ControlText
+		lblWariKin.Location = New System.Drawing.Point(328, 24)
+		lblWariKin.Name = "lblWariKin"
+		lblWariKin.RightToLeft = System.Windows.Forms.RightToLeft.No
+		lblWariKin.Size = New System.Drawing.Size(33, 17)
+		lblWariKin.TabIndex = 252
+		lblWariKin.Text = "0"
+		lblWariKin.Visible = False
+		_lblPoi_1.BackColor = System.Drawing.Color.FromArgb(&HE0, &HE0, &HE0)
+		_lblPoi_1.Cursor = System.Windows.Forms.Cursors.Default
+		_lblPoi_1.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblPoi_1.ForeColor = System.Drawing.SystemColors.WindowText
+		_lblPoi_1.Location = New System.Drawing.Point(240, 184)
+		_lblPoi_1.Name = "_lblPoi_1"
+		_lblPoi_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblPoi_1.Size = New System.Drawing.Size(73, 17)
+		_lblPoi_1.TabIndex = 155
+		_lblKei_7.BackColor = System.Drawing.Color.Transparent
+		_lblKei_7.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_7.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_7.ForeColor = System.Drawing.SystemColors.WindowText
+		_lblKei_7.Location = New System.Drawing.Point(32, 16)
+		_lblKei_7.Name = "_lblKei_7"
+		_lblKei_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_7.Size = New System.Drawing.Size(65, 17)
+		_lblKei_7.TabIndex = 154
+		_lblKei_7.Text = "配達料："
+		_lblKei_7.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblKei_8.BackColor = System.Drawing.Color.Transparent
+		_lblKei_8.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_8.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_8.ForeColor = System.Drawing.SystemColors.WindowText
+		_lblKei_8.Location = New System.Drawing.Point(157, 23)
+		_lblKei_8.Name = "_lblKei_8"
+		_lblKei_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_8.Size = New System.Drawing.Size(17, 17)
+		_lblKei_8.TabIndex = 153
+		_lblKei_8.Text = "円"
+		_lblKei_8.TextAlign = System.Drawing.ContentAlignment.TopCenter
+		_lblKei_11.BackColor = System.Drawing.Color.Transparent
+		_lblKei_11.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_11.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_11.ForeColor = System.Drawing.SystemColors.WindowText
+		_lblKei_11.Location = New System.Drawing.Point(8, 184)
+		_lblKei_11.Name = "_lblKei_11"
+		_lblKei_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_11.Size = New System.Drawing.Size(89, 17)
+		_lblKei_11.TabIndex = 152
+		_lblKei_11.Text = "ﾎﾟｲﾝﾄ使用："
+		_lblKei_11.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblKei_10.BackColor = System.Drawing.Color.Transparent
+		_lblKei_10.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_10.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_10.ForeColor = System.Drawing.SystemColors.WindowText
+		_lblKei_10.Location = New System.Drawing.Point(164, 151)
+		_lblKei_10.Name = "_lblKei_10"
+		_lblKei_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_10.Size = New System.Drawing.Size(76, 17)
+		_lblKei_10.TabIndex = 151
+		_lblKei_9.BackColor = System.Drawing.Color.Transparent
+		_lblKei_9.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_9.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_9.ForeColor = System.Drawing.SystemColors.WindowText
+		_lblKei_9.Location = New System.Drawing.Point(6, 151)
+		_lblKei_9.Name = "_lblKei_9"
+		_lblKei_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_9.Size = New System.Drawing.Size(91, 17)
+		_lblKei_9.TabIndex = 150
+		_lblKei_9.Text = "ｻｰﾋﾞｽ割引："
+		_lblKei_9.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblKei_5.BackColor = System.Drawing.Color.Transparent
+		_lblKei_5.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_5.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_5.ForeColor = System.Drawing.SystemColors.WindowText
+		_lblKei_5.Location = New System.Drawing.Point(0, 115)
+		_lblKei_5.Name = "_lblKei_5"
+		_lblKei_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_5.Size = New System.Drawing.Size(97, 17)
+		_lblKei_5.TabIndex = 149
+		_lblKei_5.Text = "時間指定："
+		_lblKei_5.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblKei_6.BackColor = System.Drawing.Color.Transparent
+		_lblKei_6.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_6.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_6.ForeColor = System.Drawing.SystemColors.WindowText
+		_lblKei_6.Location = New System.Drawing.Point(8, 80)
+		_lblKei_6.Name = "_lblKei_6"
+		_lblKei_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_6.Size = New System.Drawing.Size(89, 17)
+		_lblKei_6.TabIndex = 148
+		_lblKei_6.Text = "受付ｽﾀｯﾌ："
+		_lblKei_6.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblKei_4.BackColor = System.Drawing.Color.Transparent
+		_lblKei_4.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_4.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_4.ForeColor = System.Drawing.SystemColors.WindowText
+		_lblKei_4.Location = New System.Drawing.Point(0, 48)
+		_lblKei_4.Name = "_lblKei_4"
+		_lblKei_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_4.Size = New System.Drawing.Size(97, 17)
+		_lblKei_4.TabIndex = 147
+		_lblKei_4.Text = "配達先指定："
+		_lblKei_4.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblPoi_0.BackColor = System.Drawing.Color.FromArgb(&HE0, &HE0, &HE0)
+		_lblPoi_0.Cursor = System.Windows.Forms.Cursors.Default
+		_lblPoi_0.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblPoi_0.ForeColor = System.Drawing.SystemColors.WindowText
+		_lblPoi_0.Location = New System.Drawing.Point(176, 184)
+		_lblPoi_0.Name = "_lblPoi_0"
+		_lblPoi_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblPoi_0.Size = New System.Drawing.Size(65, 17)
+		_lblPoi_0.TabIndex = 146
+		cmdDel.BackColor = System.Drawing.SystemColors.Control
+		cmdDel.Cursor = System.Windows.Forms.Cursors.Default
+		cmdDel.Enabled = False
+		cmdDel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		cmdDel.ForeColor = System.Drawing.SystemColors.ControlText
+		cmdDel.Location = New System.Drawing.Point(416, 232)
+		cmdDel.Name = "cmdDel"
+		cmdDel.RightToLeft = System.Windows.Forms.RightToLeft.No
+		cmdDel.Size = New System.Drawing.Size(70, 31)
+		cmdDel.TabIndex = 3
+		cmdDel.Text = "< 削除"
+		cmdDel.UseVisualStyleBackColor = False
+		cmdReset.BackColor = System.Drawing.SystemColors.Control
+		cmdReset.Cursor = System.Windows.Forms.Cursors.Default
+		cmdReset.Enabled = False
+		cmdReset.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		cmdReset.ForeColor = System.Drawing.SystemColors.ControlText
+		cmdReset.Location = New System.Drawing.Point(488, 232)
+		cmdReset.Name = "cmdReset"
+		cmdReset.RightToLeft = System.Windows.Forms.RightToLeft.No
+		cmdReset.Size = New System.Drawing.Size(70, 31)
+		cmdReset.TabIndex = 4
+		cmdReset.Text = "<< ﾘｾｯﾄ"
+		cmdReset.UseVisualStyleBackColor = False
+		fraKei.BackColor = System.Drawing.Color.FromArgb(&HE0, &HE0, &HE0)
+		fraKei.Controls.Add(lblTotal)
+		fraKei.Controls.Add(lblWari)
+		fraKei.Controls.Add(_lblKei_12)
+		fraKei.Controls.Add(_lblKei_1)
+		fraKei.Controls.Add(_lblKei_3)
+		fraKei.Controls.Add(lblNum)
+		fraKei.Controls.Add(_lblKei_0)
+		fraKei.Controls.Add(_lblKei_2)
+		fraKei.Controls.Add(lblTax)
+		fraKei.Controls.Add(lblSyo)
+		fraKei.ForeColor = System.Drawing.SystemColors.ControlText
+		fraKei.Location = New System.Drawing.Point(524, 491)
+		fraKei.Name = "fraKei"
+		fraKei.Padding = New System.Windows.Forms.Padding(0)
+		fraKei.RightToLeft = System.Windows.Forms.RightToLeft.No
+		fraKei.Size = New System.Drawing.Size(140, 134)
+		fraKei.TabIndex = 133
+		fraKei.TabStop = False
+		lblTotal.BackColor = System.Drawing.Color.Transparent
+		lblTotal.Cursor = System.Windows.Forms.Cursors.Default
+		lblTotal.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		lblTotal.ForeColor = System.Drawing.SystemColors.ControlText
+		lblTotal.Location = New System.Drawing.Point(57, 105)
+		lblTotal.Name = "lblTotal"
+		lblTotal.RightToLeft = System.Windows.Forms.RightToLeft.No
+		lblTotal.Size = New System.Drawing.Size(71, 17)
+		lblTotal.TabIndex = 143
+		lblTotal.Text = "\0"
+		lblTotal.TextAlign = System.Drawing.ContentAlignment.TopRight
+		lblWari.BackColor = System.Drawing.Color.Transparent
+		lblWari.Cursor = System.Windows.Forms.Cursors.Default
+		lblWari.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		lblWari.ForeColor = System.Drawing.SystemColors.ControlText
+		lblWari.Location = New System.Drawing.Point(56, 57)
+		lblWari.Name = "lblWari"
+		lblWari.RightToLeft = System.Windows.Forms.RightToLeft.No
+		lblWari.Size = New System.Drawing.Size(71, 15)
+		lblWari.TabIndex = 142
+		lblWari.Text = "\0"
+		lblWari.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblKei_12.BackColor = System.Drawing.Color.Transparent
+		_lblKei_12.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_12.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_12.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblKei_12.Location = New System.Drawing.Point(6, 106)
+		_lblKei_12.Name = "_lblKei_12"
+		_lblKei_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_12.Size = New System.Drawing.Size(52, 17)
+		_lblKei_12.TabIndex = 141
+		_lblKei_12.Text = "合計："
+		_lblKei_12.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblKei_1.BackColor = System.Drawing.Color.Transparent
+		_lblKei_1.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_1.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_1.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblKei_1.Location = New System.Drawing.Point(8, 35)
+		_lblKei_1.Name = "_lblKei_1"
+		_lblKei_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_1.Size = New System.Drawing.Size(49, 22)
+		_lblKei_1.TabIndex = 140
+		_lblKei_1.Text = "小計："
+		_lblKei_1.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblKei_3.BackColor = System.Drawing.Color.Transparent
+		_lblKei_3.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_3.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_3.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblKei_3.Location = New System.Drawing.Point(8, 57)
+		_lblKei_3.Name = "_lblKei_3"
+		_lblKei_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_3.Size = New System.Drawing.Size(49, 22)
+		_lblKei_3.TabIndex = 139
+		_lblKei_3.Text = "割引："
+		_lblKei_3.TextAlign = System.Drawing.ContentAlignment.TopRight
+		lblNum.BackColor = System.Drawing.Color.Transparent
+		lblNum.Cursor = System.Windows.Forms.Cursors.Default
+		lblNum.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		lblNum.ForeColor = System.Drawing.SystemColors.ControlText
+		lblNum.Location = New System.Drawing.Point(72, 13)
+		lblNum.Name = "lblNum"
+		lblNum.RightToLeft = System.Windows.Forms.RightToLeft.No
+		lblNum.Size = New System.Drawing.Size(55, 14)
+		lblNum.TabIndex = 138
+		lblNum.Text = "0"
+		lblNum.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblKei_0.BackColor = System.Drawing.Color.Transparent
+		_lblKei_0.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_0.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_0.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblKei_0.Location = New System.Drawing.Point(8, 13)
+		_lblKei_0.Name = "_lblKei_0"
+		_lblKei_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_0.Size = New System.Drawing.Size(49, 22)
+		_lblKei_0.TabIndex = 137
+		_lblKei_0.Text = "数量："
+		_lblKei_0.TextAlign = System.Drawing.ContentAlignment.TopRight
+		_lblKei_2.BackColor = System.Drawing.Color.Transparent
+		_lblKei_2.Cursor = System.Windows.Forms.Cursors.Default
+		_lblKei_2.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_lblKei_2.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblKei_2.Location = New System.Drawing.Point(16, 79)
+		_lblKei_2.Name = "_lblKei_2"
+		_lblKei_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblKei_2.Size = New System.Drawing.Size(41, 22)
+		_lblKei_2.TabIndex = 136
+		_lblKei_2.Text = "税："
+		_lblKei_2.TextAlign = System.Drawing.ContentAlignment.TopRight
+		lblTax.BackColor = System.Drawing.Color.Transparent
+		lblTax.Cursor = System.Windows.Forms.Cursors.Default
+		lblTax.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		lblTax.ForeColor = System.Drawing.SystemColors.ControlText
+		lblTax.Location = New System.Drawing.Point(56, 79)
+		lblTax.Name = "lblTax"
+		lblTax.RightToLeft = System.Windows.Forms.RightToLeft.No
+		lblTax.Size = New System.Drawing.Size(71, 15)
+		lblTax.TabIndex = 135
+		lblTax.Text = "\0"
+		lblTax.TextAlign = System.Drawing.ContentAlignment.TopRight
+		lblSyo.BackColor = System.Drawing.Color.Transparent
+		lblSyo.Cursor = System.Windows.Forms.Cursors.Default
+		lblSyo.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		lblSyo.ForeColor = System.Drawing.SystemColors.ControlText
+		lblSyo.Location = New System.Drawing.Point(56, 35)
+		lblSyo.Name = "lblSyo"
+		lblSyo.RightToLeft = System.Windows.Forms.RightToLeft.No
+		lblSyo.Size = New System.Drawing.Size(71, 15)
+		lblSyo.TabIndex = 134
+		lblSyo.Text = "\0"
+		lblSyo.TextAlign = System.Drawing.ContentAlignment.TopRight
+		lsvMenu.BackColor = System.Drawing.SystemColors.Window
+		lsvMenu.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {_lsvMenu_ColumnHeader_1, _lsvMenu_ColumnHeader_2, _lsvMenu_ColumnHeader_3})
+		lsvMenu.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		lsvMenu.ForeColor = System.Drawing.SystemColors.WindowText
+		lsvMenu.FullRowSelect = True
+		lsvMenu.GridLines = True
+		lsvMenu.HideSelection = False
+		lsvMenu.Location = New System.Drawing.Point(416, 8)
+		lsvMenu.MultiSelect = False
+		lsvMenu.Name = "lsvMenu"
+		lsvMenu.Size = New System.Drawing.Size(386, 217)
+		lsvMenu.TabIndex = 144
+		lsvMenu.TabStop = False
+		lsvMenu.Tag = "1"
+		lsvMenu.UseCompatibleStateImageBehavior = False
+		lsvMenu.View = System.Windows.Forms.View.Details
+		_lsvMenu_ColumnHeader_1.Text = "注文品目"
+		_lsvMenu_ColumnHeader_1.Width = 212
+		_lsvMenu_ColumnHeader_2.Text = "数"
+		_lsvMenu_ColumnHeader_2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+		_lsvMenu_ColumnHeader_2.Width = 57
+		_lsvMenu_ColumnHeader_3.Text = "単価"
+		_lsvMenu_ColumnHeader_3.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+		_lsvMenu_ColumnHeader_3.Width = 94
+		picDraw50.BackColor = System.Drawing.SystemColors.ControlDark
+		picDraw50.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		picDraw50.Controls.Add(_cmdMenu50_0)
+		picDraw50.Controls.Add(_cmdMenu50_9)
+		picDraw50.Controls.Add(_cmdMenu50_1)
+		picDraw50.Controls.Add(_cmdMenu50_10)
+		picDraw50.Controls.Add(_cmdMenu50_2)
+		picDraw50.Controls.Add(_cmdMenu50_11)
+		picDraw50.Controls.Add(_cmdMenu50_3)
+		picDraw50.Controls.Add(_cmdMenu50_12)
+		picDraw50.Controls.Add(_cmdMenu50_4)
+		picDraw50.Controls.Add(_cmdMenu50_13)
+		picDraw50.Controls.Add(_cmdMenu50_5)
+		picDraw50.Controls.Add(_cmdMenu50_14)
+		picDraw50.Controls.Add(_cmdMenu50_6)
+		picDraw50.Controls.Add(_cmdMenu50_15)
+		picDraw50.Controls.Add(_cmdMenu50_7)
+		picDraw50.Controls.Add(_cmdMenu50_16)
+		picDraw50.Controls.Add(_cmdMenu50_8)
+		picDraw50.Controls.Add(_cmdMenu50_17)
+		picDraw50.Cursor = System.Windows.Forms.Cursors.Default
+		picDraw50.ForeColor = System.Drawing.SystemColors.ControlText
+		picDraw50.Location = New System.Drawing.Point(8, 8)
+		picDraw50.Name = "picDraw50"
+		picDraw50.RightToLeft = System.Windows.Forms.RightToLeft.No
+		picDraw50.Size = New System.Drawing.Size(395, 297)
+		picDraw50.TabIndex = 232
+		picDraw50.TabStop = True
+		_cmdMenu50_0.BackColor = System.Drawing.Color.FromArgb(&HFF, &HFF, &HC0)
+		_cmdMenu50_0.Cursor = System.Windows.Forms.Cursors.Default
+		_cmdMenu50_0.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_cmdMenu50_0.ForeColor = System.Drawing.SystemColors.ControlText
+		_cmdMenu50_0.Location = New System.Drawing.Point(8, 8)
+		_cmdMenu50_0.Name = "_cmdMenu50_0"
+		_cmdMenu50_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_cmdMenu50_0.Size = New System.Drawing.Size(185, 26)
+		_cmdMenu50_0.TabIndex = 250
+		_cmdMenu50_0.Tag = "0"
+		_cmdMenu50_0.UseVisualStyleBackColor = False
+		_cmdMenu50_9.BackColor = System.Drawing.Color.FromArgb(&HFF, &HFF, &HC0)
+		_cmdMenu50_9.Cursor = System.Windows.Forms.Cursors.Default
+		_cmdMenu50_9.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_cmdMenu50_9.ForeColor = System.Drawing.SystemColors.ControlText
+		_cmdMenu50_9.Location = New System.Drawing.Point(200, 8)
+		_cmdMenu50_9.Name = "_cmdMenu50_9"
+		_cmdMenu50_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_cmdMenu50_9.Size = New System.Drawing.Size(185, 26)
+		_cmdMenu50_9.TabIndex = 249
+		_cmdMenu50_9.Tag = "9"
+		_cmdMenu50_9.UseVisualStyleBackColor = False
+		_cmdMenu50_1.BackColor = System.Drawing.Color.FromArgb(&HFF, &HFF, &HC0)
+		_cmdMenu50_1.Cursor = System.Windows.Forms.Cursors.Default
+		_cmdMenu50_1.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_cmdMenu50_1.ForeColor = System.Drawing.SystemColors.ControlText
+		_cmdMenu50_1.Location = New System.Drawing.Point(8, 40)
+		_cmdMenu50_1.Name = "_cmdMenu50_1"
+		_cmdMenu50_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_cmdMenu50_1.Size = New System.Drawing.Size(185, 26)
+		_cmdMenu50_1.TabIndex = 248
+		_cmdMenu50_1.Tag = "1"
+		_cmdMenu50_1.UseVisualStyleBackColor = False
+		_cmdMenu50_10.BackColor = System.Drawing.Color.FromArgb(&HFF, &HFF, &HC0)
+		_cmdMenu50_10.Cursor = System.Windows.Forms.Cursors.Default
+		_cmdMenu50_10.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_cmdMenu50_10.ForeColor = System.Drawing.SystemColors.ControlText
+		_cmdMenu50_10.Location = New System.Drawing.Point(200, 40)
+		_cmdMenu50_10.Name = "_cmdMenu50_10"
+		_cmdMenu50_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_cmdMenu50_10.Size = New System.Drawing.Size(185, 26)
+		_cmdMenu50_10.TabIndex = 247
+		_cmdMenu50_10.Tag = "10"
+		_cmdMenu50_10.UseVisualStyleBackColor = False
+		_cmdMenu50_2.BackColor = System.Drawing.Color.FromArgb(&HFF, &HE0, &HC0)
+		_cmdMenu50_2.Cursor = System.Windows.Forms.Cursors.Default
+		_cmdMenu50_2.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_cmdMenu50_2.ForeColor = System.Drawing.SystemColors.ControlText
+		_cmdMenu50_2.Location = New System.Drawing.Point(8, 72)
+		_cmdMenu50_2.Name = "_cmdMenu50_2"
+		_cmdMenu50_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_cmdMenu50_2.Size = New System.Drawing.Size(185, 26)
+		_cmdMenu50_2.TabIndex = 246
+		_cmdMenu50_2.Tag = "2"
+		_cmdMenu50_2.UseVisualStyleBackColor = False
+		_cmdMenu50_11.BackColor = System.Drawing.Color.FromArgb(&HFF, &HE0, &HC0)
+		_cmdMenu50_11.Cursor = System.Windows.Forms.Cursors.Default
+		_cmdMenu50_11.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_cmdMenu50_11.ForeColor = System.Drawing.SystemColors.ControlText
+		_cmdMenu50_11.Location = New System.Drawing.Point(200, 72)
+		_cmdMenu50_11.Name = "_cmdMenu50_11"
+		_cmdMenu50_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_cmdMenu50_11.Size = New System.Drawing.Size(185, 26)
+		_cmdMenu50_11.TabIndex = 245
+		_cmdMenu50_11.Tag = "11"
+		_cmdMenu50_11.UseVisualStyleBackColor = False
+		_cmdMenu50_3.BackColor = System.Drawing.Color.FromArgb(&HFF, &HFF, &HC0)
+		_cmdMenu50_3.Cursor = System.Windows.Forms.Cursors.Default
+		_cmdMenu50_3.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_cmdMenu50_3.ForeColor = System.Drawing.SystemColors.ControlText
+		_cmdMenu50_3.Location = New System.Drawing.Point(8, 104)
+		_cmdMenu50_3.Name = "_cmdMenu50_3"
+		_cmdMenu50_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_cmdMenu50_3.Size = New System.Drawing.Size(185, 26)
+		_cmdMenu50_3.TabIndex = 244
+		_cmdMenu50_3.Tag = "3"
+		_cmdMenu50_3.UseVisualStyleBackColor = False
+		_cmdMenu50_12.BackColor = System.Drawing.Color.FromArgb(&HFF, &HFF, &HC0)
+		_cmdMenu50_12.Cursor = System.Windows.Forms.Cursors.Default
+		_cmdMenu50_12.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+		_cmdMenu50_12.ForeColor = System.Drawing.SystemColors.ControlText
+		_cmdMenu50_12.Location = New System.Drawing.Point(200, 104)
+	End Sub
+#End Region
+End Class

@@ -1,0 +1,67 @@
+Partial Class frmOrder
+    Inherits System.Windows.Forms.Form
+#Region "Windows フォーム デザイナで生成されたコード "
+
+    Public WithEvents _cmd50_220 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_221 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_222 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_223 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_166 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_185 As System.Windows.Forms.Button
+    Public WithEvents txtMojiSearch As System.Windows.Forms.TextBox
+    Public WithEvents cmdMojiClear As System.Windows.Forms.Button
+    Public WithEvents _cmd50_169 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_171 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_170 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_167 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_174 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_175 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_173 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_172 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_176 As System.Windows.Forms.Button
+    Public WithEvents _cmd50_168 As System.Windows.Forms.Button
+    Public WithEvents cmdMojiAllClear As System.Windows.Forms.Button
+    Public WithEvents _lblTop_0 As System.Windows.Forms.Label
+    Public WithEvents _lblTop_1 As System.Windows.Forms.Label
+    Public WithEvents _lblTop_2 As System.Windows.Forms.Label
+    Public WithEvents _lblTop_3 As System.Windows.Forms.Label
+    Public WithEvents _lblTop_4 As System.Windows.Forms.Label
+    Public WithEvents _lblTop_5 As System.Windows.Forms.Label
+    Public WithEvents _lblTop_6 As System.Windows.Forms.Label
+    Public WithEvents _lblTop_7 As System.Windows.Forms.Label
+    Public WithEvents _lblTop_8 As System.Windows.Forms.Label
+    Public WithEvents _lblTop_9 As System.Windows.Forms.Label
+    Public WithEvents pic50 As System.Windows.Forms.Panel
+    Public WithEvents chkPoi As System.Windows.Forms.CheckBox
+    Public WithEvents cmdFun As System.Windows.Forms.Button
+    Public WithEvents chkKake As System.Windows.Forms.CheckBox
+    Public WithEvents cmdWari As System.Windows.Forms.Button
+    Public WithEvents cmdHai As System.Windows.Forms.Button
+    Public WithEvents txtHai As System.Windows.Forms.TextBox
+    Public WithEvents cmdPoi As System.Windows.Forms.Button
+    Public WithEvents chkTime As System.Windows.Forms.CheckBox
+    Public WithEvents cboSitei As System.Windows.Forms.ComboBox
+    Public WithEvents cboStaff As System.Windows.Forms.ComboBox
+    Public WithEvents lblPoint As System.Windows.Forms.Label
+    Public WithEvents lblWariKin As System.Windows.Forms.Label
+    Public WithEvents _lblPoi_1 As System.Windows.Forms.Label
+    Public WithEvents _lblKei_7 As System.Windows.Forms.Label
+    Public WithEvents _lblKei_8 As System.Windows.Forms.Label
+    Public WithEvents _lblKei_11 As System.Windows.Forms.Label
+    Public WithEvents _lblKei_10 As System.Windows.Forms.Label
+    Public WithEvents _lblKei_9 As System.Windows.Forms.Label
+    Public WithEvents _lblKei_5 As System.Windows.Forms.Label
+    Public WithEvents _lblKei_6 As System.Windows.Forms.Label
+    Public WithEvents _lblKei_4 As System.Windows.Forms.Label
+    Public WithEvents _lblPoi_0 As System.Windows.Forms.Label
+    Public WithEvents fraList As System.Windows.Forms.GroupBox
+    Public WithEvents cmdDel As System.Windows.Forms.Button
+    Public WithEvents cmdReset As System.Windows.Forms.Button
+    Public WithEvents lblTotal As System.Windows.Forms.Label
+    Public WithEvents lblWari As System.Windows.Forms.Label
+    Public WithEvents _lblKei_12 As System.Windows.Forms.Label
+    Public WithEvents _lblKei_1 As System.Windows.Forms.Label
+    Public WithEvents _lblKei_3 As System.Windows.Forms.Label
+    Public WithEvents lblNum As System.Windows.Forms.Label
+#End Region 
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmOrder
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents _cmdMenu_97 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_98 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_99 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_100 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_95 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_94 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_93 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_92 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_62 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_63 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_64 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_65 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_70 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_69 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_68 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_67 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_77 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_78 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_79 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_80 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_75 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_74 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_73 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_72 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_42 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_43 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_44 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_45 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_50 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_49 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_48 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_47 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_57 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_58 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_59 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_60 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_55 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_54 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_53 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_52 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_22 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_23 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_24 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_25 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_30 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_29 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmOrderChange_t
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents _cmdMenu_70 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_69 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_68 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_67 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_77 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_78 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_79 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_80 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_75 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_74 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_73 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_72 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_42 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_43 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_44 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_45 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_50 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_49 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_48 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_47 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_57 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_58 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_59 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_60 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_55 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_54 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_53 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_52 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_22 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_23 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_24 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_25 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_30 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_29 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_28 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_27 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_37 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_38 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_39 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_40 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_35 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_34 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_33 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_32 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_116 As System.Windows.Forms.Button
+    Public WithEvents _cmdMenu_106 As System.Windows.Forms.Button
+End Class
