@@ -4,7 +4,7 @@ Partial Friend Class frmCust
     '***************************************************
     '*　顧客画面のTAB別にデータを取得、表示する
     '***************************************************
-    Private Sub sstMain_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub sstMain_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sstMain.SelectedIndexChanged
         '売上
         Dim TmpRui As Decimal
         Dim TmpMoney As Decimal

@@ -40,9 +40,6 @@ Friend Class frmMDI
 
         Me.Text = My.Application.Info.Title
 
-        'LDチェック
-        Call LD_Init()
-
         btnClose.Enabled = True
         frmTop.MdiParent = Me
         frmTop.WindowState = FormWindowState.Maximized
@@ -375,7 +372,7 @@ ErrorMsg:
 
         ' Grants the current user full control of the data folder, inherited by subfolders only
         ' (ContainerInherit), not by files. Any failure, such as a missing folder, is ignored.
-        Dim regPath As New System.IO.DirectoryInfo(pstrDataPath)
+        Dim regPath As System.IO.DirectoryInfo = System.IO.Directory.CreateDirectory(pstrDataPath)
 
         Try
             ' ディレクトリに対するアクセス コントロールを取得する
@@ -455,10 +452,9 @@ ErrorMsg:
         sqlCom.Dispose()
 
         '画面解像度（DPI）
-        Dim hDC As Integer = tukPrint.GetDC(0)
-        pshtScreenDPI = tukPrint.GetDeviceCaps(hDC, 88)
-        ' The screen DC from GetDC(0) must be released after reading the DPI.
-        tukPrint.ReleaseDC(0, hDC)
+        Using g As Graphics = Me.CreateGraphics()
+            pshtScreenDPI = g.DpiX
+        End Using
     End Sub
 
     Private Sub mnuSetCTI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSetCTI.Click

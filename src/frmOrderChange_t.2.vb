@@ -28,214 +28,214 @@ Partial Friend Class frmOrderChange_t
             lsvMenu.Sort()
         End If
 
-        Me.cmd50.Clear()
-        ' Indexes 0 to 165 all hold the same placeholder. This makes cmd50(n) refer to cmd50_n for
+        Me._cmd50.Clear()
+        ' Indexes 0 to 165 all hold the same placeholder. This makes _cmd50(n) refer to _cmd50_n for
         ' n from 166 to 223.
         For intI = 0 To 165
-            Me.cmd50.Add(Me.cmd50_177)
+            Me._cmd50.Add(Me._cmd50_177)
         Next intI
-        Me.cmd50.Add(Me.cmd50_166)
-        Me.cmd50.Add(Me.cmd50_167)
-        Me.cmd50.Add(Me.cmd50_168)
-        Me.cmd50.Add(Me.cmd50_169)
-        Me.cmd50.Add(Me.cmd50_170)
-        Me.cmd50.Add(Me.cmd50_171)
-        Me.cmd50.Add(Me.cmd50_172)
-        Me.cmd50.Add(Me.cmd50_173)
-        Me.cmd50.Add(Me.cmd50_174)
-        Me.cmd50.Add(Me.cmd50_175)
-        Me.cmd50.Add(Me.cmd50_176)
-        Me.cmd50.Add(Me.cmd50_177)
-        Me.cmd50.Add(Me.cmd50_178)
-        Me.cmd50.Add(Me.cmd50_179)
-        Me.cmd50.Add(Me.cmd50_180)
-        Me.cmd50.Add(Me.cmd50_181)
-        Me.cmd50.Add(Me.cmd50_182)
-        Me.cmd50.Add(Me.cmd50_183)
-        Me.cmd50.Add(Me.cmd50_184)
-        Me.cmd50.Add(Me.cmd50_185)
-        Me.cmd50.Add(Me.cmd50_186)
-        Me.cmd50.Add(Me.cmd50_187)
-        Me.cmd50.Add(Me.cmd50_188)
-        Me.cmd50.Add(Me.cmd50_189)
-        Me.cmd50.Add(Me.cmd50_190)
-        Me.cmd50.Add(Me.cmd50_191)
-        Me.cmd50.Add(Me.cmd50_192)
-        Me.cmd50.Add(Me.cmd50_193)
-        Me.cmd50.Add(Me.cmd50_194)
-        Me.cmd50.Add(Me.cmd50_195)
-        Me.cmd50.Add(Me.cmd50_196)
-        Me.cmd50.Add(Me.cmd50_197)
-        Me.cmd50.Add(Me.cmd50_198)
-        Me.cmd50.Add(Me.cmd50_199)
-        Me.cmd50.Add(Me.cmd50_200)
-        Me.cmd50.Add(Me.cmd50_201)
-        Me.cmd50.Add(Me.cmd50_202)
-        Me.cmd50.Add(Me.cmd50_203)
-        Me.cmd50.Add(Me.cmd50_204)
-        Me.cmd50.Add(Me.cmd50_205)
-        Me.cmd50.Add(Me.cmd50_206)
-        Me.cmd50.Add(Me.cmd50_207)
-        Me.cmd50.Add(Me.cmd50_208)
-        Me.cmd50.Add(Me.cmd50_209)
-        Me.cmd50.Add(Me.cmd50_210)
-        Me.cmd50.Add(Me.cmd50_211)
-        Me.cmd50.Add(Me.cmd50_212)
-        Me.cmd50.Add(Me.cmd50_213)
-        Me.cmd50.Add(Me.cmd50_214)
-        Me.cmd50.Add(Me.cmd50_215)
-        Me.cmd50.Add(Me.cmd50_216)
-        Me.cmd50.Add(Me.cmd50_217)
-        Me.cmd50.Add(Me.cmd50_218)
-        Me.cmd50.Add(Me.cmd50_219)
-        Me.cmd50.Add(Me.cmd50_220)
-        Me.cmd50.Add(Me.cmd50_221)
-        Me.cmd50.Add(Me.cmd50_222)
-        Me.cmd50.Add(Me.cmd50_223)
+        Me._cmd50.Add(Me._cmd50_166)
+        Me._cmd50.Add(Me._cmd50_167)
+        Me._cmd50.Add(Me._cmd50_168)
+        Me._cmd50.Add(Me._cmd50_169)
+        Me._cmd50.Add(Me._cmd50_170)
+        Me._cmd50.Add(Me._cmd50_171)
+        Me._cmd50.Add(Me._cmd50_172)
+        Me._cmd50.Add(Me._cmd50_173)
+        Me._cmd50.Add(Me._cmd50_174)
+        Me._cmd50.Add(Me._cmd50_175)
+        Me._cmd50.Add(Me._cmd50_176)
+        Me._cmd50.Add(Me._cmd50_177)
+        Me._cmd50.Add(Me._cmd50_178)
+        Me._cmd50.Add(Me._cmd50_179)
+        Me._cmd50.Add(Me._cmd50_180)
+        Me._cmd50.Add(Me._cmd50_181)
+        Me._cmd50.Add(Me._cmd50_182)
+        Me._cmd50.Add(Me._cmd50_183)
+        Me._cmd50.Add(Me._cmd50_184)
+        Me._cmd50.Add(Me._cmd50_185)
+        Me._cmd50.Add(Me._cmd50_186)
+        Me._cmd50.Add(Me._cmd50_187)
+        Me._cmd50.Add(Me._cmd50_188)
+        Me._cmd50.Add(Me._cmd50_189)
+        Me._cmd50.Add(Me._cmd50_190)
+        Me._cmd50.Add(Me._cmd50_191)
+        Me._cmd50.Add(Me._cmd50_192)
+        Me._cmd50.Add(Me._cmd50_193)
+        Me._cmd50.Add(Me._cmd50_194)
+        Me._cmd50.Add(Me._cmd50_195)
+        Me._cmd50.Add(Me._cmd50_196)
+        Me._cmd50.Add(Me._cmd50_197)
+        Me._cmd50.Add(Me._cmd50_198)
+        Me._cmd50.Add(Me._cmd50_199)
+        Me._cmd50.Add(Me._cmd50_200)
+        Me._cmd50.Add(Me._cmd50_201)
+        Me._cmd50.Add(Me._cmd50_202)
+        Me._cmd50.Add(Me._cmd50_203)
+        Me._cmd50.Add(Me._cmd50_204)
+        Me._cmd50.Add(Me._cmd50_205)
+        Me._cmd50.Add(Me._cmd50_206)
+        Me._cmd50.Add(Me._cmd50_207)
+        Me._cmd50.Add(Me._cmd50_208)
+        Me._cmd50.Add(Me._cmd50_209)
+        Me._cmd50.Add(Me._cmd50_210)
+        Me._cmd50.Add(Me._cmd50_211)
+        Me._cmd50.Add(Me._cmd50_212)
+        Me._cmd50.Add(Me._cmd50_213)
+        Me._cmd50.Add(Me._cmd50_214)
+        Me._cmd50.Add(Me._cmd50_215)
+        Me._cmd50.Add(Me._cmd50_216)
+        Me._cmd50.Add(Me._cmd50_217)
+        Me._cmd50.Add(Me._cmd50_218)
+        Me._cmd50.Add(Me._cmd50_219)
+        Me._cmd50.Add(Me._cmd50_220)
+        Me._cmd50.Add(Me._cmd50_221)
+        Me._cmd50.Add(Me._cmd50_222)
+        Me._cmd50.Add(Me._cmd50_223)
 
-        Me.cmdMenu.Clear()
-        ' cmdMenu_1 is added twice so that cmdMenu(n) refers to cmdMenu_n, with index 0 as filler.
-        Me.cmdMenu.Add(Me.cmdMenu_1)
-        Me.cmdMenu.Add(Me.cmdMenu_1)
-        Me.cmdMenu.Add(Me.cmdMenu_2)
-        Me.cmdMenu.Add(Me.cmdMenu_3)
-        Me.cmdMenu.Add(Me.cmdMenu_4)
-        Me.cmdMenu.Add(Me.cmdMenu_5)
-        Me.cmdMenu.Add(Me.cmdMenu_6)
-        Me.cmdMenu.Add(Me.cmdMenu_7)
-        Me.cmdMenu.Add(Me.cmdMenu_8)
-        Me.cmdMenu.Add(Me.cmdMenu_9)
-        Me.cmdMenu.Add(Me.cmdMenu_10)
-        Me.cmdMenu.Add(Me.cmdMenu_11)
-        Me.cmdMenu.Add(Me.cmdMenu_12)
-        Me.cmdMenu.Add(Me.cmdMenu_13)
-        Me.cmdMenu.Add(Me.cmdMenu_14)
-        Me.cmdMenu.Add(Me.cmdMenu_15)
-        Me.cmdMenu.Add(Me.cmdMenu_16)
-        Me.cmdMenu.Add(Me.cmdMenu_17)
-        Me.cmdMenu.Add(Me.cmdMenu_18)
-        Me.cmdMenu.Add(Me.cmdMenu_19)
-        Me.cmdMenu.Add(Me.cmdMenu_20)
-        Me.cmdMenu.Add(Me.cmdMenu_21)
-        Me.cmdMenu.Add(Me.cmdMenu_22)
-        Me.cmdMenu.Add(Me.cmdMenu_23)
-        Me.cmdMenu.Add(Me.cmdMenu_24)
-        Me.cmdMenu.Add(Me.cmdMenu_25)
-        Me.cmdMenu.Add(Me.cmdMenu_26)
-        Me.cmdMenu.Add(Me.cmdMenu_27)
-        Me.cmdMenu.Add(Me.cmdMenu_28)
-        Me.cmdMenu.Add(Me.cmdMenu_29)
-        Me.cmdMenu.Add(Me.cmdMenu_30)
-        Me.cmdMenu.Add(Me.cmdMenu_31)
-        Me.cmdMenu.Add(Me.cmdMenu_32)
-        Me.cmdMenu.Add(Me.cmdMenu_33)
-        Me.cmdMenu.Add(Me.cmdMenu_34)
-        Me.cmdMenu.Add(Me.cmdMenu_35)
-        Me.cmdMenu.Add(Me.cmdMenu_36)
-        Me.cmdMenu.Add(Me.cmdMenu_37)
-        Me.cmdMenu.Add(Me.cmdMenu_38)
-        Me.cmdMenu.Add(Me.cmdMenu_39)
-        Me.cmdMenu.Add(Me.cmdMenu_40)
-        Me.cmdMenu.Add(Me.cmdMenu_41)
-        Me.cmdMenu.Add(Me.cmdMenu_42)
-        Me.cmdMenu.Add(Me.cmdMenu_43)
-        Me.cmdMenu.Add(Me.cmdMenu_44)
-        Me.cmdMenu.Add(Me.cmdMenu_45)
-        Me.cmdMenu.Add(Me.cmdMenu_46)
-        Me.cmdMenu.Add(Me.cmdMenu_47)
-        Me.cmdMenu.Add(Me.cmdMenu_48)
-        Me.cmdMenu.Add(Me.cmdMenu_49)
-        Me.cmdMenu.Add(Me.cmdMenu_50)
-        Me.cmdMenu.Add(Me.cmdMenu_51)
-        Me.cmdMenu.Add(Me.cmdMenu_52)
-        Me.cmdMenu.Add(Me.cmdMenu_53)
-        Me.cmdMenu.Add(Me.cmdMenu_54)
-        Me.cmdMenu.Add(Me.cmdMenu_55)
-        Me.cmdMenu.Add(Me.cmdMenu_56)
-        Me.cmdMenu.Add(Me.cmdMenu_57)
-        Me.cmdMenu.Add(Me.cmdMenu_58)
-        Me.cmdMenu.Add(Me.cmdMenu_59)
-        Me.cmdMenu.Add(Me.cmdMenu_60)
-        Me.cmdMenu.Add(Me.cmdMenu_61)
-        Me.cmdMenu.Add(Me.cmdMenu_62)
-        Me.cmdMenu.Add(Me.cmdMenu_63)
-        Me.cmdMenu.Add(Me.cmdMenu_64)
-        Me.cmdMenu.Add(Me.cmdMenu_65)
-        Me.cmdMenu.Add(Me.cmdMenu_66)
-        Me.cmdMenu.Add(Me.cmdMenu_67)
-        Me.cmdMenu.Add(Me.cmdMenu_68)
-        Me.cmdMenu.Add(Me.cmdMenu_69)
-        Me.cmdMenu.Add(Me.cmdMenu_70)
-        Me.cmdMenu.Add(Me.cmdMenu_71)
-        Me.cmdMenu.Add(Me.cmdMenu_72)
-        Me.cmdMenu.Add(Me.cmdMenu_73)
-        Me.cmdMenu.Add(Me.cmdMenu_74)
-        Me.cmdMenu.Add(Me.cmdMenu_75)
-        Me.cmdMenu.Add(Me.cmdMenu_76)
-        Me.cmdMenu.Add(Me.cmdMenu_77)
-        Me.cmdMenu.Add(Me.cmdMenu_78)
-        Me.cmdMenu.Add(Me.cmdMenu_79)
-        Me.cmdMenu.Add(Me.cmdMenu_80)
-        Me.cmdMenu.Add(Me.cmdMenu_81)
-        Me.cmdMenu.Add(Me.cmdMenu_82)
-        Me.cmdMenu.Add(Me.cmdMenu_83)
-        Me.cmdMenu.Add(Me.cmdMenu_84)
-        Me.cmdMenu.Add(Me.cmdMenu_85)
-        Me.cmdMenu.Add(Me.cmdMenu_86)
-        Me.cmdMenu.Add(Me.cmdMenu_87)
-        Me.cmdMenu.Add(Me.cmdMenu_88)
-        Me.cmdMenu.Add(Me.cmdMenu_89)
-        Me.cmdMenu.Add(Me.cmdMenu_90)
-        Me.cmdMenu.Add(Me.cmdMenu_91)
-        Me.cmdMenu.Add(Me.cmdMenu_92)
-        Me.cmdMenu.Add(Me.cmdMenu_93)
-        Me.cmdMenu.Add(Me.cmdMenu_94)
-        Me.cmdMenu.Add(Me.cmdMenu_95)
-        Me.cmdMenu.Add(Me.cmdMenu_96)
-        Me.cmdMenu.Add(Me.cmdMenu_97)
-        Me.cmdMenu.Add(Me.cmdMenu_98)
-        Me.cmdMenu.Add(Me.cmdMenu_99)
-        Me.cmdMenu.Add(Me.cmdMenu_100)
-        Me.cmdMenu.Add(Me.cmdMenu_101)
-        Me.cmdMenu.Add(Me.cmdMenu_102)
-        Me.cmdMenu.Add(Me.cmdMenu_103)
-        Me.cmdMenu.Add(Me.cmdMenu_104)
-        Me.cmdMenu.Add(Me.cmdMenu_105)
-        Me.cmdMenu.Add(Me.cmdMenu_106)
-        Me.cmdMenu.Add(Me.cmdMenu_107)
-        Me.cmdMenu.Add(Me.cmdMenu_108)
-        Me.cmdMenu.Add(Me.cmdMenu_109)
-        Me.cmdMenu.Add(Me.cmdMenu_110)
-        Me.cmdMenu.Add(Me.cmdMenu_111)
-        Me.cmdMenu.Add(Me.cmdMenu_112)
-        Me.cmdMenu.Add(Me.cmdMenu_113)
-        Me.cmdMenu.Add(Me.cmdMenu_114)
-        Me.cmdMenu.Add(Me.cmdMenu_115)
-        Me.cmdMenu.Add(Me.cmdMenu_116)
-        Me.cmdMenu.Add(Me.cmdMenu_117)
-        Me.cmdMenu.Add(Me.cmdMenu_118)
-        Me.cmdMenu.Add(Me.cmdMenu_119)
-        Me.cmdMenu.Add(Me.cmdMenu_120)
+        Me._cmdMenu.Clear()
+        ' _cmdMenu_1 is added twice so that _cmdMenu(n) refers to _cmdMenu_n, with index 0 as filler.
+        Me._cmdMenu.Add(Me._cmdMenu_1)
+        Me._cmdMenu.Add(Me._cmdMenu_1)
+        Me._cmdMenu.Add(Me._cmdMenu_2)
+        Me._cmdMenu.Add(Me._cmdMenu_3)
+        Me._cmdMenu.Add(Me._cmdMenu_4)
+        Me._cmdMenu.Add(Me._cmdMenu_5)
+        Me._cmdMenu.Add(Me._cmdMenu_6)
+        Me._cmdMenu.Add(Me._cmdMenu_7)
+        Me._cmdMenu.Add(Me._cmdMenu_8)
+        Me._cmdMenu.Add(Me._cmdMenu_9)
+        Me._cmdMenu.Add(Me._cmdMenu_10)
+        Me._cmdMenu.Add(Me._cmdMenu_11)
+        Me._cmdMenu.Add(Me._cmdMenu_12)
+        Me._cmdMenu.Add(Me._cmdMenu_13)
+        Me._cmdMenu.Add(Me._cmdMenu_14)
+        Me._cmdMenu.Add(Me._cmdMenu_15)
+        Me._cmdMenu.Add(Me._cmdMenu_16)
+        Me._cmdMenu.Add(Me._cmdMenu_17)
+        Me._cmdMenu.Add(Me._cmdMenu_18)
+        Me._cmdMenu.Add(Me._cmdMenu_19)
+        Me._cmdMenu.Add(Me._cmdMenu_20)
+        Me._cmdMenu.Add(Me._cmdMenu_21)
+        Me._cmdMenu.Add(Me._cmdMenu_22)
+        Me._cmdMenu.Add(Me._cmdMenu_23)
+        Me._cmdMenu.Add(Me._cmdMenu_24)
+        Me._cmdMenu.Add(Me._cmdMenu_25)
+        Me._cmdMenu.Add(Me._cmdMenu_26)
+        Me._cmdMenu.Add(Me._cmdMenu_27)
+        Me._cmdMenu.Add(Me._cmdMenu_28)
+        Me._cmdMenu.Add(Me._cmdMenu_29)
+        Me._cmdMenu.Add(Me._cmdMenu_30)
+        Me._cmdMenu.Add(Me._cmdMenu_31)
+        Me._cmdMenu.Add(Me._cmdMenu_32)
+        Me._cmdMenu.Add(Me._cmdMenu_33)
+        Me._cmdMenu.Add(Me._cmdMenu_34)
+        Me._cmdMenu.Add(Me._cmdMenu_35)
+        Me._cmdMenu.Add(Me._cmdMenu_36)
+        Me._cmdMenu.Add(Me._cmdMenu_37)
+        Me._cmdMenu.Add(Me._cmdMenu_38)
+        Me._cmdMenu.Add(Me._cmdMenu_39)
+        Me._cmdMenu.Add(Me._cmdMenu_40)
+        Me._cmdMenu.Add(Me._cmdMenu_41)
+        Me._cmdMenu.Add(Me._cmdMenu_42)
+        Me._cmdMenu.Add(Me._cmdMenu_43)
+        Me._cmdMenu.Add(Me._cmdMenu_44)
+        Me._cmdMenu.Add(Me._cmdMenu_45)
+        Me._cmdMenu.Add(Me._cmdMenu_46)
+        Me._cmdMenu.Add(Me._cmdMenu_47)
+        Me._cmdMenu.Add(Me._cmdMenu_48)
+        Me._cmdMenu.Add(Me._cmdMenu_49)
+        Me._cmdMenu.Add(Me._cmdMenu_50)
+        Me._cmdMenu.Add(Me._cmdMenu_51)
+        Me._cmdMenu.Add(Me._cmdMenu_52)
+        Me._cmdMenu.Add(Me._cmdMenu_53)
+        Me._cmdMenu.Add(Me._cmdMenu_54)
+        Me._cmdMenu.Add(Me._cmdMenu_55)
+        Me._cmdMenu.Add(Me._cmdMenu_56)
+        Me._cmdMenu.Add(Me._cmdMenu_57)
+        Me._cmdMenu.Add(Me._cmdMenu_58)
+        Me._cmdMenu.Add(Me._cmdMenu_59)
+        Me._cmdMenu.Add(Me._cmdMenu_60)
+        Me._cmdMenu.Add(Me._cmdMenu_61)
+        Me._cmdMenu.Add(Me._cmdMenu_62)
+        Me._cmdMenu.Add(Me._cmdMenu_63)
+        Me._cmdMenu.Add(Me._cmdMenu_64)
+        Me._cmdMenu.Add(Me._cmdMenu_65)
+        Me._cmdMenu.Add(Me._cmdMenu_66)
+        Me._cmdMenu.Add(Me._cmdMenu_67)
+        Me._cmdMenu.Add(Me._cmdMenu_68)
+        Me._cmdMenu.Add(Me._cmdMenu_69)
+        Me._cmdMenu.Add(Me._cmdMenu_70)
+        Me._cmdMenu.Add(Me._cmdMenu_71)
+        Me._cmdMenu.Add(Me._cmdMenu_72)
+        Me._cmdMenu.Add(Me._cmdMenu_73)
+        Me._cmdMenu.Add(Me._cmdMenu_74)
+        Me._cmdMenu.Add(Me._cmdMenu_75)
+        Me._cmdMenu.Add(Me._cmdMenu_76)
+        Me._cmdMenu.Add(Me._cmdMenu_77)
+        Me._cmdMenu.Add(Me._cmdMenu_78)
+        Me._cmdMenu.Add(Me._cmdMenu_79)
+        Me._cmdMenu.Add(Me._cmdMenu_80)
+        Me._cmdMenu.Add(Me._cmdMenu_81)
+        Me._cmdMenu.Add(Me._cmdMenu_82)
+        Me._cmdMenu.Add(Me._cmdMenu_83)
+        Me._cmdMenu.Add(Me._cmdMenu_84)
+        Me._cmdMenu.Add(Me._cmdMenu_85)
+        Me._cmdMenu.Add(Me._cmdMenu_86)
+        Me._cmdMenu.Add(Me._cmdMenu_87)
+        Me._cmdMenu.Add(Me._cmdMenu_88)
+        Me._cmdMenu.Add(Me._cmdMenu_89)
+        Me._cmdMenu.Add(Me._cmdMenu_90)
+        Me._cmdMenu.Add(Me._cmdMenu_91)
+        Me._cmdMenu.Add(Me._cmdMenu_92)
+        Me._cmdMenu.Add(Me._cmdMenu_93)
+        Me._cmdMenu.Add(Me._cmdMenu_94)
+        Me._cmdMenu.Add(Me._cmdMenu_95)
+        Me._cmdMenu.Add(Me._cmdMenu_96)
+        Me._cmdMenu.Add(Me._cmdMenu_97)
+        Me._cmdMenu.Add(Me._cmdMenu_98)
+        Me._cmdMenu.Add(Me._cmdMenu_99)
+        Me._cmdMenu.Add(Me._cmdMenu_100)
+        Me._cmdMenu.Add(Me._cmdMenu_101)
+        Me._cmdMenu.Add(Me._cmdMenu_102)
+        Me._cmdMenu.Add(Me._cmdMenu_103)
+        Me._cmdMenu.Add(Me._cmdMenu_104)
+        Me._cmdMenu.Add(Me._cmdMenu_105)
+        Me._cmdMenu.Add(Me._cmdMenu_106)
+        Me._cmdMenu.Add(Me._cmdMenu_107)
+        Me._cmdMenu.Add(Me._cmdMenu_108)
+        Me._cmdMenu.Add(Me._cmdMenu_109)
+        Me._cmdMenu.Add(Me._cmdMenu_110)
+        Me._cmdMenu.Add(Me._cmdMenu_111)
+        Me._cmdMenu.Add(Me._cmdMenu_112)
+        Me._cmdMenu.Add(Me._cmdMenu_113)
+        Me._cmdMenu.Add(Me._cmdMenu_114)
+        Me._cmdMenu.Add(Me._cmdMenu_115)
+        Me._cmdMenu.Add(Me._cmdMenu_116)
+        Me._cmdMenu.Add(Me._cmdMenu_117)
+        Me._cmdMenu.Add(Me._cmdMenu_118)
+        Me._cmdMenu.Add(Me._cmdMenu_119)
+        Me._cmdMenu.Add(Me._cmdMenu_120)
 
-        Me.cmdMenu50.Clear()
-        Me.cmdMenu50.Add(Me.cmdMenu50_0)
-        Me.cmdMenu50.Add(Me.cmdMenu50_1)
-        Me.cmdMenu50.Add(Me.cmdMenu50_2)
-        Me.cmdMenu50.Add(Me.cmdMenu50_3)
-        Me.cmdMenu50.Add(Me.cmdMenu50_4)
-        Me.cmdMenu50.Add(Me.cmdMenu50_5)
-        Me.cmdMenu50.Add(Me.cmdMenu50_6)
-        Me.cmdMenu50.Add(Me.cmdMenu50_7)
-        Me.cmdMenu50.Add(Me.cmdMenu50_8)
-        Me.cmdMenu50.Add(Me.cmdMenu50_9)
-        Me.cmdMenu50.Add(Me.cmdMenu50_10)
-        Me.cmdMenu50.Add(Me.cmdMenu50_11)
-        Me.cmdMenu50.Add(Me.cmdMenu50_12)
-        Me.cmdMenu50.Add(Me.cmdMenu50_13)
-        Me.cmdMenu50.Add(Me.cmdMenu50_14)
-        Me.cmdMenu50.Add(Me.cmdMenu50_15)
-        Me.cmdMenu50.Add(Me.cmdMenu50_16)
-        Me.cmdMenu50.Add(Me.cmdMenu50_17)
+        Me._cmdMenu50.Clear()
+        Me._cmdMenu50.Add(Me._cmdMenu50_0)
+        Me._cmdMenu50.Add(Me._cmdMenu50_1)
+        Me._cmdMenu50.Add(Me._cmdMenu50_2)
+        Me._cmdMenu50.Add(Me._cmdMenu50_3)
+        Me._cmdMenu50.Add(Me._cmdMenu50_4)
+        Me._cmdMenu50.Add(Me._cmdMenu50_5)
+        Me._cmdMenu50.Add(Me._cmdMenu50_6)
+        Me._cmdMenu50.Add(Me._cmdMenu50_7)
+        Me._cmdMenu50.Add(Me._cmdMenu50_8)
+        Me._cmdMenu50.Add(Me._cmdMenu50_9)
+        Me._cmdMenu50.Add(Me._cmdMenu50_10)
+        Me._cmdMenu50.Add(Me._cmdMenu50_11)
+        Me._cmdMenu50.Add(Me._cmdMenu50_12)
+        Me._cmdMenu50.Add(Me._cmdMenu50_13)
+        Me._cmdMenu50.Add(Me._cmdMenu50_14)
+        Me._cmdMenu50.Add(Me._cmdMenu50_15)
+        Me._cmdMenu50.Add(Me._cmdMenu50_16)
+        Me._cmdMenu50.Add(Me._cmdMenu50_17)
 
         ' This runs before the discount and point labels below are filled from SalesData.
         If ShopData.S_P_Use = "1" And CustomerData.Poi >= 0 And SalesData.Poi = True Then
@@ -337,24 +337,24 @@ Partial Friend Class frmOrderChange_t
 
         '割引
         If SalesData.WariPar > 0 Then
-            lblKei_10.Text = "-" & SalesData.WariPar & "%"
+            _lblKei_10.Text = "-" & SalesData.WariPar & "%"
         Else
             If SalesData.Wari >= 0 Then
-                lblKei_10.Text = Nothing
+                _lblKei_10.Text = Nothing
             Else
-                lblKei_10.Text = SalesData.Wari
+                _lblKei_10.Text = SalesData.Wari
             End If
         End If
 
 
         If SalesData.WariPo >= 0 Then
-            lblPoi_0.Text = Nothing
-            lblPoi_1.Text = Nothing
+            _lblPoi_0.Text = Nothing
+            _lblPoi_1.Text = Nothing
         Else
-            lblPoi_0.Text = SalesData.WariPo
+            _lblPoi_0.Text = SalesData.WariPo
             ' The stored point discount is negative yen, converted to points. For example, -100
             ' yen with S_En_back 100 and S_Point_Back 1 shows "-1P".
-            lblPoi_1.Text = SalesData.WariPo / ShopData.S_En_back * ShopData.S_Point_Back & "P"
+            _lblPoi_1.Text = SalesData.WariPo / ShopData.S_En_back * ShopData.S_Point_Back & "P"
         End If
 
         ' With no items, these buttons keep their designer state.
@@ -363,8 +363,8 @@ Partial Friend Class frmOrderChange_t
             Me.cmdReset.Enabled = True
             Me.cmdNumChange.Enabled = True
             Me.cmdGo.Enabled = True
-            Me.cmdMai_0.Enabled = True
-            Me.cmdMai_1.Enabled = True
+            Me._cmdMai_0.Enabled = True
+            Me._cmdMai_1.Enabled = True
         End If
 
         shtGroup = 0
@@ -430,10 +430,10 @@ Partial Friend Class frmOrderChange_t
 
 			If ShopData.TaxView = 0 Then
 				Me.lblTax.Text = "\0"
-				Me.lblKei_2.Text = "税："
+				Me._lblKei_2.Text = "税："
 			Else
 				Me.lblTax.Text = "(\0)"
-				Me.lblKei_2.Text = "（税）："
+				Me._lblKei_2.Text = "（税）："
 			End If
 
 			Me.lblWari.Text = "\0"
@@ -449,9 +449,9 @@ Partial Friend Class frmOrderChange_t
                 intI = intI + Me.lsvMenu.Items.Item(intCount).SubItems(1).Text
             Next
 
-			strWari = lblKei_10.Text
+			strWari = _lblKei_10.Text
 
-			' A saved percentage takes precedence over whatever lblKei_10 shows. The discount is
+			' A saved percentage takes precedence over whatever _lblKei_10 shows. The discount is
 			' floor(base × rate), negated. For example, 10% of 1,980 gives -198.
 			If SalesData.WariPar > 0 Then
 				sngPar = SalesData.WariPar / 100
@@ -478,7 +478,7 @@ Partial Friend Class frmOrderChange_t
                 End If
             End If
 
-            If Me.lblPoi_0.Text <> Nothing And ShopData.S_P_Use = "1" Then
+            If Me._lblPoi_0.Text <> Nothing And ShopData.S_P_Use = "1" Then
             End If
 
             ' With HASU 1, discounts smaller than 10 yen are dropped. With HASU 2, those smaller
@@ -522,11 +522,11 @@ Partial Friend Class frmOrderChange_t
 			If ShopData.TaxView = 0 Then
                 Me.lblTax.Text = Format(tempTax, "\\#,0")
                 tempKei = tempKin - tempHasu
-                Me.lblKei_2.Text = "税："
+                Me._lblKei_2.Text = "税："
             Else
                 Me.lblTax.Text = Format(tempTax, "(\\#,0)")
 				tempKei = tempSyo + tempWari - tempHasu
-                Me.lblKei_2.Text = "（税）："
+                Me._lblKei_2.Text = "（税）："
             End If
             Me.lblTotal.Text = Format(tempKei, "\\#,0")
 

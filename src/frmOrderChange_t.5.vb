@@ -73,6 +73,7 @@ Partial Friend Class frmOrderChange_t
             frmMenuIn.lblMoney.Text = CStr(CType(strMoney, Integer))
             frmMenuIn.lblItemNo.Text = strItemNo
             frmMenuIn.ShowDialog()
+            blnChange = True
             Exit Sub
         End If
 
@@ -114,6 +115,7 @@ Partial Friend Class frmOrderChange_t
 
         cmdGo.Enabled = True
         Call RegiKeisan()
+        blnChange = True
 
     End Sub
 

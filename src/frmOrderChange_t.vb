@@ -27,6 +27,8 @@ Partial Friend Class frmOrderChange_t
 	Dim strMoney As String
 	Dim strItemNo As String
 	Dim shtPanelNo As Short
+	'未保存の変更あり (閉じるときの保存確認)
+	Dim blnChange As Boolean
 	
 	''' <summary>
 	''' These lists are declared but never created here, so each stays Nothing until it is assigned

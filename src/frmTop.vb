@@ -208,7 +208,7 @@ Friend Class frmTop
                             If IsDBNull(pRS("Name")) Then IsOk = False
                             ' A Name equal to Nothing, which includes an empty string, falls back
                             ' to NameKana.
-                            If pRS("Name") = Nothing Then IsOk = False
+                            If IsOk AndAlso pRS("Name") = Nothing Then IsOk = False
                             If IsOk Then
                                 dR("COL4") = pRS("Name")
                             Else
@@ -732,7 +732,7 @@ Friend Class frmTop
             If MsgBox(strWk & "の注文を取り消しますか？", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "注文の取消確認") = MsgBoxResult.Yes Then
                 ' When points are in use, the points tied to this order are undone before the sale
                 ' itself is deleted.
-                If ShopData.S_P_Use = "1" And CustomerData.Poi >= 0 Then
+                If ShopData.S_P_Use = "1" And CurrentID <> -1 And CustomerData.Poi >= 0 Then
                     Point_Wari_Clear()
                     Point_Del()
                 End If

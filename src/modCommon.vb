@@ -17,7 +17,7 @@ Module modCommon
     End Structure
 
     'ヘルプ
-    Public HELP_FILE_NAME As String = IO.Path.Combine(Application.StartupPath, "help", "deliclient.chm")
+    Public HELP_FILE_NAME As String = IO.Path.Combine(Application.StartupPath, "help", "index.htm")
     Public HELP_FILE_NAME_T As String = HELP_FILE_NAME
 
     'サーバー

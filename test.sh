@@ -1,0 +1,28 @@
+#!/usr/bin/env bash
+# Builds the program, its stand-ins and the tests, and runs the tests under Mono (on $DISPLAY,
+# or on a new Xvfb display when none is set). Mono's registry (GetSetting/SaveSetting) goes to a
+# fresh home folder, so the tests leave the user's settings alone.
+set -eu
+cd "$(dirname "$0")"
+export LANG=ja_JP.UTF-8 MONO_IOMAP=all
+dotnet build stubs/SqlServer/SqlServer.vbproj -v q -nologo | grep -E "error|rror\(s\)" || true
+dotnet build tests/Deliclient.Tests.vbproj -v q -nologo | grep -E "error|rror\(s\)" || true
+test -f tests/bin/Debug/net48/Deliclient.Tests.dll
+RUNNER="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+
+pgrep -x cupsd >/dev/null || { service cups start >/dev/null 2>&1 || cupsd || true; sleep 1; }
+lpadmin -d PDF 2>/dev/null || true
+if [ -z "${DISPLAY:-}" ]; then
+  Xvfb :7 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  XVFB=$!
+  trap 'kill $XVFB' EXIT
+  export DISPLAY=:7
+  sleep 1
+fi
+export HOME=$(mktemp -d)
+set +e
+mono "$RUNNER" tests/bin/Debug/net48/Deliclient.Tests.dll -parallel none -noshadow "$@" | tee "$HOME/out.txt"
+rc=${PIPESTATUS[0]}
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$HOME/out.txt" | tail -1 |
+  while read t e f s; do echo "$((t - f - e - s)) passed, $((f + e)) failed, $s skipped"; done
+exit $rc

@@ -1,0 +1,59 @@
+''' <summary>
+''' SQL Server の代替 (stubs/SqlServer) を空のデータフォルダで起動し、プログラムの UserCheck で
+''' 接続して表を作る。テストはすべてこの1つのデータベースを使う。
+''' </summary>
+Public Class DbFixture
+    Implements IDisposable
+
+    Public Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("DELI_TEST_PORT"), "14331"))
+    Private ReadOnly server As Process
+    Public ReadOnly DataDir As String
+
+    Public Sub New()
+        DataDir = IO.Path.Combine(IO.Path.GetTempPath(), "deliclient-tests-" & Process.GetCurrentProcess().Id)
+        IO.Directory.CreateDirectory(DataDir)
+        Dim exe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe")
+        server = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.GetFullPath(exe) & """ --port " & Port & " --data """ & DataDir & """") With {.UseShellExecute = False})
+        For i As Integer = 1 To 100
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", Port)
+                End Using
+                Exit For
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        SaveSetting("Deli_taro", "PROKEY", "SQLNIN", "1")
+        SaveSetting("Deli_taro", "PROKEY", "SQLNAME", "127.0.0.1," & Port)
+        UserCheck()
+        DoukiSettei()
+        ShopData = New clsShop
+        CustomerData = New clsCust(0)
+        SalesData = New clsSales("00000000", 0)
+        SalesData_log = New clsSales("00000000", 0)
+        RankData = New clsRank
+    End Sub
+
+    ''' <summary>テスト用の SQL をそのまま実行する</summary>
+    Public Shared Sub Exec(ByVal sql As String)
+        Using cmd As New SqlCommand(sql, pConnect)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Shared Function Scalar(ByVal sql As String) As Object
+        Using cmd As New SqlCommand(sql, pConnect)
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        pConnect.Close()
+        If Not server.HasExited Then server.Kill()
+    End Sub
+End Class
+
+<CollectionDefinition("DB")>
+Public Class DbCollection
+    Implements ICollectionFixture(Of DbFixture)
+End Class
