@@ -6,13 +6,14 @@ set -eu
 cd "$(dirname "$0")"
 PORT=${DELI_SQL_PORT:-14330}
 DATA=${DELI_SQL_DATA:-$HOME/.deliclient-sql}
-export LANG=ja_JP.UTF-8 MONO_IOMAP=all
+export LANG=ja_JP.UTF-8 MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf"
 
 dotnet build stubs/SqlServer/SqlServer.vbproj -v q -nologo >/dev/null
 dotnet build src/Deliclient.vbproj -v q -nologo >/dev/null
 
 pgrep -x cupsd >/dev/null || { service cups start >/dev/null 2>&1 || cupsd; sleep 1; }
-lpstat -d 2>/dev/null | grep -q PDF || lpadmin -d PDF 2>/dev/null || true
+lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd || true
+lpadmin -d PDF || true
 
 mkdir -p "$DATA"
 if ! (exec 3<>/dev/tcp/127.0.0.1/$PORT) 2>/dev/null; then

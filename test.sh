@@ -4,14 +4,15 @@
 # fresh home folder, so the tests leave the user's settings alone.
 set -eu
 cd "$(dirname "$0")"
-export LANG=ja_JP.UTF-8 MONO_IOMAP=all
+export LANG=ja_JP.UTF-8 MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf"
 dotnet build stubs/SqlServer/SqlServer.vbproj -v q -nologo | grep -E "error|rror\(s\)" || true
 dotnet build tests/Deliclient.Tests.vbproj -v q -nologo | grep -E "error|rror\(s\)" || true
 test -f tests/bin/Debug/net48/Deliclient.Tests.dll
 RUNNER="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 
 pgrep -x cupsd >/dev/null || { service cups start >/dev/null 2>&1 || cupsd || true; sleep 1; }
-lpadmin -d PDF 2>/dev/null || true
+lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd || true
+lpadmin -d PDF || true
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :7 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   XVFB=$!

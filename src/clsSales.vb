@@ -46,7 +46,7 @@ Public Class clsSales
                 Using rd As SqlClient.SqlDataReader = cmd.ExecuteReader
                     If rd.Read Then
                         Me.Day = rd("Day").ToString
-                        Skey = rd("SKey")
+                        Me.Skey = rd("SKey")
                         ID = rd("ID")
                         ComeTime = DbDate(rd("ComeTime"), #12/31/1899#)
                         YoTime = DbDate(rd("YoTime"), #12/31/1899#)

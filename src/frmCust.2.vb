@@ -280,14 +280,17 @@ Partial Friend Class frmCust
                 Try
                     ' The old file is removed first. An error here, such as when no file exists,
                     ' is ignored.
-                    My.Computer.FileSystem.DeleteFile(strSavePath & "\" & Format(CurrentID, "00000000") & ".bmp", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                    System.IO.File.Delete(strSavePath & "\" & Format(CurrentID, "00000000") & ".bmp")
                 Catch ex As Exception
                 End Try
-                Try
-                    picDraw.Image.Save(strSavePath & "\" & Format(CurrentID, "00000000") & ".bmp")
-                Catch ex As Exception
-                    MsgBox("画像の保存に失敗しました。フォルダへのパスを確認して下さい。", MsgBoxStyle.Exclamation)
-                End Try
+                '画像を削除したときは保存しない
+                If picDraw.Image IsNot Nothing Then
+                    Try
+                        picDraw.Image.Save(strSavePath & "\" & Format(CurrentID, "00000000") & ".bmp")
+                    Catch ex As Exception
+                        MsgBox("画像の保存に失敗しました。フォルダへのパスを確認して下さい。", MsgBoxStyle.Exclamation)
+                    End Try
+                End If
             End If
         End If
 

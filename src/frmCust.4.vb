@@ -18,7 +18,7 @@ Partial Friend Class frmCust
         Dim rowTmp As DataRow
         Dim TmpGoodsCount As Short
         Dim j As Short
-        udtSalesD = SalesData
+        udtSalesD = New clsSales("00000000", 0)
 
         Select Case sstMain.SelectedIndex
             Case 1
@@ -59,6 +59,7 @@ Partial Friend Class frmCust
                         If pRS.HasRows = True Then
                             Do While pRS.Read
                                 rowTmp = tblTmp.NewRow
+                                ReDim udtSalesD.Goods(50)
                                 rowTmp("KEY") = pRS("Day") & CStr(pRS("SKey"))
                                 rowTmp("OrderDate") = Format(pRS("ComeTime"), "yyyy/MM/dd HH:mm (ddd)")
                                 Console.WriteLine(rowTmp("KEY"))
@@ -88,9 +89,9 @@ Partial Friend Class frmCust
                                 udtSalesD.WariPo = IIf(IsDBNull(pRS("WariPo")), 0, pRS("WariPo"))
                                 udtSalesD.Wari = IIf(IsDBNull(pRS("Wari")), 0, pRS("Wari"))
                                 For j = 1 To 50
-                                    If SalesData.Goods(j) <> vbNullString Then
-                                        TmpGoodsCount = TmpGoodsCount + SalesData.Num(j)
-                                        TmpMoney = TmpMoney + SalesData.Money(j) * SalesData.Num(j)
+                                    If udtSalesD.Goods(j) <> vbNullString Then
+                                        TmpGoodsCount = TmpGoodsCount + udtSalesD.Num(j)
+                                        TmpMoney = TmpMoney + udtSalesD.Money(j) * udtSalesD.Num(j)
                                     Else
                                         Exit For
                                     End If
@@ -194,7 +195,8 @@ Partial Friend Class frmCust
                             Dim img As System.Drawing.Image = _
                                 System.Drawing.Image.FromStream(fs, False, False)
                             'picDrawに表示する
-                            picDraw.Image = img
+                            ' 24bit の BMP は Mono の PictureBox が初めに描かないので、32bit の複製を表示する
+                            picDraw.Image = New Bitmap(img)
                             System.Windows.Forms.Cursor.Current = Cursors.Default
                             picDraw.Visible = True
                             blnPicDraw = True
@@ -229,7 +231,7 @@ Partial Friend Class frmCust
                         .SelectionMode = DataGridViewSelectionMode.FullRowSelect
                         udtCol1.DataPropertyName = "KEY"
                         udtCol1.Name = "KEY"
-                        udtCol1.Width = 1
+                        udtCol1.Width = 5
                         udtCol2.DataPropertyName = "OrderDate"
                         udtCol2.Name = "注文受付日時"
                         udtCol2.Width = 128
@@ -272,7 +274,7 @@ Partial Friend Class frmCust
                         .SelectionMode = DataGridViewSelectionMode.FullRowSelect
                         udtCol1.DataPropertyName = "COL0"
                         udtCol1.Name = "KEY"
-                        udtCol1.Width = 1
+                        udtCol1.Width = 5
                         udtCol2.DataPropertyName = "COL1"
                         udtCol2.Name = "DM発行日"
                         udtCol2.Width = 127
@@ -316,15 +318,12 @@ Partial Friend Class frmCust
         Dim strSKey As String
         Dim DT As System.Windows.Forms.DataGridView = Me.dgvSales
 
-        If DT.CurrentCellAddress.Y < 0 Then
-            lsvGoods.Items.Clear()
-            Exit Sub
-        End If
+        If (e.StateChanged And DataGridViewElementStates.Selected) = 0 OrElse Not e.Row.Selected Then Exit Sub
 
         strDateK = Strings.Left(dgvSales.Item(0, e.Row.Index).Value, 8)
         strSKey = Mid(dgvSales.Item(0, e.Row.Index).Value, 9)
 
-        udtSalesD = SalesData
+        udtSalesD = New clsSales("00000000", 0)
         lsvGoods.Items.Clear()
         If udtSalesD.GetData(strDateK, strSKey) = False Then
         End If
@@ -362,7 +361,7 @@ Partial Friend Class frmCust
         lsvStaff.Items.Clear()
 
         itmX = lsvStaff.Items.Add("注文受付", 0)
-        If IsDBNull(udtSalesD.ComeTime) Then
+        If udtSalesD.ComeTime.Year < 1950 Then
             itmX.SubItems.Insert(1, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, "----------"))
         Else
             itmX.SubItems.Insert(1, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, Format(udtSalesD.ComeTime, "MM/dd HH:mm")))
@@ -370,7 +369,7 @@ Partial Friend Class frmCust
         itmX.SubItems.Insert(2, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, udtSalesD.StaffOrder))
 
         itmX = lsvStaff.Items.Add("出前完了", 1)
-        If IsDBNull(udtSalesD.DeliEndTime) Then
+        If udtSalesD.DeliEndTime.Year < 1950 Then
             itmX.SubItems.Insert(1, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, "----------"))
         Else
             itmX.SubItems.Insert(1, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, Format(udtSalesD.DeliEndTime, "MM/dd HH:mm")))
@@ -378,7 +377,7 @@ Partial Friend Class frmCust
         itmX.SubItems.Insert(2, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, udtSalesD.StaffDemae))
 
         itmX = lsvStaff.Items.Add("容器回収", 2)
-        If IsDBNull(udtSalesD.OkeTime) Then
+        If udtSalesD.OkeTime.Year < 1950 Then
             itmX.SubItems.Insert(1, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, "----------"))
         Else
             itmX.SubItems.Insert(1, New System.Windows.Forms.ListViewItem.ListViewSubItem(Nothing, Format(udtSalesD.OkeTime, "MM/dd HH:mm")))

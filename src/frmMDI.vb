@@ -166,6 +166,12 @@ ErrorMsg:
             Exit Sub
         End If
 
+        ' 起動後に表示器を使う設定にしたときは、ここで初期化する (LD_Init が LD_View を呼ぶ)
+        If m_Display Is Nothing Then
+            LD_Init()
+            Exit Sub
+        End If
+
         Dim InText As String = GetSetting("Deli_taro", "LD", "TEXT", vbNullString)
 
         ' Empty text leaves the display untouched.

@@ -11,7 +11,7 @@ Partial Friend Class frmOrder
         Dim curTax As Decimal
         Dim curSho As Decimal
         Dim intNum As Short
-        Dim intWari As Single
+        Dim intWari As Decimal
         Dim arrWari() As Decimal
         Dim arrWariMsg() As String
 
@@ -41,7 +41,7 @@ Partial Friend Class frmOrder
                 Console.WriteLine(lsvMenu.Items.Item(i).SubItems(1).Text & " " & lsvMenu.Items.Item(i).SubItems(2).Text)
                 ' Subitem 1 is the quantity and subitem 2 the unit price. The count shown is total
                 ' quantity, not the number of rows.
-                curSho += CDbl(lsvMenu.Items.Item(i).SubItems(1).Text) * CDbl(lsvMenu.Items.Item(i).SubItems(2).Text)
+                curSho += CDbl(lsvMenu.Items.Item(i).SubItems(1).Text) * CDbl(Replace(lsvMenu.Items.Item(i).SubItems(2).Text, "\", ""))
                 intNum = intNum + CDbl(lsvMenu.Items.Item(i).SubItems(1).Text)
             Next i
 
@@ -53,9 +53,9 @@ Partial Friend Class frmOrder
                 ' stored negative: 10% of 1,980 gives -198, truncated.
                 intWari = SalesData.WariPar / 100 'パーセンテージ計算
                 If ShopData.TaxView = 0 Then
-                    curWari = Int(CSng(curSho + curTax) * intWari) * (-1) '割引き額
+                    curWari = Int((curSho + curTax) * intWari) * (-1) '割引き額
                 Else
-                    curWari = Int(CSng(curSho) * intWari) * (-1) '割引き額
+                    curWari = Int(curSho * intWari) * (-1) '割引き額
                 End If
             Else
                 ' An empty label means no discount, and curWari stays 0.
@@ -67,9 +67,9 @@ Partial Friend Class frmOrder
                     ' gives 0.15.
                     intWari = CDbl(Mid(strPTmp, 2, Len(strPTmp) - 2)) / 100 'パーセンテージ計算
                     If ShopData.TaxView = 0 Then
-                        curWari = Int(CSng(curSho + curTax) * intWari) * (-1) '割引き額
+                        curWari = Int((curSho + curTax) * intWari) * (-1) '割引き額
                     Else
-                        curWari = Int(CSng(curSho) * intWari) * (-1) '割引き額
+                        curWari = Int(curSho * intWari) * (-1) '割引き額
                     End If
 
                 Else
@@ -546,7 +546,7 @@ Wari_OK:
                         ' A null or 0 colour uses the default colour. A colour that fails to
                         ' convert keeps the previous one.
                         If IsDBNull(pRS.Item("Color")) OrElse pRS.Item("Color") = 0 Then
-                            _cmdMenu(i).BackColor = System.Drawing.ColorTranslator.FromOle(&H8000000F)
+                            _cmdMenu(i).BackColor = System.Drawing.SystemColors.Control
                         Else
                             Try
                                 _cmdMenu(i).BackColor = System.Drawing.ColorTranslator.FromOle(CInt(pRS.Item("Color")))

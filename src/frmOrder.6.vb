@@ -10,7 +10,7 @@ Partial Friend Class frmOrder
     Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
         Dim DataKey As String
         Dim P_Point(1) As Integer
-        P_Point(0) = CInt(lblWari.Text)
+        P_Point(0) = CInt(Replace(lblWari.Text, "\", ""))
         If ShopData.S_P_Use = "1" Then
             P_Point(1) = Point_Wari() / ShopData.S_Point_Back * ShopData.S_En_back
         End If
@@ -18,7 +18,7 @@ Partial Friend Class frmOrder
         ' lblWari holds the discount as a negative amount, so it is negated before comparing with
         ' the subtotal. For example, a discount of -1200 on a subtotal of 1000 gives 1200 > 1000,
         ' and the order is refused.
-        If -P_Point(0) > CDec(lblSyo.Text) Then
+        If -P_Point(0) > CDec(Replace(lblSyo.Text, "\", "")) Then
             MsgBox("割引額が注文代金より大きいため、登録できません。" & vbNewLine & "割引額を減らして下さい。", MsgBoxStyle.Exclamation, _
                    "割引額が不適切です")
             Exit Sub
@@ -80,7 +80,7 @@ Partial Friend Class frmOrder
     End Sub
     Private Sub Order_go()
         Dim FN As Short
-        Dim MY As Single
+        Dim sngWariPar As Single
         Dim sp() As String
         Dim sSQL, test As String
         Dim StaffOrder As String
@@ -97,9 +97,9 @@ Partial Friend Class frmOrder
         ' The first character and the trailing % are dropped, so "-15%" gives 15. Any text without
         ' a trailing % counts as no percent discount.
         If Microsoft.VisualBasic.Right(test, 1) = "%" Then
-            MY = Mid(test, 2, Len(test) - 2)
+            sngWariPar = Mid(test, 2, Len(test) - 2)
         Else
-            MY = 0
+            sngWariPar = 0
         End If
         With SalesData
             .ComeTime = System.DateTime.Parse(Now)
@@ -115,9 +115,10 @@ Partial Friend Class frmOrder
             .StaffOke = Nothing
             .StaffOrder = StaffOrder
             .Status = 1
+            .Poi = False
             .Tel = Microsoft.VisualBasic.Left(frmOrder_t.txtTel.Text, 14)
             .Wari = CShort(lblWariKin.Text)
-            .WariPar = MY
+            .WariPar = sngWariPar
             If chkKake.CheckState = System.Windows.Forms.CheckState.Checked Then
                 .Kake = 1
             Else
@@ -186,9 +187,9 @@ Partial Friend Class frmOrder
                     Call Point_Check()
 
                     If chkPoi.CheckState = 1 Then Call Point_Add()
-
-                    CustomerData.UpdateData()
                 End If
+
+                CustomerData.UpdateData()
             End If
         End With
 
@@ -232,7 +233,7 @@ Partial Friend Class frmOrder
             ' For a credit sale, the displayed total is recorded under the order's Day and Skey.
             If .Kake = 1 Then
                 sSQL = "insert into Kake (Day,SKey,Money) values('" & .Day & _
-                    "','" & .Skey & "'," & CDec(lblTotal.Text) & ")"
+                    "','" & .Skey & "'," & CDec(Replace(lblTotal.Text, "\", "")) & ")"
                 sqlCom.CommandText = sSQL
                 Try
                     pRS = sqlCom.ExecuteReader

@@ -445,7 +445,7 @@ Partial Friend Class frmOrderChange_t
             For intCount As Short = 0 To lsvMenu.Items.Count - 1
                 ' Price text is multiplied by quantity text and converted implicitly. For example,
                 ' 2 × "\600" plus 1 × "\780" gives 1,980.
-                tempSyo = tempSyo + Me.lsvMenu.Items.Item(intCount).SubItems(2).Text * Me.lsvMenu.Items.Item(intCount).SubItems(1).Text
+                tempSyo = tempSyo + Replace(Me.lsvMenu.Items.Item(intCount).SubItems(2).Text, "\", "") * Me.lsvMenu.Items.Item(intCount).SubItems(1).Text
                 intI = intI + Me.lsvMenu.Items.Item(intCount).SubItems(1).Text
             Next
 

@@ -290,11 +290,11 @@ Partial Friend Class frmOrderChange_t
             MsgBox("商品が登録されていません。", MsgBoxStyle.Exclamation, "変更できません")
             Exit Sub
         Else
-            strw(0) = lblWari.Text
+            strw(0) = Replace(lblWari.Text, "\", "")
             If ShopData.S_P_Use = "1" Then strw(1) = CInt(Point_Wari_Change() / CDbl(ShopData.S_Point_Back) * ShopData.S_En_back)
             ' strw(0) holds the discount as a negative number. The order is refused when its size
             ' exceeds the subtotal: -1200 against 1000 is refused.
-            If CDec(strw(0) * (-1)) > lblSyo.Text Then
+            If CDec(strw(0) * (-1)) > CDec(Replace(lblSyo.Text, "\", "")) Then
                 MsgBox("割引額が注文代金より大きいため、登録できません。" & vbCrLf & "割引額を減らして下さい。", MsgBoxStyle.Exclamation, "割引額が不適切です")
                 Exit Sub
             End If
@@ -422,7 +422,7 @@ Partial Friend Class frmOrderChange_t
                     AddSqlParameter("@Day", CStr(.Day))
                     AddSqlParameter("@SKey", CStr(.Skey))
                     ' The credit amount is the displayed grand total at save time.
-                    AddSqlParameter("@Money", CDec(lblTotal.Text))
+                    AddSqlParameter("@Money", CDec(Replace(lblTotal.Text, "\", "")))
                     Try
                         sqlCom.ExecuteNonQuery()
                     Catch ex As Exception

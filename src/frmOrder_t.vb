@@ -222,8 +222,8 @@ DispStatus:
             Menu_enabled(False)
 
             If blnNew = False Then 'NewRecord
-                txtNameKana.Text = "ｳｴ"
                 txtName.Text = vbNullString
+                txtNameKana.Text = "ｳｴ"
                 txtNameKana.SelectionStart = 0
                 txtNameKana.SelectionLength = 2
                 txtNameKana.Focus()
@@ -673,7 +673,7 @@ EndProcess:
             .Attr = SubstringByte(addSlashes(txtAttr.Text), 0, 32)
             .Kinyu = Date.Parse(Now)
 
-            .Douki = True
+            If strStatus = "New" Then .Douki = True
         End With
     End Sub
 
@@ -966,6 +966,7 @@ EndProcess:
         Call DispToRec("New")
 
         If CustomerData.RecData() <> 0 Then
+            CurrentID = CustomerData.ID
             MsgBox("顧客登録が完了しました。", MsgBoxStyle.Information, "登録完了")
             Menu_enabled(True)
         Else

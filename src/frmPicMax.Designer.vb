@@ -35,7 +35,7 @@ Partial Friend Class frmPicMax
         Me.picFrame.Controls.Add(Me.picMax)
         Me.picFrame.Location = New System.Drawing.Point(8, 8)
         Me.picFrame.Name = "picFrame"
-        Me.picFrame.Size = New System.Drawing.Size(968, 640)
+        Me.picFrame.Size = New System.Drawing.Size(744, 488)
         Me.picFrame.TabIndex = 1
         '
         'picMax
@@ -52,7 +52,7 @@ Partial Friend Class frmPicMax
         Me.cmdClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cmdClose.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.cmdClose.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.cmdClose.Location = New System.Drawing.Point(872, 656)
+        Me.cmdClose.Location = New System.Drawing.Point(648, 504)
         Me.cmdClose.Name = "cmdClose"
         Me.cmdClose.Size = New System.Drawing.Size(104, 28)
         Me.cmdClose.TabIndex = 0
@@ -64,7 +64,7 @@ Partial Friend Class frmPicMax
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.cmdClose
-        Me.ClientSize = New System.Drawing.Size(984, 692)
+        Me.ClientSize = New System.Drawing.Size(760, 540)
         Me.Controls.Add(Me.picFrame)
         Me.Controls.Add(Me.cmdClose)
         Me.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))

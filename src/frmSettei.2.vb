@@ -61,13 +61,9 @@ Partial Friend Class frmSettei
         End With
 
         'レジ使用設定
-        If (chkRegi.CheckState = 1) Then
-            ' The register-use checkbox is folded into the same stored value by adding 10, so type
-            ' 2 with the box checked is saved as 12. The < 10 guard keeps a second save in the
-            ' same session from turning 12 into 22.
-            If shtRegi < 10 Then shtRegi = shtRegi + 10
-        End If
-        SaveSetting("Deli_taro", "SET", "REGI", CStr(shtRegi))
+        ' The register-use checkbox is folded into the same stored value by adding 10, so type
+        ' 2 with the box checked is saved as 12.
+        SaveSetting("Deli_taro", "SET", "REGI", CStr(shtRegi + IIf(chkRegi.CheckState = 1, 10, 0)))
         ' strRegiSet must already hold at least three elements. It is declared here without a
         ' size, and these handlers index it directly.
         SaveSetting("Deli_taro", "SET", "REGI_P", strRegiSet(0))
@@ -565,7 +561,7 @@ Partial Friend Class frmSettei
         ' This explicit assignment covers the case where port 1 was already selected.
         strRegiSet(0) = cboPort.SelectedIndex + 1
         cboSpeed.SelectedIndex = 1
-        strRegiSet(1) = cboSpeed.SelectedIndex
+        strRegiSet(1) = cboSpeed.Text
         txtOutput.Text = "0"
     End Sub
 

@@ -23,6 +23,12 @@ Friend Class frmTop
     End Sub
 
 
+    ' Mono binds the grid again once the form is shown, which drops the icon column's images
+    ' and colours set by the first rebuild, so the list is rebuilt once more here.
+    Private Sub frmTop_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Call Re_View()
+    End Sub
+
     Private Sub frmTop_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim ref As New HelpProvider
         ref.HelpNamespace = HELP_FILE_NAME
@@ -387,13 +393,13 @@ Friend Class frmTop
             Dim column1 = New System.Windows.Forms.DataGridViewTextBoxColumn
             column1.DataPropertyName = "KEY"
             column1.Name = "KEY"
-            ' The key columns are hidden below; width 1 keeps them minimal.
-            column1.Width = 1
+            ' The key columns are hidden below; width 5 is the smallest a column takes.
+            column1.Width = 5
 
             Dim column2 = New System.Windows.Forms.DataGridViewTextBoxColumn
             column2.DataPropertyName = "KEY2"
             column2.Name = "KEY2"
-            column2.Width = 1
+            column2.Width = 5
 
             Dim column3 = New System.Windows.Forms.DataGridViewTextBoxColumn
             column3.DataPropertyName = "COL2"
@@ -620,6 +626,8 @@ Friend Class frmTop
             Me.Tag = Me.dgvMain.Item(0, e.RowIndex).Value
             Me.btnStatus.Tag = Me.dgvMain.Item(0, Me.dgvMain.CurrentCellAddress.Y).Value()
             Call frmTopSub.ShowDialog()
+            ' Rebuilt here as well: Mono with no window manager raises no Activated after a dialog.
+            Call Re_View()
         End If
     End Sub
 
@@ -820,6 +828,8 @@ Friend Class frmTop
             ' The selected order is loaded into SalesData before the status dialog opens.
             Call SalesData.GetData(Microsoft.VisualBasic.Left(Me.dgvMain.Item(0, CInt(clmIndex)).Value, 8), Mid(Me.dgvMain.Item(0, CInt(clmIndex)).Value, 9))
             Call frmTopSub.ShowDialog()
+            ' Rebuilt here as well: Mono with no window manager raises no Activated after a dialog.
+            Call Re_View()
         End If
     End Sub
 
@@ -832,6 +842,8 @@ Friend Class frmTop
 
     Private Sub mnuInput_Click(sender As Object, e As EventArgs) Handles mnuInput.Click
         Call frmTopSub.ShowDialog()
+        ' Rebuilt here as well: Mono with no window manager raises no Activated after a dialog.
+        Call Re_View()
     End Sub
 
     Private Sub mnuDel_Click(sender As Object, e As EventArgs) Handles mnuDel.Click

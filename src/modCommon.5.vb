@@ -13,7 +13,7 @@ Partial Module modCommon
         Dim intPos As Integer = 0
         Dim intLen As Integer
 
-        For Each c As Char In s
+        For Each c As Char In s & ""
             intLen = enc.GetByteCount(c.ToString())
             If intPos >= startByte And intPos + intLen <= startByte + byteCount Then sb.Append(c)
             intPos = intPos + intLen

@@ -121,12 +121,10 @@ Partial Module tukPrint
                 ' first item sits at 31, and the third item after one long name sits at 28 + (3 +
                 ' 1) * 3 = 40.
                 buf.X = sngLeftMargin + 5 + (65 * i) : buf.Y = sngTopMargin + 28 + (CShort(CntL + CntL2) * 3) : buf.Width = 40 : buf.Height = 3
-                ' This writes back into SalesData.Goods. The "@" mark stays in the stored name
-                ' because the quantity count below relies on it to leave such items out; only the
-                ' printed copy drops it.
-                If VB.Right(SalesData.Goods(ssa), 1) = "@" Then SalesData.Goods(ssa) = "　" & SalesData.Goods(ssa)
+                ' The "@" mark stays in the stored name because the quantity count below relies on
+                ' it to leave such items out; only the printed copy is indented and drops it.
                 tmpText = SalesData.Goods(ssa)
-                If VB.Right(tmpText, 1) = "@" Then tmpText = Left(tmpText, Len(tmpText) - 1)
+                If VB.Right(tmpText, 1) = "@" Then tmpText = "　" & Left(tmpText, Len(tmpText) - 1)
                 ' "（なし）" in MenuSub means no option, so nothing is appended.
                 If SalesData.MenuSub(ssa) = "（なし）" Then myText = tmpText Else myText = tmpText & "（" & SalesData.MenuSub(ssa) & "）"
                 DrawText(g, myText, buf, DT_LEFT)

@@ -189,13 +189,10 @@ Partial Module tukPrint
 				f.Width = 59
 				f.Height = 7.5F
 				
-				If Microsoft.VisualBasic.Right(SalesData.Goods(cc), 1) = "@" Then
-					SalesData.Goods(cc) = "　" & SalesData.Goods(cc)
-				End If
 				str3 = SalesData.Goods(cc)
-				' The trailing "@" is removed only from the printed text.
+				' The trailing "@" is removed only from the printed text, which is indented instead.
 				If Microsoft.VisualBasic.Right(str3, 1) = "@" Then
-					str3 = Microsoft.VisualBasic.Left(str3, Microsoft.VisualBasic.Len(str3) - 1)
+					str3 = "　" & Microsoft.VisualBasic.Left(str3, Microsoft.VisualBasic.Len(str3) - 1)
 				End If
 				' On the same kind of v_na match, the sub-menu text is left off.
 				If Array.IndexOf(v_na, SalesData.MenuSub(cc)) <> -1 Then

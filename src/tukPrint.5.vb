@@ -307,11 +307,9 @@ Partial Module tukPrint
 			ikei = ikei + 1
 			Opt_MaIC_GYO = Opt_MaIC_GYO + 1
 			' A trailing "@" marks an entry that is indented with a full-width space, printed
-			' without the "@", and left out of the quantity total n. The indent is written back
-			' into SalesData.Goods.
-			If Right(SalesData.Goods(iRow), 1) = "@" Then SalesData.Goods(iRow) = "　" & SalesData.Goods(iRow)
+			' without the "@", and left out of the quantity total n.
 			s_str = SalesData.Goods(iRow)
-			If Right(s_str, 1) = "@" Then s_str = Left(s_str, Len(s_str) - 1)
+			If Right(s_str, 1) = "@" Then s_str = "　" & Left(s_str, Len(s_str) - 1)
 			If SalesData.MenuSub(iRow) = "（なし）" Then
 				syousai = s_str
 			Else

@@ -201,12 +201,10 @@ Partial Module tukPrint
             Else
                 shtGokeiNum = shtGokeiNum + 1        '合計数算出用
                 shtKariP = shtKariP + 1              '実印字行番号
-                ' The indent is written back into SalesData.Goods, so later byte counts and later
-                ' calls see it. The trailing "@" stays, so the quantity total below still leaves
-                ' these lines out.
-                If Right(SalesData.Goods(i), 1) = "@" Then SalesData.Goods(i) = "　" & SalesData.Goods(i)
+                ' A trailing "@" prints indented by a full-width space, without the "@". Only the
+                ' printed copy changes; SalesData.Goods keeps the "@" for the quantity total below.
                 m_mstrMenuName = SalesData.Goods(i)
-                If Right(m_mstrMenuName, 1) = "@" Then m_mstrMenuName = Left(m_mstrMenuName, Len(m_mstrMenuName) - 1)
+                If Right(m_mstrMenuName, 1) = "@" Then m_mstrMenuName = "　" & Left(m_mstrMenuName, Len(m_mstrMenuName) - 1)
                 If SalesData.MenuSub(i) = "（なし）" Then    '商品オプション((なし))は印字しない
                     myText = m_mstrMenuName
                 Else

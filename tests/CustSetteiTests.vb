@@ -69,20 +69,23 @@ Public Class CustSetteiTests
         DbFixture.Exec("insert into DM_Cust(DMID,ID) values(" & DbFixture.Scalar("select max(DMID) from DM") & ",903)")
         DbFixture.Exec("insert into DM(Moku,Date,Method,Jyo) values('夏','2024/07/05 10:00:00',1,'')")
         DbFixture.Exec("insert into DM_Cust(DMID,ID) values(" & DbFixture.Scalar("select max(DMID) from DM") & ",903)")
+        SalesData = New clsSales("20240101", 1)
         Dim f As frmCust = OpenCust(903)
         Try
             f.sstMain.SelectedIndex = 1
             Assert.Equal(2, f.dgvSales.Rows.Count)
-            ' 新しい順: 4品 850円 (割引 -50)、3品 1500円
+            ' 新しい順: 4品 750円 (割引 -50)、3品 1500円
             Assert.Equal(4S, f.dgvSales.Item(2, 0).Value)
-            Assert.Equal(850D, f.dgvSales.Item(3, 0).Value)
+            Assert.Equal(750D, f.dgvSales.Item(3, 0).Value)
             Assert.Equal(3S, f.dgvSales.Item(2, 1).Value)
             Assert.Equal(1500D, f.dgvSales.Item(3, 1).Value)
-            Assert.Equal("\2,350", f.lblRui.Text)
+            Assert.Equal("\2,250", f.lblRui.Text)
             Assert.Equal(4, f.lsvGoods.Items.Count)     ' 3品 + サービス割引
             f.dgvSales.CurrentCell = f.dgvSales.Item(1, 1)
             Assert.Equal(1, f.lsvGoods.Items.Count)
             Assert.Equal("D（大）", f.lsvGoods.Items(0).Text)
+            f.dgvSales.CurrentCell = f.dgvSales.Item(1, 0)
+            Assert.Equal(1, SalesData.Goods.Count(Function(g) g <> Nothing))   ' 一覧で選んだ注文は SalesData (ボードの注文) を変えない
 
             f.sstMain.SelectedIndex = 2
             Assert.Equal(2, f.dgvDM.Rows.Count)
@@ -122,7 +125,7 @@ Public Class CustSetteiTests
 
     <Fact>
     Public Sub Login_RefusedWithoutKeptPassword()
-        DeleteSetting("Deli_taro", "SET", "ROOTPASS")
+        SaveSetting("Deli_taro", "SET", "ROOTPASS", "")
         blnRootLogin = False
         Dim refused As Boolean = False
         OnDialog("frmLogin", Sub(d)
@@ -138,9 +141,13 @@ Public Class CustSetteiTests
         Assert.False(blnRootLogin)
     End Sub
 
-    ''' <summary>各タブの設定を変えて OK し、開き直すとその値が出る</summary>
+    ''' <summary>各タブの設定を変えて OK し、開き直すとその値が出る。表示器はその場で LD/TEXT を出す。</summary>
     <Fact>
-    Public Sub Settei_EachTabSavedAndReloaded()
+    Public Sub Settei_EachTabSavedAndReloaded_DisplayShowsText()
+        Dim ldDir As String = IO.Path.Combine(IO.Path.GetTempPath(), "deli-ld-" & Process.GetCurrentProcess().Id)
+        IO.Directory.CreateDirectory(ldDir)
+        Environment.SetEnvironmentVariable("POS_DEVICE_DIR", ldDir)
+        SaveSetting("Deli_taro", "LD", "USE", "0")
         Dim f As New frmSettei
         f.Show()
         f.optHasu_2.Checked = True                  ' 注文受付
@@ -150,17 +157,19 @@ Public Class CustSetteiTests
         f._optNohin_2.Checked = True                ' 印刷
         f._optMemo_1.Checked = True
         f.upnMemo.Value = 3
-        f._optRegiSet_1.Checked = True              ' レジ連動
+        f.sstSettei.SelectedIndex = 3               ' レジ連動
+        f._optRegiSet_1.Checked = True
         f._optRegi_2.Checked = True
         f.chkRegi.Checked = True
         f.cmdDefault.PerformClick()
-        f._optLD_0.Checked = True                   ' ディスプレイ
+        f._optLD_1.Checked = True                   ' ディスプレイ
         f.txtLD.Text = "WELCOME"
         f.txtURL.Text = "http://127.0.0.1/map?q="   ' 地図
         f.txtEtc.Text = "abc"                       ' 個別設定
         f._cmdOk_0.PerformClick()
         f.Dispose()
 
+        Assert.Contains("DisplayText WELCOME", IO.File.ReadAllText(IO.Path.Combine(ldDir, "DeliLD.txt")))
         Assert.Equal("2", GetSetting("Deli_taro", "SET", "HASU"))
         Assert.Equal("12", GetSetting("Deli_taro", "SET", "REGI"))
         Assert.Equal("300", GetSetting("Deli_taro", "SET", "REGI_S"))
@@ -179,12 +188,14 @@ Public Class CustSetteiTests
             Assert.True(f.chkRegi.Checked)
             Assert.Equal("COM1", f.cboPort.Text)
             Assert.Equal("300", f.cboSpeed.Text)
+            Assert.True(f._optLD_1.Checked)
             Assert.Equal("WELCOME", f.txtLD.Text)
             Assert.Equal("http://127.0.0.1/map?q=", f.txtURL.Text)
             Assert.Equal("abc", f.txtEtc.Text)
         Finally
             f._cmdOk_1.Enabled = False
             f.Dispose()
+            SaveSetting("Deli_taro", "LD", "USE", "0")
         End Try
     End Sub
 End Class

@@ -14,13 +14,13 @@ Public Class StartTests
         Environment.SetEnvironmentVariable("POS_DEVICE_DIR", dir)
         SaveSetting("Deli_taro", "LD", "USE", "1")
         SaveSetting("Deli_taro", "LD", "TEXT", "本日は晴天なり")
-        Dim mdi As Form = My.MyProject.Forms.frmMDI
+        Dim mdi As Form = Deliclient.My.MyProject.Forms.frmMDI
         mdi.Show()
         Application.DoEvents()
         SaveSetting("Deli_taro", "LD", "USE", "0")
 
         Assert.IsType(Of frmTop)(mdi.ActiveMdiChild)
-        Assert.False(My.MyProject.Forms.frmSplash_t.Visible)
+        Assert.False(Deliclient.My.MyProject.Forms.frmSplash_t.Visible)
         Assert.True(pOtameshi)
         Assert.True(pshtScreenDPI > 0)
         Assert.Equal(ConnectionState.Open, pConnect.State)
@@ -61,7 +61,7 @@ Public Class StartTests
         IO.Directory.CreateDirectory(dir)
         Environment.SetEnvironmentVariable("POS_DEVICE_DIR", dir)
         SaveSetting("Deli_taro", "RP", "REGITYPE", "2")
-        My.MyProject.Forms.frmMDI.Regi_Open()
+        Deliclient.My.MyProject.Forms.frmMDI.Regi_Open()
         SaveSetting("Deli_taro", "RP", "REGITYPE", "0")
         Assert.Contains("OpenDrawer", IO.File.ReadAllText(IO.Path.Combine(dir, "DeliCD.txt")))
     End Sub

@@ -1,0 +1,247 @@
+''' <summary>
+''' 電話注文 (frmOrder_t): 番号の検索、顧客の登録・変更、お持ち帰り、読み、郵便番号、着信 (cti.dat)、注文ファイル。
+''' 画面はプログラムの既定インスタンスを1つのスレッドで動かす (既定インスタンスはスレッドごとに別)。
+''' </summary>
+<Collection("DB")>
+Public Class PhoneOrderTests
+    Private Shared ui As Control
+
+    ''' <summary>画面のスレッドの既定インスタンス</summary>
+    Private Shared Function Forms() As Deliclient.My.MyProject.MyForms
+        Return Deliclient.My.MyProject.Forms
+    End Function
+
+    Public Sub New(ByVal fx As DbFixture)
+        SaveSetting("Deli_taro", "CTI", "USE", "2")
+        OnUi(Sub()
+                 If Forms.frmOrder_t.Visible Then Exit Sub
+                 Answer(Sub()
+                            Forms.frmMDI.Show()
+                            Forms.frmMDI.btnOrder.PerformClick()
+                        End Sub)
+             End Sub)
+    End Sub
+
+    ''' <summary>act を画面のスレッドで実行する (Assert の失敗はそのまま返る)</summary>
+    Private Shared Sub OnUi(ByVal act As Action)
+        If ui Is Nothing Then
+            Dim ready As New Threading.ManualResetEvent(False)
+            Dim t As New Threading.Thread(Sub()
+                                              ui = New Control()
+                                              ui.CreateControl()
+                                              Dim h As IntPtr = ui.Handle
+                                              ready.Set()
+                                              Application.Run()
+                                          End Sub)
+            t.IsBackground = True
+            t.Start()
+            ready.WaitOne()
+        End If
+        Try
+            ui.Invoke(act)
+        Catch ex As Reflection.TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' act の間に開くメッセージは既定のボタン (OK・はい) で閉じ、本文を返す。
+    ''' ほかのモーダル画面は dlg で操作する (dlg が無ければ閉じる)。
+    ''' </summary>
+    Private Shared Function Answer(ByVal act As Action, Optional ByVal dlg As Action(Of Form) = Nothing) As String
+        Dim msgs As String = ""
+        Dim busy As New List(Of Form)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               busy.RemoveAll(Function(b) Not b.Visible)
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                   If Not f.Visible OrElse Not f.Modal OrElse busy.Contains(f) Then Continue For
+                                   busy.Add(f)
+                                   If f.GetType().Name = "MessageBoxForm" Then
+                                       msgs &= CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)) & vbLf
+                                       f.BeginInvoke(New Action(Sub() f.AcceptButton.PerformClick()))
+                                   ElseIf dlg IsNot Nothing Then
+                                       f.BeginInvoke(New Action(Sub() dlg(f)))
+                                   Else
+                                       f.BeginInvoke(New Action(AddressOf f.Close))
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            act()
+        Finally
+            t.Dispose()
+        End Try
+        Return msgs
+    End Function
+
+    Private Shared Sub Check(ByVal tel As String)
+        Forms.frmOrder_t.txtTel.Text = tel
+        Forms.frmOrder_t.btnCheck.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub LookupKnownNumberShowsCustomerAndRank()
+        DbFixture.Exec("delete from Cust where ID = 9001 or Tel1 = '0311110001'")
+        DbFixture.Exec("insert into Cust (ID,Tel1,Name,NameKana,Zip,ShiKu,Banchi,Poi,Rank1) values (9001,'0311110001','山田太郎','ﾔﾏﾀﾞﾀﾛｳ','1000001','千代田区千代田','1-1',-1,2)")
+        OnUi(Sub()
+                 Check("03-1111-0001")
+                 Assert.Equal("0311110001", Forms.frmOrder_t.txtTel.Text)
+                 Assert.Equal("山田太郎", Forms.frmOrder_t.txtName.Text)
+                 Assert.Equal("1-1", Forms.frmOrder_t.txtBanchi.Text)
+                 Assert.Equal(vbCrLf & "Ａ顧客です", Forms.frmOrder_t.lblMsg.Text)
+                 Assert.True(Forms.frmOrder_t.btnChange.Enabled And Forms.frmOrder_t._btnNext_1.Enabled And Not Forms.frmOrder_t.btnNew.Enabled)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LookupDirectoryNumberFillsNameAndAddress()
+        DbFixture.Exec("delete from Cust where Tel1 = '0311110002'")
+        DbFixture.Exec("delete from Tel where Tel = '0311110002'")
+        DbFixture.Exec("insert into Tel (Tel,Name,Zip,Address) values ('0311110002','鈴木花子','1000001','千代田区千代田')")
+        OnUi(Sub()
+                 Check("0311110002")
+                 Assert.Equal("鈴木花子", Forms.frmOrder_t.txtName.Text)
+                 Assert.Equal("千代田区千代田", Forms.frmOrder_t.txtShiku.Text)
+                 Assert.Equal(vbCrLf & "新規客です", Forms.frmOrder_t.lblMsg.Text)
+                 Assert.True(Forms.frmOrder_t.btnNew.Enabled)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LookupUnknownNumberStartsNewEntry()
+        DbFixture.Exec("delete from Cust where Tel1 = '0311119999'")
+        OnUi(Sub()
+                 Check("0311119999")
+                 Assert.Equal("ｳｴ", Forms.frmOrder_t.txtNameKana.Text)
+                 Assert.Equal("", Forms.frmOrder_t.txtName.Text)
+                 Assert.Equal(vbCrLf & "新規客です", Forms.frmOrder_t.lblMsg.Text)
+                 Assert.True(Forms.frmOrder_t.btnNew.Enabled And Not Forms.frmOrder_t.btnChange.Enabled)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewCustomerThenChange()
+        DbFixture.Exec("delete from Cust where ID = 9003 or Tel1 in ('0311110003','0311110033')")
+        DbFixture.Exec("insert into Cust (ID,Tel1,Name,NameKana,Poi,Douki) values (9003,'0311110033','前の客','ﾏｴ',-1,2)")
+        OnUi(Sub()
+                 ' 変更しても顧客カードで付けた利用動機は残る
+                 Check("0311110033")
+                 Forms.frmOrder_t.txtEtc.Text = "裏口"
+                 Assert.Contains("登録内容の変更が完了しました。", Answer(AddressOf Forms.frmOrder_t.btnChange.PerformClick))
+                 Assert.Equal(2S, DbFixture.Scalar("select Douki from Cust where ID = 9003"))
+
+                 Check("0311110003")
+                 Forms.frmOrder_t.txtNameKana.Text = "ｻﾄｳ"
+                 Forms.frmOrder_t.txtName.Text = "佐藤"
+                 Forms.frmOrder_t.txtAttr.Text = "a" & StrDup(16, "あ")
+                 Assert.Contains("顧客登録が完了しました。", Answer(AddressOf Forms.frmOrder_t.btnNew.PerformClick))
+                 ' 属性は Shift-JIS で32バイトまで、全角を割らずに切る
+                 Assert.Equal("a" & StrDup(15, "あ"), DbFixture.Scalar("select Attr from Cust where Tel1 = '0311110003'"))
+
+                 ' 登録の後で直して次へ: 保存するのは登録した客 (前に見た客ではない)
+                 Forms.frmOrder_t.txtName.Text = "佐藤一郎"
+                 Assert.Contains("登録内容の変更が完了しました。", Answer(AddressOf Forms.frmOrder_t._btnNext_1.PerformClick))
+                 Assert.Equal("佐藤一郎", DbFixture.Scalar("select Name from Cust where Tel1 = '0311110003'"))
+                 Assert.Equal("前の客", DbFixture.Scalar("select Name from Cust where ID = 9003"))
+                 Forms.frmOrder.Close()
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewCustomerWithTakenNumberIsRefused()
+        DbFixture.Exec("delete from Cust where ID = 9004 or Tel1 = '0311110004'")
+        OnUi(Sub()
+                 Check("0311110004")
+                 ' 別の端末が同じ番号を先に登録した
+                 DbFixture.Exec("insert into Cust (ID,Tel1,Name,NameKana,Poi) values (9004,'0311110004','他人','ﾀﾆﾝ',-1)")
+                 Forms.frmOrder_t.txtNameKana.Text = "ｻﾄｳ"
+                 Assert.Contains("電話番号が重複しているため、新規登録できません。", Answer(AddressOf Forms.frmOrder_t.btnNew.PerformClick))
+                 Assert.Equal(1, DbFixture.Scalar("select count(*) from Cust where Tel1 = '0311110004'"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TakeOutOpensOrderForCustomer000()
+        DbFixture.Exec("delete from Cust where Tel1 = '000'")
+        OnUi(Sub()
+                 Answer(AddressOf Forms.frmOrder_t.btnOut.PerformClick)
+                 Assert.Equal("店頭お持帰り", DbFixture.Scalar("select ShiKu from Cust where Tel1 = '000'"))
+                 Assert.Equal(1S, DbFixture.Scalar("select DM from Cust where Tel1 = '000'"))
+                 Assert.True(Forms.frmOrder.Visible)
+                 Forms.frmOrder.Close()
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FuriganaReadsNameThroughImeStandIn()
+        OnUi(Sub()
+                 Check("0311119999")
+                 Forms.frmOrder_t.txtName.Text = "山田太郎"
+                 Forms.frmOrder_t.btnFuri.PerformClick()
+                 Assert.Equal("ﾔﾏﾀﾞﾀﾛｳ", Forms.frmOrder_t.txtNameKana.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PostalCodeLookupBothWays()
+        OnUi(Sub()
+                 Check("0311119999")
+                 ' 郵便番号から住所
+                 Forms.frmOrder_t.txtZip.Text = "1000001"
+                 Answer(AddressOf Forms.frmOrder_t.btnZip.PerformClick, Sub(f) CType(f, frmPost).cmdGo.PerformClick())
+                 Assert.Equal("東京都千代田区千代田", Forms.frmOrder_t.txtShiku.Text)
+                 ' 住所から郵便番号
+                 Forms.frmOrder_t.txtZip.Text = ""
+                 Answer(AddressOf Forms.frmOrder_t.btnZip.PerformClick, Sub(f) CType(f, frmPost).cmdGo.PerformClick())
+                 Assert.Equal("1000001", Forms.frmOrder_t.txtZip.Text)
+                 ' 両方あるときは選んで検索 (住所→郵便番号)
+                 Forms.frmOrder_t.txtZip.Text = "9999999"
+                 Answer(AddressOf Forms.frmOrder_t.btnZip.PerformClick,
+                        Sub(f)
+                            If TypeOf f Is frmPostPA Then CType(f, frmPostPA).cmdPost.PerformClick() Else CType(f, frmPost).cmdGo.PerformClick()
+                        End Sub)
+                 Assert.Equal("1000001", Forms.frmOrder_t.txtZip.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CtiFileCallerIsLoggedAndLookedUp()
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "deliclient-cti-" & Process.GetCurrentProcess().Id)
+        IO.Directory.CreateDirectory(dir)
+        IO.File.WriteAllText(IO.Path.Combine(dir, "cti.dat"), "0311110006" & vbCrLf & "0300000000" & vbCrLf)
+        DbFixture.Exec("delete from Cust where Tel1 = '0311110006'")
+        CtiData.Use = "2"
+        CtiData.Path = dir
+        OnUi(Sub()
+                 Forms.frmOrder_t.Re_View()
+                 Answer(AddressOf Forms.frmOrder_t.btnCTI.PerformClick)
+                 Assert.Equal("0311110006", Forms.frmOrder_t.txtTel.Text)
+                 Assert.Equal(vbCrLf & "新規客です", Forms.frmOrder_t.lblMsg.Text)
+                 Assert.StartsWith("最新着信番号：0311110006", Forms.frmMDI.StatusBar1.Items(0).Text)
+                 Assert.Equal("0311110006", DbFixture.Scalar("select Tel from CTI where Time = (select max(Time) from CTI)"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DroppedOrderFileFillsCustomerAndOrder()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "deliclient-order-" & Process.GetCurrentProcess().Id & ".txt")
+        IO.File.WriteAllLines(path, {"0311110007", "ﾀﾅｶ", "田中一郎", "1000001", "千代田区千代田", "1-2", "テストビル", "tanaka@example.com", "0", "101:2", "2026/05/09 18:30"}, Text.Encoding.GetEncoding(932))
+        DbFixture.Exec("delete from Cust where Tel1 = '0311110007'")
+        OnUi(Sub()
+                 Try
+                     Dim data As New DataObject(DataFormats.FileDrop, New String() {path})
+                     GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmOrder_t.txtTel, New Object() {New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)})
+                     Assert.Equal("0311110007", Forms.frmOrder_t.txtTel.Text)
+                     Assert.Equal("田中一郎", Forms.frmOrder_t.txtName.Text)
+                     Assert.Equal("テストビル", Forms.frmOrder_t.txtBuilding.Text)
+                     Assert.Equal("1", pstrMailOrder(0))
+                     Assert.Equal("101:2", pstrMailOrder(10))
+                 Finally
+                     pstrMailOrder(0) = vbNullString
+                     pstrMailOrder(1) = vbNullString
+                 End Try
+             End Sub)
+    End Sub
+End Class
