@@ -10,7 +10,7 @@ Namespace IMEComp
 
     ''' <summary>
     ''' テキストボックスの IME 変換が確定するたびに、その読み (GCS_RESULTREADSTR) を Converted で渡す。
-    ''' IME のメッセージが来ない環境では何もしない。
+    ''' Windows 以外では何もしない。
     ''' </summary>
     Public Class Furigana
         Inherits NativeWindow
@@ -24,6 +24,8 @@ Namespace IMEComp
         Public Event Converted(ByVal sender As Object, ByVal e As ConvertedEventArgs)
 
         Public Sub New(ByVal target As TextBox)
+            ' IMM32 は Windows だけにある。ほかではテキストボックスを横取りしない (Mono では横取りすると描画が壊れる)
+            If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Exit Sub
             AddHandler target.HandleCreated, Sub() AssignHandle(target.Handle)
             AddHandler target.HandleDestroyed, Sub() ReleaseHandle()
             If target.IsHandleCreated Then AssignHandle(target.Handle)

@@ -22,6 +22,9 @@ Partial Friend Class frmCust
         'Load時にDBから読込んだ場合は、Changedフラグは立てない（読込みの都度立ってしまう）
         blnPicChange = False
         blnPicDraw = False
+        '前に開いた顧客の画像を残さない
+        picDraw.Image = Nothing
+        picDraw.Visible = False
 
         Dim nCount As Short
 

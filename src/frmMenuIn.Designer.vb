@@ -126,7 +126,7 @@ Partial Class frmMenuIn
         '
         Me.cmdOK.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.cmdOK.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.cmdOK.Location = New System.Drawing.Point(196, 372)
+        Me.cmdOK.Location = New System.Drawing.Point(186, 372)
         Me.cmdOK.Name = "cmdOK"
         Me.cmdOK.Size = New System.Drawing.Size(100, 40)
         Me.cmdOK.TabIndex = 9
@@ -136,9 +136,9 @@ Partial Class frmMenuIn
         'cmdCancel
         '
         Me.cmdCancel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.cmdCancel.Location = New System.Drawing.Point(312, 372)
+        Me.cmdCancel.Location = New System.Drawing.Point(302, 372)
         Me.cmdCancel.Name = "cmdCancel"
-        Me.cmdCancel.Size = New System.Drawing.Size(100, 40)
+        Me.cmdCancel.Size = New System.Drawing.Size(110, 40)
         Me.cmdCancel.TabIndex = 10
         Me.cmdCancel.Text = "キャンセル"
         '

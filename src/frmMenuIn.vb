@@ -96,6 +96,11 @@ Friend Class frmMenuIn
         Me.Close()
     End Sub
 
+    Private Sub frmMenuIn_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' 盤の番号は盤から開いたときだけ呼び出し側が入れる
+        lblBoard.Text = vbNullString
+    End Sub
+
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Me.Close()
     End Sub

@@ -142,7 +142,8 @@ Friend Class frmMenuSet
         Me.BindingContext(dtTitle).EndCurrentEdit()
         Try
             For Each r As DataRow In dtMenu.Rows
-                If r.RowState = DataRowState.Added Then
+                '表の最後の空の行は書かない
+                If r.RowState = DataRowState.Added And r("Small").ToString <> "" Then
                     ExecRow("insert into Menu (Big,Small,Money,Kana,ItemNo,DelCh) values(@Big,@Small,@Money,@Kana,@ItemNo,@DelCh)", r)
                 ElseIf r.RowState = DataRowState.Modified Then
                     ExecRow("update Menu set Big=@Big,Small=@Small,Money=@Money,Kana=@Kana,ItemNo=@ItemNo,DelCh=@DelCh where ID=@ID", r)

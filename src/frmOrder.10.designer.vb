@@ -339,7 +339,7 @@ Partial Class frmOrder
 		lblWari.Location = New System.Drawing.Point(56, 57)
 		lblWari.Name = "lblWari"
 		lblWari.RightToLeft = System.Windows.Forms.RightToLeft.No
-		lblWari.Size = New System.Drawing.Size(71, 15)
+		lblWari.Size = New System.Drawing.Size(71, 17)
 		lblWari.TabIndex = 142
 		lblWari.Text = "\0"
 		lblWari.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -383,7 +383,7 @@ Partial Class frmOrder
 		lblNum.Location = New System.Drawing.Point(72, 13)
 		lblNum.Name = "lblNum"
 		lblNum.RightToLeft = System.Windows.Forms.RightToLeft.No
-		lblNum.Size = New System.Drawing.Size(55, 14)
+		lblNum.Size = New System.Drawing.Size(55, 17)
 		lblNum.TabIndex = 138
 		lblNum.Text = "0"
 		lblNum.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -416,7 +416,7 @@ Partial Class frmOrder
 		lblTax.Location = New System.Drawing.Point(56, 79)
 		lblTax.Name = "lblTax"
 		lblTax.RightToLeft = System.Windows.Forms.RightToLeft.No
-		lblTax.Size = New System.Drawing.Size(71, 15)
+		lblTax.Size = New System.Drawing.Size(71, 17)
 		lblTax.TabIndex = 135
 		lblTax.Text = "\0"
 		lblTax.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -427,7 +427,7 @@ Partial Class frmOrder
 		lblSyo.Location = New System.Drawing.Point(56, 35)
 		lblSyo.Name = "lblSyo"
 		lblSyo.RightToLeft = System.Windows.Forms.RightToLeft.No
-		lblSyo.Size = New System.Drawing.Size(71, 15)
+		lblSyo.Size = New System.Drawing.Size(71, 17)
 		lblSyo.TabIndex = 134
 		lblSyo.Text = "\0"
 		lblSyo.TextAlign = System.Drawing.ContentAlignment.TopRight

@@ -97,7 +97,7 @@ Partial Class frmOrderTime
         Me.cmdCancel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmdCancel.Location = New System.Drawing.Point(124, 96)
         Me.cmdCancel.Name = "cmdCancel"
-        Me.cmdCancel.Size = New System.Drawing.Size(100, 40)
+        Me.cmdCancel.Size = New System.Drawing.Size(110, 40)
         Me.cmdCancel.TabIndex = 6
         Me.cmdCancel.Text = "キャンセル"
         '
@@ -105,7 +105,7 @@ Partial Class frmOrderTime
         '
         Me.AcceptButton = Me.cmdOK
         Me.CancelButton = Me.cmdCancel
-        Me.ClientSize = New System.Drawing.Size(240, 148)
+        Me.ClientSize = New System.Drawing.Size(250, 148)
         Me.Controls.Add(Me.lblDay)
         Me.Controls.Add(Me.nudHour)
         Me.Controls.Add(Me.Label1)

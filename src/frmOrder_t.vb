@@ -304,6 +304,7 @@ DispStatus:
     End Sub
     Public Sub CTI_Read()
         Dim intFilenum As Short
+        strInTel = vbNullString
         'ＣＴＩタイプにより分岐する
         If CtiData.Use = "1" Then  'アドバンス
             'ＡＴコマンド
@@ -556,7 +557,7 @@ EndProcess:
             pRS.Close()
         End Try
         '２．データのInsert
-        datTime = DateAdd(DateInterval.Second, Second(Date.Parse(Now)), Date.Parse(Now))
+        datTime = Date.Parse(Now)
         If strInTel <> pstrSubTel Then
             pstrSQL = "insert into CTI (Time,Tel) values('" & datTime & "','" & addSlashes(strInTel) & "')"
             sqlCom.CommandText = pstrSQL

@@ -61,7 +61,6 @@ Friend Class frmTelIn_t
     End Sub
 
     Private Sub frmTelIn_t_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        AddHandler lsvTel.ColumnClick, AddressOf lsvTel_ColumnClick
 
         '' Create an instance of a ListView column sorter and assign it 
         '' to the ListView control.

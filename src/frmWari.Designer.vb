@@ -96,7 +96,7 @@ Partial Class frmWari
         Me.cmdCancel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cmdCancel.Location = New System.Drawing.Point(224, 72)
         Me.cmdCancel.Name = "cmdCancel"
-        Me.cmdCancel.Size = New System.Drawing.Size(100, 40)
+        Me.cmdCancel.Size = New System.Drawing.Size(110, 40)
         Me.cmdCancel.TabIndex = 6
         Me.cmdCancel.Text = "キャンセル"
         '
@@ -104,7 +104,7 @@ Partial Class frmWari
         '
         Me.AcceptButton = Me.cmdOK
         Me.CancelButton = Me.cmdCancel
-        Me.ClientSize = New System.Drawing.Size(336, 124)
+        Me.ClientSize = New System.Drawing.Size(346, 124)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.txtWari)
         Me.Controls.Add(Me.optEn)

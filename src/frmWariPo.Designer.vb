@@ -80,7 +80,7 @@ Partial Class frmWariPo
         '
         Me.cmdOK.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.cmdOK.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.cmdOK.Location = New System.Drawing.Point(118, 112)
+        Me.cmdOK.Location = New System.Drawing.Point(108, 112)
         Me.cmdOK.Name = "cmdOK"
         Me.cmdOK.Size = New System.Drawing.Size(100, 40)
         Me.cmdOK.TabIndex = 5
@@ -90,9 +90,9 @@ Partial Class frmWariPo
         'cmdCancel
         '
         Me.cmdCancel.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.cmdCancel.Location = New System.Drawing.Point(224, 112)
+        Me.cmdCancel.Location = New System.Drawing.Point(214, 112)
         Me.cmdCancel.Name = "cmdCancel"
-        Me.cmdCancel.Size = New System.Drawing.Size(100, 40)
+        Me.cmdCancel.Size = New System.Drawing.Size(110, 40)
         Me.cmdCancel.TabIndex = 6
         Me.cmdCancel.Text = "キャンセル"
         '

@@ -6,7 +6,7 @@ Public Class CustSetteiTests
     Public Sub New(ByVal fx As DbFixture)
     End Sub
 
-    ''' <summary>モーダルの画面 (T) が開いたら act を実行する。MessageBox は名前 "MessageBoxForm" で探す。</summary>
+    ''' <summary>型名が typeName のモーダル画面が開いたら act を実行する (MessageBox は "MessageBoxForm")。</summary>
     Private Shared Sub OnDialog(ByVal typeName As String, ByVal act As Action(Of Form))
         Dim tm As New Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()

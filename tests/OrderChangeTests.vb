@@ -86,6 +86,7 @@ Public Class OrderChangeTests
         Forms.frmMenuSet.Show()
         CType(Forms.frmMenuSet.dgvMenu.DataSource, DataTable).Rows.Add(Nothing, "麺", "味噌らーめん", 800, "みそらーめん", "9712", False)
         Forms.frmMenuSet.cmdOK.PerformClick()
+        Assert.Equal(0, CInt(DbFixture.Scalar("select count(*) from Menu where Small = ''")))
         Dim f As frmOrderChange_t = Open(-1, 0)
         f.txtMojiSearch.Text = "ﾐｿ"
         Assert.Equal("ﾐｿﾗｰﾒﾝ", f.txtMojiSearch.Text)

@@ -38,8 +38,9 @@ Public Class OrderTests
         Next
     End Sub
 
+    ''' <summary>今日の最後の注文 (いま確定したもの) の列</summary>
     Private Shared Function Sales(ByVal col As String) As Object
-        Return DbFixture.Scalar("select " & col & " from Sales where Day='" & Format(Now, "yyyyMMdd") & "' and SKey=" & SalesData.Skey)
+        Return DbFixture.Scalar("select " & col & " from Sales where Day='" & Today.ToString("yyyyMMdd") & "' and SKey=(select max(SKey) from Sales where Day='" & Today.ToString("yyyyMMdd") & "')")
     End Function
 
     <Fact>
@@ -127,14 +128,13 @@ Public Class OrderTests
         Forms.frmOrder.cboSitei.Text = "裏口へ"
 
         Forms.frmOrder.btnGo.PerformClick()
-        Dim key As String = Format(Now, "yyyyMMdd") & SalesData.Skey
-        Assert.Equal(key, Forms.frmTop.Tag)
+        Assert.Equal(Today.ToString("yyyyMMdd") & CStr(Sales("SKey")), Forms.frmTop.Tag)
         Assert.Equal(vbTab & "のり弁当" & vbTab & "幕の内弁当", Sales("Goods"))
         Assert.Equal(vbTab & "1" & vbTab & "2", Sales("Num"))
         Assert.Equal(9101, CInt(Sales("ID")))
         Assert.Equal("0311119101", Sales("Tel"))
         Assert.False(CBool(Sales("Poi")))
-        Assert.Equal(2398D, CDec(DbFixture.Scalar("select Money from Kake where Day='" & Format(Now, "yyyyMMdd") & "' and SKey=" & SalesData.Skey)))
+        Assert.Equal(2398D, CDec(DbFixture.Scalar("select Money from Kake where Day='" & Today.ToString("yyyyMMdd") & "' and SKey=" & CStr(Sales("SKey")))))
         Assert.Equal(1, CInt(DbFixture.Scalar("select count(*) from Sitei where Name = '裏口へ'")))
         Assert.Equal(Today, CDate(DbFixture.Scalar("select LastDay from Cust where ID = 9101")).Date)
     End Sub

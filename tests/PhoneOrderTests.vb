@@ -221,6 +221,11 @@ Public Class PhoneOrderTests
                  Assert.Equal(vbCrLf & "新規客です", Forms.frmOrder_t.lblMsg.Text)
                  Assert.StartsWith("最新着信番号：0311110006", Forms.frmMDI.StatusBar1.Items(0).Text)
                  Assert.Equal("0311110006", DbFixture.Scalar("select Tel from CTI where Time = (select max(Time) from CTI)"))
+                 Assert.True(CDate(DbFixture.Scalar("select max(Time) from CTI")) <= Now)
+                 ' 読めなければ前の着信を使わずに知らせる
+                 IO.File.Delete(IO.Path.Combine(dir, "cti.dat"))
+                 Assert.Contains("着信番号参照フォルダの設定が間違っています。", Answer(AddressOf Forms.frmOrder_t.btnCTI.PerformClick))
+                 Assert.Equal("", Forms.frmOrder_t.txtTel.Text)
              End Sub)
     End Sub
 
