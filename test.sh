@@ -14,11 +14,7 @@ pgrep -x cupsd >/dev/null || { service cups start >/dev/null 2>&1 || cupsd || tr
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd || true
 lpadmin -d PDF || true
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :7 -screen 0 1280x1024x24 >/dev/null 2>&1 &
-  XVFB=$!
-  trap 'kill $XVFB' EXIT
-  export DISPLAY=:7
-  sleep 1
+  exec xvfb-run -a -s "-screen 0 1280x1024x24" "$0" "$@"
 fi
 export HOME=$(mktemp -d)
 set +e

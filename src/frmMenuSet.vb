@@ -53,25 +53,20 @@ Friend Class frmMenuSet
         dtBoard.DefaultView.Sort = "ID"
         dgvBoard.DataSource = dtBoard.DefaultView
         dgvTitle.DataSource = dtTitle
-        dgvMenu.Columns("ID").ReadOnly = True
-        dgvBoard.Columns("ID").ReadOnly = True
-        dgvTitle.Columns("No").ReadOnly = True
-        dgvMenu.Columns("Big").HeaderText = "分類"
-        dgvMenu.Columns("Small").HeaderText = "商品名"
-        dgvMenu.Columns("Money").HeaderText = "価格"
-        dgvMenu.Columns("Kana").HeaderText = "読み"
-        dgvMenu.Columns("ItemNo").HeaderText = "商品番号"
-        dgvMenu.Columns("DelCh").HeaderText = "削除"
-        dgvBoard.Columns("Name").HeaderText = "商品名"
-        dgvBoard.Columns("Caption").HeaderText = "ボタン表示"
-        dgvBoard.Columns("Money").HeaderText = "価格"
-        dgvBoard.Columns("Color").HeaderText = "色 (ﾀﾞﾌﾞﾙｸﾘｯｸ)"
-        dgvBoard.Columns("ItemNo").HeaderText = "商品番号"
-        dgvTitle.Columns("Title").HeaderText = "タブ名"
         For i = 1 To 10
             cboTab.Items.Add("タブ" & i & " " & dtTitle.Rows(i - 1)("Title").ToString)
         Next
         cboTab.SelectedIndex = 0
+    End Sub
+
+    ''' <summary>列の見出し (表示のたびに列が作り直されるので、結び付けのあとで付ける)</summary>
+    Private Sub dgv_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles dgvMenu.DataBindingComplete, dgvBoard.DataBindingComplete, dgvTitle.DataBindingComplete
+        Dim strCol() As String = Split("ID,Big,Small,Name,Caption,Money,Kana,ItemNo,DelCh,Color,No,Title", ",")
+        Dim strHead() As String = Split("ID,分類,商品名,商品名,ボタン表示,価格,読み,商品番号,削除,色 (ﾀﾞﾌﾞﾙｸﾘｯｸ),タブ,タブ名", ",")
+        For Each col As DataGridViewColumn In CType(sender, DataGridView).Columns
+            col.HeaderText = strHead(Array.IndexOf(strCol, col.Name))
+            col.ReadOnly = (col.Name = "ID" Or col.Name = "No")
+        Next
     End Sub
 
     Private Function ReadTable(ByVal strSQL As String) As DataTable

@@ -147,7 +147,7 @@ Partial Friend Class frmOrderChange_t
                         _cmdMenu.Item(i).Visible = True
                         strBoardItemNo(i) = pRS.Item("ItemNo")
                         If IsDBNull(pRS.Item("Color")) Or pRS.Item("Color") = 0 Then
-                            _cmdMenu.Item(i).BackColor = System.Drawing.ColorTranslator.FromOle(-2147483633)
+                            _cmdMenu.Item(i).BackColor = System.Drawing.SystemColors.Control
                         Else
                             Try
                                 _cmdMenu.Item(i).BackColor = System.Drawing.ColorTranslator.FromOle(pRS.Item("Color"))

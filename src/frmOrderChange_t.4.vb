@@ -147,6 +147,8 @@ Partial Class frmOrderChange_t
 
     Private Sub cmdMenuSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMenuSet.Click
         frmMenuSet.ShowDialog()
+        '直したボードを読み直す
+        Re_View()
     End Sub
 
     Private Sub cmdMojiAllClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMojiAllClear.Click
@@ -339,9 +341,9 @@ Partial Class frmOrderChange_t
         blnChange = True
     End Sub
 
-    Private Sub frmOrderChange_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmOrderChange_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated, Me.Shown
         ' Activated also fires when each modal dialog on this form returns, so Re_View runs after
-        ' every one.
+        ' every one. Where no window manager activates the form (Xvfb), Shown loads the board.
         Re_View()
     End Sub
 

@@ -1021,6 +1021,7 @@ EndProcess:
                 Erase strSub
                 strSub = Split(strTemp(shtI), ":", , vbBinaryCompare)
                 frmOrder.txtItemNo.Text = strSub(0)
+                pstrMailOrderSub = vbNullString
                 On Error Resume Next
                 pstrMailOrderSub = strSub(2)
                 On Error GoTo 0

@@ -3,9 +3,17 @@
 ''' </summary>
 Friend Class frmPointChange
 
+    ''' <summary>開いている顧客情報画面 (ここから開かれる)</summary>
+    Private Function Cust() As frmCust
+        For Each f As Form In Application.OpenForms
+            If TypeOf f Is frmCust Then Return f
+        Next
+        Return frmCust
+    End Function
+
     Private Sub frmPointChange_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        lblNow.Text = frmCust.txtPoint.Text
-        txtNew.Text = frmCust.txtPoint.Text
+        lblNow.Text = Cust.txtPoint.Text
+        txtNew.Text = Cust.txtPoint.Text
     End Sub
 
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
@@ -13,7 +21,7 @@ Friend Class frmPointChange
             MsgBox("数字以外は入力できません。", MsgBoxStyle.Exclamation, "数字以外が入力されました")
             Exit Sub
         End If
-        frmCust.txtPoint.Text = CStr(CInt(txtNew.Text))
+        Cust.txtPoint.Text = CStr(CInt(txtNew.Text))
         Me.Close()
     End Sub
 

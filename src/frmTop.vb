@@ -618,6 +618,8 @@ Friend Class frmTop
     Private Sub cmdDetail_Click(sender As Object, e As EventArgs) Handles cmdDetail.Click
         Me.Tag = dgvMain.Item(0, dgvMain.CurrentCellAddress.Y).Value
         Call frmCust.ShowDialog()
+        ' Rebuilt here as well: Mono with no window manager raises no Activated after a dialog.
+        Call Re_View()
 
     End Sub
 
@@ -714,6 +716,8 @@ Friend Class frmTop
 
     Private Sub btnChange_Click(sender As Object, e As EventArgs) Handles btnChange.Click
         Call frmOrderChange_t.ShowDialog()
+        ' Rebuilt here as well: Mono with no window manager raises no Activated after a dialog.
+        Call Re_View()
     End Sub
 
     Private Sub btnDel_Click(sender As Object, e As EventArgs) Handles btnDel.Click

@@ -2,6 +2,7 @@
 <Collection("DB")>
 Public Class BoardTests
     Public Sub New(ByVal fx As DbFixture)
+        DbFixture.Reset()
     End Sub
 
     Private Shared Sub AddOrder(ByVal key As Short, ByVal status As Short, ByVal come As Date)
@@ -29,22 +30,24 @@ Public Class BoardTests
 
     <Fact>
     Public Sub List_OpenAndTodaysFinished_NotOlderFinished()
-        AddOrder(931, 1, Now.AddDays(-2))
-        AddOrder(932, 0, Now)
-        AddOrder(933, 0, Now.AddDays(-2))
-        ' frmTop.Re_View の条件
-        Dim keys As New List(Of String)
-        Dim strWk As String = "select Cust.Num , *  from Sales LEFT OUTER JOIN Cust ON Sales.ID=Cust.ID " &
-                              " where (Sales.Status > 0)or(" & GetEiTimeSQL() & ")"
-        sqlCom.CommandText = strWk
-        pRS = sqlCom.ExecuteReader
-        Do While pRS.Read
-            keys.Add(pRS("Day") & CStr(pRS("SKey")))
-        Loop
-        pRS.Close()
-        Assert.Contains(Format(Now.AddDays(-2), "yyyyMMdd") & "931", keys)
-        Assert.Contains(Format(Now, "yyyyMMdd") & "932", keys)
-        Assert.DoesNotContain(Format(Now.AddDays(-2), "yyyyMMdd") & "933", keys)
+        OnUi(Sub()
+             AddOrder(931, 1, Now.AddDays(-2))
+             AddOrder(932, 0, Now)
+             AddOrder(933, 0, Now.AddDays(-2))
+             ' frmTop.Re_View の条件
+             Dim keys As New List(Of String)
+             Dim strWk As String = "select Cust.Num , *  from Sales LEFT OUTER JOIN Cust ON Sales.ID=Cust.ID " &
+                                   " where (Sales.Status > 0)or(" & GetEiTimeSQL() & ")"
+             sqlCom.CommandText = strWk
+             pRS = sqlCom.ExecuteReader
+             Do While pRS.Read
+                 keys.Add(pRS("Day") & CStr(pRS("SKey")))
+             Loop
+             pRS.Close()
+             Assert.Contains(Format(Now.AddDays(-2), "yyyyMMdd") & "931", keys)
+             Assert.Contains(Format(Now, "yyyyMMdd") & "932", keys)
+             Assert.DoesNotContain(Format(Now.AddDays(-2), "yyyyMMdd") & "933", keys)
+             End Sub)
     End Sub
 
     Private Shared Sub StatusInput(ByVal expect As Short)
@@ -57,45 +60,49 @@ Public Class BoardTests
 
     <Fact>
     Public Sub Status_Steps_WithStaffAndTimes()
-        DbFixture.Exec("insert into Staff(Name) values('配達係')")
-        SaveSetting("Deli_taro", "STAFF", "NAME", "配達係")
-        SaveSetting("Deli_taro", "SET", "SHINKO", "0")
-        AddOrder(934, 1, Now)
-        Dim w As String = " from Sales where Day='" & SalesData.Day & "' and SKey=934"
-        StatusInput(2)
-        Assert.Equal("配達係", DbFixture.Scalar("select StaffDemae" & w))
-        Assert.Equal("", DateToTimeView(DbFixture.Scalar("select DeliEndTime" & w)))
-        StatusInput(3)
-        Assert.NotEqual("", DateToTimeView(DbFixture.Scalar("select DeliEndTime" & w)))
-        Assert.Equal("", DateToTimeView(DbFixture.Scalar("select OkeTime" & w)))
-        StatusInput(0)
-        Assert.Equal("配達係", DbFixture.Scalar("select StaffOke" & w))
-        Assert.Equal(1, CInt(DbFixture.Scalar("select Num from Cust where ID=931")))
+        OnUi(Sub()
+             DbFixture.Exec("insert into Staff(Name) values('配達係')")
+             SaveSetting("Deli_taro", "STAFF", "NAME", "配達係")
+             SaveSetting("Deli_taro", "SET", "SHINKO", "0")
+             AddOrder(934, 1, Now)
+             Dim w As String = " from Sales where Day='" & SalesData.Day & "' and SKey=934"
+             StatusInput(2)
+             Assert.Equal("配達係", DbFixture.Scalar("select StaffDemae" & w))
+             Assert.Equal("", DateToTimeView(DbFixture.Scalar("select DeliEndTime" & w)))
+             StatusInput(3)
+             Assert.NotEqual("", DateToTimeView(DbFixture.Scalar("select DeliEndTime" & w)))
+             Assert.Equal("", DateToTimeView(DbFixture.Scalar("select OkeTime" & w)))
+             StatusInput(0)
+             Assert.Equal("配達係", DbFixture.Scalar("select StaffOke" & w))
+             Assert.Equal(1, CInt(DbFixture.Scalar("select Num from Cust where ID=931")))
 
-        ' 容器回収を行わない (SHINKO 1): 出発の次は完了
-        SaveSetting("Deli_taro", "SET", "SHINKO", "1")
-        AddOrder(935, 2, Now)
-        StatusInput(0)
-        Assert.Equal("", DateToTimeView(DbFixture.Scalar("select OkeTime from Sales where Day='" & SalesData.Day & "' and SKey=935")))
-        SaveSetting("Deli_taro", "SET", "SHINKO", "0")
+             ' 容器回収を行わない (SHINKO 1): 出発の次は完了
+             SaveSetting("Deli_taro", "SET", "SHINKO", "1")
+             AddOrder(935, 2, Now)
+             StatusInput(0)
+             Assert.Equal("", DateToTimeView(DbFixture.Scalar("select OkeTime from Sales where Day='" & SalesData.Day & "' and SKey=935")))
+             SaveSetting("Deli_taro", "SET", "SHINKO", "0")
+             End Sub)
     End Sub
 
     <Fact>
     Public Sub Cancel_RemovesOrderKakeAndPoints()
-        ShopData.S_P_Use = 1 : ShopData.S_per_En = 100 : ShopData.S_Point = 1
-        ShopData.S_Point_Back = 1 : ShopData.S_En_back = 1
-        AddOrder(936, 1, Now)
-        DbFixture.Exec("insert into Kake(Day,SKey,Money) values('" & SalesData.Day & "',936,995)")
-        ' frmTop.btnDel_Click の「はい」の後
-        Point_Wari_Clear()
-        Point_Del()
-        SalesData.DelData(SalesData.Day, "936")
-        SalesDel()
-        Dim w As String = " where Day='" & SalesData.Day & "' and SKey=936"
-        Assert.Equal(0, CInt(DbFixture.Scalar("select count(*) from Sales" & w)))
-        Assert.Equal(0, CInt(DbFixture.Scalar("select count(*) from Kake" & w)))
-        ' 50 + 使った 5 - 付いた 10
-        Assert.Equal(45, CInt(DbFixture.Scalar("select Poi from Cust where ID=931")))
-        ShopData = New clsShop
+        OnUi(Sub()
+             ShopData.S_P_Use = 1 : ShopData.S_per_En = 100 : ShopData.S_Point = 1
+             ShopData.S_Point_Back = 1 : ShopData.S_En_back = 1
+             AddOrder(936, 1, Now)
+             DbFixture.Exec("insert into Kake(Day,SKey,Money) values('" & SalesData.Day & "',936,995)")
+             ' frmTop.btnDel_Click の「はい」の後
+             Point_Wari_Clear()
+             Point_Del()
+             SalesData.DelData(SalesData.Day, "936")
+             SalesDel()
+             Dim w As String = " where Day='" & SalesData.Day & "' and SKey=936"
+             Assert.Equal(0, CInt(DbFixture.Scalar("select count(*) from Sales" & w)))
+             Assert.Equal(0, CInt(DbFixture.Scalar("select count(*) from Kake" & w)))
+             ' 50 + 使った 5 - 付いた 10
+             Assert.Equal(45, CInt(DbFixture.Scalar("select Poi from Cust where ID=931")))
+             ShopData = New clsShop
+             End Sub)
     End Sub
 End Class

@@ -4,6 +4,7 @@ Public Class DataClassTests
     Private Const DAY As String = "20991231"
 
     Public Sub New(ByVal db As DbFixture)
+        DbFixture.Reset()
         ' 100円ごとに1P、10Pで100円引き、期限6か月
         DbFixture.Exec("delete from Shop")
         DbFixture.Exec("insert into Shop (Name,Zip,Address,Tel1,Tel2,Tel3,Tax,TaxView,Info,S_P_Use,S_per_En,S_Point,S_Point_Back,S_En_back,S_Kigen) " &

@@ -1,6 +1,5 @@
 ''' <summary>
-''' SQL Server の代替 (stubs/SqlServer) を空のデータフォルダで起動し、プログラムの UserCheck で
-''' 接続して表を作る。テストはすべてこの1つのデータベースを使う。
+''' SQL Server の代替 (stubs/SqlServer) を空のデータフォルダで起動し、プログラムを起動する (画面は UiThread のスレッドで動く)。テストはすべてこの1つのデータベースを使う。
 ''' </summary>
 Public Class DbFixture
     Implements IDisposable
@@ -25,13 +24,26 @@ Public Class DbFixture
         Next
         SaveSetting("Deli_taro", "PROKEY", "SQLNIN", "1")
         SaveSetting("Deli_taro", "PROKEY", "SQLNAME", "127.0.0.1," & Port)
-        UserCheck()
-        DoukiSettei()
+        ' プログラムの起動 (frmMDI の StartUp が接続し、表を作り、データを読む)
+        OnUi(Sub() Answer(Sub() Forms.frmMDI.Show()))
+    End Sub
+
+    ''' <summary>
+    ''' 起動した直後の状態に戻す: 主画面のほかの画面を捨てて配達状況を開き、店・顧客・売上を読み直す。
+    ''' 各テストクラスのコンストラクタ (テストごと) で呼ぶ。
+    ''' </summary>
+    Public Shared Sub Reset()
+        If pConnect.State <> ConnectionState.Open Then DB_Connect()
+        OnUi(Sub()
+                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                     If f IsNot Forms.frmMDI Then f.Dispose()
+                 Next
+                 Forms.frmMDI.btnTop.PerformClick()
+             End Sub)
         ShopData = New clsShop
         CustomerData = New clsCust(0)
         SalesData = New clsSales("00000000", 0)
-        SalesData_log = New clsSales("00000000", 0)
-        RankData = New clsRank
+        CurrentID = 0
     End Sub
 
     ''' <summary>テスト用の SQL をそのまま実行する</summary>

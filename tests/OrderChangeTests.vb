@@ -3,11 +3,8 @@
 Public Class OrderChangeTests
     Private Const DAY As String = "20250301"
 
-    Private Shared Function Forms() As Deliclient.My.MyProject.MyForms
-        Return Deliclient.My.MyProject.Forms
-    End Function
-
     Public Sub New(ByVal fx As DbFixture)
+        DbFixture.Reset()
         For Each kv As String() In {({"MENU", "1"}), ({"SEARCH", "0"}), ({"HASU", "0"}), ({"DMENU", "0"})}
             SaveSetting("Deli_taro", "SET", kv(0), kv(1))
         Next
@@ -41,56 +38,62 @@ Public Class OrderChangeTests
 
     <Fact>
     Public Sub Change_SavesSales_AndKeepsOldStateInLog_Twice()
-        DbFixture.Exec("delete from Menu where ItemNo = '9711'")
-        DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('麺','塩らーめん',700,'ｼｵﾗｰﾒﾝ','9711')")
-        Dim f As frmOrderChange_t = Open(-1, 0)
-        f.txtMojiSearch.Text = "ｼｵ"
-        f._cmdMenu50_0.PerformClick()
-        f.lsvMenu.Items(0).Selected = True
-        f._cmdMai_1.PerformClick()
-        f._lblKei_10.Text = "-100"
-        Assert.Equal("\2,200", f.lblSyo.Text)
-        f.cmdGo.PerformClick()
-        Assert.True(f.IsDisposed)
-        Assert.Equal(vbTab & "から揚げ" & vbTab & "塩らーめん", Row("Sales", "Goods"))
-        Assert.Equal(vbTab & "3" & vbTab & "1", Row("Sales", "Num"))
-        Assert.Equal(-100, CInt(Row("Sales", "Wari")))
-        Assert.Equal(vbTab & "2", Row("Sales_log", "Num"))
+        OnUi(Sub()
+             DbFixture.Exec("delete from Menu where ItemNo = '9711'")
+             DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('麺','塩らーめん',700,'ｼｵﾗｰﾒﾝ','9711')")
+             Dim f As frmOrderChange_t = Open(-1, 0)
+             f.txtMojiSearch.Text = "ｼｵ"
+             f._cmdMenu50_0.PerformClick()
+             f.lsvMenu.Items(0).Selected = True
+             f._cmdMai_1.PerformClick()
+             f._lblKei_10.Text = "-100"
+             Assert.Equal("\2,200", f.lblSyo.Text)
+             f.cmdGo.PerformClick()
+             Assert.True(f.IsDisposed)
+             Assert.Equal(vbTab & "から揚げ" & vbTab & "塩らーめん", Row("Sales", "Goods"))
+             Assert.Equal(vbTab & "3" & vbTab & "1", Row("Sales", "Num"))
+             Assert.Equal(-100, CInt(Row("Sales", "Wari")))
+             Assert.Equal(vbTab & "2", Row("Sales_log", "Num"))
 
-        SalesData.GetData(DAY, 1)
-        f = Forms.frmOrderChange_t
-        f.Show()
-        f.lsvMenu.Items(1).Selected = True
-        f.cmdDel.PerformClick()
-        f.cmdGo.PerformClick()
-        Assert.Equal(vbTab & "3", Row("Sales", "Num"))
-        Assert.Equal(vbTab & "3" & vbTab & "1", Row("Sales_log", "Num"))
-        Assert.Equal(-100, CInt(Row("Sales_log", "Wari")))
+             SalesData.GetData(DAY, 1)
+             f = Forms.frmOrderChange_t
+             f.Show()
+             f.lsvMenu.Items(1).Selected = True
+             f.cmdDel.PerformClick()
+             f.cmdGo.PerformClick()
+             Assert.Equal(vbTab & "3", Row("Sales", "Num"))
+             Assert.Equal(vbTab & "3" & vbTab & "1", Row("Sales_log", "Num"))
+             Assert.Equal(-100, CInt(Row("Sales_log", "Wari")))
+             End Sub)
     End Sub
 
     <Fact>
     Public Sub Change_KeepsPointsRight()
-        ' 1,000円で 10P 付いて 20P (200円) 使った注文。残高 100P
-        Dim f As frmOrderChange_t = Open(100, -200)
-        Assert.Equal("-20P", f._lblPoi_1.Text)
-        f._cmdMai_1.PerformClick()
-        f.cmdGo.PerformClick()
-        ' 1,500円で 15P: 100 - 10 + 15 (使った 20P はそのまま)
-        Assert.Equal(105, CInt(DbFixture.Scalar("select Poi from Cust where ID = 9701")))
-        Assert.Equal(-200, CInt(Row("Sales", "WariPo")))
+        OnUi(Sub()
+             ' 1,000円で 10P 付いて 20P (200円) 使った注文。残高 100P
+             Dim f As frmOrderChange_t = Open(100, -200)
+             Assert.Equal("-20P", f._lblPoi_1.Text)
+             f._cmdMai_1.PerformClick()
+             f.cmdGo.PerformClick()
+             ' 1,500円で 15P: 100 - 10 + 15 (使った 20P はそのまま)
+             Assert.Equal(105, CInt(DbFixture.Scalar("select Poi from Cust where ID = 9701")))
+             Assert.Equal(-200, CInt(Row("Sales", "WariPo")))
+             End Sub)
     End Sub
 
     <Fact>
     Public Sub MenuSet_AddsDish_KanaSearchFindsIt()
-        DbFixture.Exec("delete from Menu where ItemNo = '9712'")
-        Forms.frmMenuSet.Show()
-        CType(Forms.frmMenuSet.dgvMenu.DataSource, DataTable).Rows.Add(Nothing, "麺", "味噌らーめん", 800, "みそらーめん", "9712", False)
-        Forms.frmMenuSet.cmdOK.PerformClick()
-        Assert.Equal(0, CInt(DbFixture.Scalar("select count(*) from Menu where Small = ''")))
-        Dim f As frmOrderChange_t = Open(-1, 0)
-        f.txtMojiSearch.Text = "ﾐｿ"
-        Assert.Equal("ﾐｿﾗｰﾒﾝ", f.txtMojiSearch.Text)
-        Assert.Equal("味噌らーめん", f._cmdMenu50_0.Text)
-        f.Close()
+        OnUi(Sub()
+             DbFixture.Exec("delete from Menu where ItemNo = '9712'")
+             Forms.frmMenuSet.Show()
+             CType(Forms.frmMenuSet.dgvMenu.DataSource, DataTable).Rows.Add(Nothing, "麺", "味噌らーめん", 800, "みそらーめん", "9712", False)
+             Forms.frmMenuSet.cmdOK.PerformClick()
+             Assert.Equal(0, CInt(DbFixture.Scalar("select count(*) from Menu where Small = ''")))
+             Dim f As frmOrderChange_t = Open(-1, 0)
+             f.txtMojiSearch.Text = "ﾐｿ"
+             Assert.Equal("ﾐｿﾗｰﾒﾝ", f.txtMojiSearch.Text)
+             Assert.Equal("味噌らーめん", f._cmdMenu50_0.Text)
+             f.Close()
+             End Sub)
     End Sub
 End Class

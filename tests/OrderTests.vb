@@ -1,12 +1,8 @@
 ''' <summary>注文入力 (frmOrder): 合計 (外税・内税、割引、端数)、ポイント、確定 (売上・売掛)</summary>
 <Collection("DB")>
 Public Class OrderTests
-    ''' <summary>この (テストの) スレッドの既定インスタンス。プログラムの中からも同じものが見える</summary>
-    Private Shared Function Forms() As Deliclient.My.MyProject.MyForms
-        Return Deliclient.My.MyProject.Forms
-    End Function
-
     Public Sub New(ByVal fx As DbFixture)
+        DbFixture.Reset()
         DbFixture.Exec("delete from Menu where ItemNo in ('9901','9902','9903')")
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','から揚げ弁当',455,'ｶﾗｱｹﾞ','9901')")
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','のり弁当',380,'ﾉﾘﾍﾞﾝ','9902')")
@@ -45,97 +41,105 @@ Public Class OrderTests
 
     <Fact>
     Public Sub Totals_TaxAddedOrIncluded_AndRounding()
-        Open(0, 0, "9901", "9901", "9902")   ' 455×2 + 380 = 1,290
-        Assert.Equal("3", Forms.frmOrder.lblNum.Text)
-        Assert.Equal("\1,290", Forms.frmOrder.lblSyo.Text)
-        Assert.Equal("\129", Forms.frmOrder.lblTax.Text)
-        Assert.Equal("\1,419", Forms.frmOrder.lblTotal.Text)
-        Assert.Equal("お釣り：1万：\8,581  5千：\3,581", Forms.frmMDI.StatusBar1.Items(2).Text)
+        OnUi(Sub()
+             Open(0, 0, "9901", "9901", "9902")   ' 455×2 + 380 = 1,290
+             Assert.Equal("3", Forms.frmOrder.lblNum.Text)
+             Assert.Equal("\1,290", Forms.frmOrder.lblSyo.Text)
+             Assert.Equal("\129", Forms.frmOrder.lblTax.Text)
+             Assert.Equal("\1,419", Forms.frmOrder.lblTotal.Text)
+             Assert.Equal("お釣り：1万：\8,581  5千：\3,581", Forms.frmMDI.StatusBar1.Items(2).Text)
 
-        SaveSetting("Deli_taro", "SET", "HASU", "1")   ' 10円未満切捨
-        Forms.frmOrder.RegiKeisan()
-        Assert.Equal("\1,410", Forms.frmOrder.lblTotal.Text)
-        Assert.Equal("-\9", Forms.frmOrder.lblWari.Text)
-        SaveSetting("Deli_taro", "SET", "HASU", "2")   ' 100円未満切捨
-        Forms.frmOrder.RegiKeisan()
-        Assert.Equal("\1,400", Forms.frmOrder.lblTotal.Text)
-        SaveSetting("Deli_taro", "SET", "HASU", "0")
+             SaveSetting("Deli_taro", "SET", "HASU", "1")   ' 10円未満切捨
+             Forms.frmOrder.RegiKeisan()
+             Assert.Equal("\1,410", Forms.frmOrder.lblTotal.Text)
+             Assert.Equal("-\9", Forms.frmOrder.lblWari.Text)
+             SaveSetting("Deli_taro", "SET", "HASU", "2")   ' 100円未満切捨
+             Forms.frmOrder.RegiKeisan()
+             Assert.Equal("\1,400", Forms.frmOrder.lblTotal.Text)
+             SaveSetting("Deli_taro", "SET", "HASU", "0")
 
-        ShopData.TaxView = 1   ' 内税
-        Forms.frmOrder.RegiKeisan()
-        Assert.Equal("(\117)", Forms.frmOrder.lblTax.Text)
-        Assert.Equal("\1,290", Forms.frmOrder.lblTotal.Text)
-        Forms.frmOrder.Close()
+             ShopData.TaxView = 1   ' 内税
+             Forms.frmOrder.RegiKeisan()
+             Assert.Equal("(\117)", Forms.frmOrder.lblTax.Text)
+             Assert.Equal("\1,290", Forms.frmOrder.lblTotal.Text)
+             Forms.frmOrder.Close()
+             End Sub)
     End Sub
 
     <Fact>
     Public Sub Discount_PercentAndYen()
-        Open(0, 1, "9903")
-        formPreMenu = Forms.frmOrder
-        Forms.frmWari.Show()
-        Forms.frmWari.txtWari.Text = "13"
-        Forms.frmWari.optPar.Checked = True
-        Forms.frmWari.cmdOK.PerformClick()
-        Assert.Equal("-13%", Forms.frmOrder._lblKei_10.Text)
-        Assert.Equal("-\117", Forms.frmOrder.lblWari.Text)   ' 900 の 13%
-        Assert.Equal("\783", Forms.frmOrder.lblTotal.Text)
+        OnUi(Sub()
+             Open(0, 1, "9903")
+             formPreMenu = Forms.frmOrder
+             Forms.frmWari.Show()
+             Forms.frmWari.txtWari.Text = "13"
+             Forms.frmWari.optPar.Checked = True
+             Forms.frmWari.cmdOK.PerformClick()
+             Assert.Equal("-13%", Forms.frmOrder._lblKei_10.Text)
+             Assert.Equal("-\117", Forms.frmOrder.lblWari.Text)   ' 900 の 13%
+             Assert.Equal("\783", Forms.frmOrder.lblTotal.Text)
 
-        ShopData.TaxView = 0
-        Forms.frmWari.Show()
-        Forms.frmWari.txtWari.Text = "500"
-        Forms.frmWari.optEn.Checked = True
-        Forms.frmWari.cmdOK.PerformClick()
-        Assert.Equal(0!, SalesData.WariPar)
-        Assert.Equal("\440", Forms.frmOrder.lblTotal.Text)   ' (900 - 500) + 税 40
-        Forms.frmOrder.Close()
+             ShopData.TaxView = 0
+             Forms.frmWari.Show()
+             Forms.frmWari.txtWari.Text = "500"
+             Forms.frmWari.optEn.Checked = True
+             Forms.frmWari.cmdOK.PerformClick()
+             Assert.Equal(0!, SalesData.WariPar)
+             Assert.Equal("\440", Forms.frmOrder.lblTotal.Text)   ' (900 - 500) + 税 40
+             Forms.frmOrder.Close()
+             End Sub)
     End Sub
 
     <Fact>
     Public Sub Points_RedeemedInStepsAndEarned()
-        Open(35, 1, "9903")
-        formPreMenu = Forms.frmOrder
-        Forms.frmWariPo.Show()
-        Assert.Equal(30D, Forms.frmWariPo.nudPoi.Maximum)   ' 10P 単位で残高まで
-        Forms.frmWariPo.nudPoi.Value = 25
-        Forms.frmWariPo.cmdOK.PerformClick()
-        Assert.Equal("-200", Forms.frmOrder._lblPoi_0.Text)
-        Assert.Equal("-20P", Forms.frmOrder._lblPoi_1.Text)
+        OnUi(Sub()
+             Open(35, 1, "9903")
+             formPreMenu = Forms.frmOrder
+             Forms.frmWariPo.Show()
+             Assert.Equal(30D, Forms.frmWariPo.nudPoi.Maximum)   ' 10P 単位で残高まで
+             Forms.frmWariPo.nudPoi.Value = 25
+             Forms.frmWariPo.cmdOK.PerformClick()
+             Assert.Equal("-200", Forms.frmOrder._lblPoi_0.Text)
+             Assert.Equal("-20P", Forms.frmOrder._lblPoi_1.Text)
 
-        Forms.frmOrder.chkPoi.Checked = True
-        Forms.frmOrder.btnGo.PerformClick()
-        Assert.Equal(-200, CInt(Sales("WariPo")))
-        Assert.True(CBool(Sales("Poi")))
-        ' 35 - 20 (使用) + 8 (税抜き 819 円の分)
-        Assert.Equal(23, CInt(DbFixture.Scalar("select Poi from Cust where ID = 9101")))
+             Forms.frmOrder.chkPoi.Checked = True
+             Forms.frmOrder.btnGo.PerformClick()
+             Assert.Equal(-200, CInt(Sales("WariPo")))
+             Assert.True(CBool(Sales("Poi")))
+             ' 35 - 20 (使用) + 8 (税抜き 819 円の分)
+             Assert.Equal(23, CInt(DbFixture.Scalar("select Poi from Cust where ID = 9101")))
+             End Sub)
     End Sub
 
     <Fact>
     Public Sub Confirm_WritesSalesKakeAndCustomer_ThenBoard()
-        Open(0, 0, "9902")
-        ShopData.S_P_Use = 0
-        SalesData.Poi = True   ' 出前状況で最後に見た注文にはポイントが付いていた
-        formPreMenu = Forms.frmOrder
-        Forms.frmMenuIn.Tag = "Add"
-        Forms.frmMenuIn.lblName.Text = "幕の内弁当"
-        Forms.frmMenuIn.lblMoney.Text = "900"
-        Forms.frmMenuIn.lblItemNo.Text = "9903"
-        Forms.frmMenuIn.Show()
-        Forms.frmMenuIn.nudNum.Value = 2
-        Forms.frmMenuIn.cmdOK.PerformClick()
-        Assert.Equal("幕の内弁当", Forms.frmOrder.lsvMenu.Items(1).Text)
-        Assert.Equal("幕の内弁当" & vbTab & "（なし）" & vbTab & "900" & vbTab & "2" & vbTab & "9903", Forms.frmOrder.lsvMenu.Items(1).Tag)
-        Forms.frmOrder.chkKake.Checked = True
-        Forms.frmOrder.cboSitei.Text = "裏口へ"
+        OnUi(Sub()
+             Open(0, 0, "9902")
+             ShopData.S_P_Use = 0
+             SalesData.Poi = True   ' 出前状況で最後に見た注文にはポイントが付いていた
+             formPreMenu = Forms.frmOrder
+             Forms.frmMenuIn.Tag = "Add"
+             Forms.frmMenuIn.lblName.Text = "幕の内弁当"
+             Forms.frmMenuIn.lblMoney.Text = "900"
+             Forms.frmMenuIn.lblItemNo.Text = "9903"
+             Forms.frmMenuIn.Show()
+             Forms.frmMenuIn.nudNum.Value = 2
+             Forms.frmMenuIn.cmdOK.PerformClick()
+             Assert.Equal("幕の内弁当", Forms.frmOrder.lsvMenu.Items(1).Text)
+             Assert.Equal("幕の内弁当" & vbTab & "（なし）" & vbTab & "900" & vbTab & "2" & vbTab & "9903", Forms.frmOrder.lsvMenu.Items(1).Tag)
+             Forms.frmOrder.chkKake.Checked = True
+             Forms.frmOrder.cboSitei.Text = "裏口へ"
 
-        Forms.frmOrder.btnGo.PerformClick()
-        Assert.Equal(Today.ToString("yyyyMMdd") & CStr(Sales("SKey")), Forms.frmTop.Tag)
-        Assert.Equal(vbTab & "のり弁当" & vbTab & "幕の内弁当", Sales("Goods"))
-        Assert.Equal(vbTab & "1" & vbTab & "2", Sales("Num"))
-        Assert.Equal(9101, CInt(Sales("ID")))
-        Assert.Equal("0311119101", Sales("Tel"))
-        Assert.False(CBool(Sales("Poi")))
-        Assert.Equal(2398D, CDec(DbFixture.Scalar("select Money from Kake where Day='" & Today.ToString("yyyyMMdd") & "' and SKey=" & CStr(Sales("SKey")))))
-        Assert.Equal(1, CInt(DbFixture.Scalar("select count(*) from Sitei where Name = '裏口へ'")))
-        Assert.Equal(Today, CDate(DbFixture.Scalar("select LastDay from Cust where ID = 9101")).Date)
+             Forms.frmOrder.btnGo.PerformClick()
+             Assert.Equal(Today.ToString("yyyyMMdd") & CStr(Sales("SKey")), Forms.frmTop.Tag)
+             Assert.Equal(vbTab & "のり弁当" & vbTab & "幕の内弁当", Sales("Goods"))
+             Assert.Equal(vbTab & "1" & vbTab & "2", Sales("Num"))
+             Assert.Equal(9101, CInt(Sales("ID")))
+             Assert.Equal("0311119101", Sales("Tel"))
+             Assert.False(CBool(Sales("Poi")))
+             Assert.Equal(2398D, CDec(DbFixture.Scalar("select Money from Kake where Day='" & Today.ToString("yyyyMMdd") & "' and SKey=" & CStr(Sales("SKey")))))
+             Assert.Equal(1, CInt(DbFixture.Scalar("select count(*) from Sitei where Name = '裏口へ'")))
+             Assert.Equal(Today, CDate(DbFixture.Scalar("select LastDay from Cust where ID = 9101")).Date)
+             End Sub)
     End Sub
 End Class

@@ -4,14 +4,9 @@
 ''' </summary>
 <Collection("DB")>
 Public Class PhoneOrderTests
-    Private Shared ui As Control
-
-    ''' <summary>画面のスレッドの既定インスタンス</summary>
-    Private Shared Function Forms() As Deliclient.My.MyProject.MyForms
-        Return Deliclient.My.MyProject.Forms
-    End Function
-
+    Implements IDisposable
     Public Sub New(ByVal fx As DbFixture)
+        DbFixture.Reset()
         SaveSetting("Deli_taro", "CTI", "USE", "2")
         OnUi(Sub()
                  If Forms.frmOrder_t.Visible Then Exit Sub
@@ -22,59 +17,10 @@ Public Class PhoneOrderTests
              End Sub)
     End Sub
 
-    ''' <summary>act を画面のスレッドで実行する (Assert の失敗はそのまま返る)</summary>
-    Private Shared Sub OnUi(ByVal act As Action)
-        If ui Is Nothing Then
-            Dim ready As New Threading.ManualResetEvent(False)
-            Dim t As New Threading.Thread(Sub()
-                                              ui = New Control()
-                                              ui.CreateControl()
-                                              Dim h As IntPtr = ui.Handle
-                                              ready.Set()
-                                              Application.Run()
-                                          End Sub)
-            t.IsBackground = True
-            t.Start()
-            ready.WaitOne()
-        End If
-        Try
-            ui.Invoke(act)
-        Catch ex As Reflection.TargetInvocationException
-            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
-        End Try
+    ''' <summary>注文画面へ進んだテストの後始末</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        OnUi(Sub() If Forms.frmOrder.Visible Then Forms.frmOrder.Close())
     End Sub
-
-    ''' <summary>
-    ''' act の間に開くメッセージは既定のボタン (OK・はい) で閉じ、本文を返す。
-    ''' ほかのモーダル画面は dlg で操作する (dlg が無ければ閉じる)。
-    ''' </summary>
-    Private Shared Function Answer(ByVal act As Action, Optional ByVal dlg As Action(Of Form) = Nothing) As String
-        Dim msgs As String = ""
-        Dim busy As New List(Of Form)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               busy.RemoveAll(Function(b) Not b.Visible)
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If Not f.Visible OrElse Not f.Modal OrElse busy.Contains(f) Then Continue For
-                                   busy.Add(f)
-                                   If f.GetType().Name = "MessageBoxForm" Then
-                                       msgs &= CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)) & vbLf
-                                       f.BeginInvoke(New Action(Sub() f.AcceptButton.PerformClick()))
-                                   ElseIf dlg IsNot Nothing Then
-                                       f.BeginInvoke(New Action(Sub() dlg(f)))
-                                   Else
-                                       f.BeginInvoke(New Action(AddressOf f.Close))
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            act()
-        Finally
-            t.Dispose()
-        End Try
-        Return msgs
-    End Function
 
     Private Shared Sub Check(ByVal tel As String)
         Forms.frmOrder_t.txtTel.Text = tel
@@ -145,7 +91,6 @@ Public Class PhoneOrderTests
                  Assert.Contains("登録内容の変更が完了しました。", Answer(AddressOf Forms.frmOrder_t._btnNext_1.PerformClick))
                  Assert.Equal("佐藤一郎", DbFixture.Scalar("select Name from Cust where Tel1 = '0311110003'"))
                  Assert.Equal("前の客", DbFixture.Scalar("select Name from Cust where ID = 9003"))
-                 Forms.frmOrder.Close()
              End Sub)
     End Sub
 
@@ -170,7 +115,6 @@ Public Class PhoneOrderTests
                  Assert.Equal("店頭お持帰り", DbFixture.Scalar("select ShiKu from Cust where Tel1 = '000'"))
                  Assert.Equal(1S, DbFixture.Scalar("select DM from Cust where Tel1 = '000'"))
                  Assert.True(Forms.frmOrder.Visible)
-                 Forms.frmOrder.Close()
              End Sub)
     End Sub
 
@@ -232,8 +176,11 @@ Public Class PhoneOrderTests
     <Fact>
     Public Sub DroppedOrderFileFillsCustomerAndOrder()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "deliclient-order-" & Process.GetCurrentProcess().Id & ".txt")
-        IO.File.WriteAllLines(path, {"0311110007", "ﾀﾅｶ", "田中一郎", "1000001", "千代田区千代田", "1-2", "テストビル", "tanaka@example.com", "0", "101:2", "2026/05/09 18:30"}, Text.Encoding.GetEncoding(932))
+        IO.File.WriteAllLines(path, {"03-1111-0007", "ﾀﾅｶ", "田中一郎", "1000001", "東京都千代田区千代田", "1-2", "テストビル", "tanaka@example.com", "0", "9801:2:大盛,9802:1", ""}, Text.Encoding.GetEncoding(932))
         DbFixture.Exec("delete from Cust where Tel1 = '0311110007'")
+        DbFixture.Exec("delete from Menu where ItemNo in ('9801','9802')")
+        DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','から揚げ弁当',455,'ｶﾗｱｹﾞ','9801')")
+        DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','のり弁当',380,'ﾉﾘﾍﾞﾝ','9802')")
         OnUi(Sub()
                  Try
                      Dim data As New DataObject(DataFormats.FileDrop, New String() {path})
@@ -241,9 +188,15 @@ Public Class PhoneOrderTests
                      Assert.Equal("0311110007", Forms.frmOrder_t.txtTel.Text)
                      Assert.Equal("田中一郎", Forms.frmOrder_t.txtName.Text)
                      Assert.Equal("テストビル", Forms.frmOrder_t.txtBuilding.Text)
-                     Assert.Equal("1", pstrMailOrder(0))
-                     Assert.Equal("101:2", pstrMailOrder(10))
-                 Finally
+
+                     ' 登録して次へ: 注文の品が入る
+                     Answer(AddressOf Forms.frmOrder_t.btnNew.PerformClick)
+                     Assert.Equal("tanaka@example.com", DbFixture.Scalar("select Mail from Cust where Tel1 = '0311110007'"))
+                     Answer(AddressOf Forms.frmOrder_t._btnNext_1.PerformClick)
+                     Dim items = Forms.frmOrder.lsvMenu.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "×" & i.SubItems(1).Text).ToArray()
+                     Assert.Equal({"から揚げ弁当(大盛)×2", "のり弁当×1"}, items.OrderBy(Function(x) x).ToArray())
+                     Assert.Null(pstrMailOrder(0))
+                     Finally
                      pstrMailOrder(0) = vbNullString
                      pstrMailOrder(1) = vbNullString
                  End Try

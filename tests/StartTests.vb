@@ -4,26 +4,35 @@ Public Class StartTests
     Private ReadOnly db As DbFixture
 
     Public Sub New(ByVal fixture As DbFixture)
+        DbFixture.Reset()
         db = fixture
     End Sub
 
     <Fact>
-    Public Sub StartShowsTheBoardAndTheLineDisplay()
+    Public Sub StartShowsTheBoard()
+        OnUi(Sub()
+                 ' 起動は DbFixture が frmMDI を開いて行った
+                 Assert.IsType(Of frmTop)(Forms.frmMDI.ActiveMdiChild)
+                 Assert.False(Forms.frmSplash_t.Visible)
+                 Assert.True(pOtameshi)
+                 Assert.True(pshtScreenDPI > 0)
+                 Assert.Equal(ConnectionState.Open, pConnect.State)
+                 Assert.NotNull(Douki)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LineDisplayTurnedOnShowsItsText()
         Dim dir As String = IO.Path.Combine(db.DataDir, "pos")
         IO.Directory.CreateDirectory(dir)
         Environment.SetEnvironmentVariable("POS_DEVICE_DIR", dir)
         SaveSetting("Deli_taro", "LD", "USE", "1")
         SaveSetting("Deli_taro", "LD", "TEXT", "本日は晴天なり")
-        Dim mdi As Form = Deliclient.My.MyProject.Forms.frmMDI
-        mdi.Show()
-        Application.DoEvents()
+        OnUi(Sub()
+                 Forms.frmMDI.LD_View()
+                 Forms.frmMDI.LD_View()
+             End Sub)
         SaveSetting("Deli_taro", "LD", "USE", "0")
-
-        Assert.IsType(Of frmTop)(mdi.ActiveMdiChild)
-        Assert.False(Deliclient.My.MyProject.Forms.frmSplash_t.Visible)
-        Assert.True(pOtameshi)
-        Assert.True(pshtScreenDPI > 0)
-        Assert.Equal(ConnectionState.Open, pConnect.State)
         ' 表示器はただ一度つかまれ、文字が出る
         Dim shown As String = IO.File.ReadAllText(IO.Path.Combine(dir, "DeliLD.txt"))
         Assert.Contains("DisplayText 本日は晴天なり", shown)
@@ -43,11 +52,13 @@ Public Class StartTests
 
     <Fact>
     Public Sub CtiSettingsAreSavedAndRead()
-        Dim frm As New frmDispSet
-        frm.Show()
-        frm.cboUse.SelectedIndex = 2
-        frm.txtPath.Text = db.DataDir
-        frm.btnOK.PerformClick()
+        OnUi(Sub()
+                 Dim frm As New frmDispSet
+                 frm.Show()
+                 frm.cboUse.SelectedIndex = 2
+                 frm.txtPath.Text = db.DataDir
+                 frm.btnOK.PerformClick()
+             End Sub)
         Assert.Equal("2", GetSetting("Deli_taro", "CTI", "USE"))
         Assert.Equal("2", CtiData.Use)
         Assert.Equal(db.DataDir, CtiData.Path)
@@ -61,7 +72,7 @@ Public Class StartTests
         IO.Directory.CreateDirectory(dir)
         Environment.SetEnvironmentVariable("POS_DEVICE_DIR", dir)
         SaveSetting("Deli_taro", "RP", "REGITYPE", "2")
-        Deliclient.My.MyProject.Forms.frmMDI.Regi_Open()
+        OnUi(Sub() Forms.frmMDI.Regi_Open())
         SaveSetting("Deli_taro", "RP", "REGITYPE", "0")
         Assert.Contains("OpenDrawer", IO.File.ReadAllText(IO.Path.Combine(dir, "DeliCD.txt")))
     End Sub
