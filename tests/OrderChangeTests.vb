@@ -5,7 +5,7 @@ Public Class OrderChangeTests
 
     Public Sub New(ByVal fx As DbFixture)
         DbFixture.Reset()
-        For Each kv As String() In {({"MENU", "1"}), ({"SEARCH", "0"}), ({"HASU", "0"}), ({"DMENU", "0"})}
+        For Each kv As String() In {({"MENU", "1"}), ({"SEARCH", "0"}), ({"HASU", "0"}), ({"DMENU", "0"}), ({"SORT", "0"})}
             SaveSetting("Deli_taro", "SET", kv(0), kv(1))
         Next
         With ShopData

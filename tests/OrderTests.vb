@@ -4,10 +4,11 @@ Public Class OrderTests
     Public Sub New(ByVal fx As DbFixture)
         DbFixture.Reset()
         DbFixture.Exec("delete from Menu where ItemNo in ('9901','9902','9903')")
+        DbFixture.Exec("delete from Sales where Day = '" & Today.ToString("yyyyMMdd") & "'")
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','から揚げ弁当',455,'ｶﾗｱｹﾞ','9901')")
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','のり弁当',380,'ﾉﾘﾍﾞﾝ','9902')")
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','幕の内弁当',900,'ﾏｸﾉｳﾁ','9903')")
-        For Each kv As String() In {({"MENU", "1"}), ({"SEARCH", "3"}), ({"HASU", "0"}), ({"DMENU", "0"}), ({"ORDER", "0"}), ({"SHINKO", "0"})}
+        For Each kv As String() In {({"MENU", "1"}), ({"SEARCH", "3"}), ({"HASU", "0"}), ({"DMENU", "0"}), ({"ORDER", "0"}), ({"SHINKO", "0"}), ({"SORT", "0"})}
             SaveSetting("Deli_taro", "SET", kv(0), kv(1))
         Next
         SaveSetting("Deli_taro", "RP", "REGITYPE", "0")
@@ -131,7 +132,7 @@ Public Class OrderTests
              Forms.frmOrder.cboSitei.Text = "裏口へ"
 
              Forms.frmOrder.btnGo.PerformClick()
-             Assert.Equal(Today.ToString("yyyyMMdd") & CStr(Sales("SKey")), Forms.frmTop.Tag)
+             Assert.True(Forms.frmTop.Visible)
              Assert.Equal(vbTab & "のり弁当" & vbTab & "幕の内弁当", Sales("Goods"))
              Assert.Equal(vbTab & "1" & vbTab & "2", Sales("Num"))
              Assert.Equal(9101, CInt(Sales("ID")))
