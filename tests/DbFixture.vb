@@ -60,6 +60,7 @@ Public Class DbFixture
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        OnUi(Sub() Application.ExitThread())
         pConnect.Close()
         If Not server.HasExited Then server.Kill()
     End Sub
