@@ -19,7 +19,9 @@ fi
 export HOME=$(mktemp -d)
 set +e
 mono "$RUNNER" tests/bin/Debug/net48/Deliclient.Tests.dll -parallel none -noshadow "$@" | tee "$HOME/out.txt"
-rc=${PIPESTATUS[0]}
-sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$HOME/out.txt" | tail -1 |
-  while read t e f s; do echo "$((t - f - e - s)) passed, $((f + e)) failed, $s skipped"; done
-exit $rc
+# The result is the runner's summary: Mono's WinForms may time out unloading the test domain
+# after the run, which turns the runner's exit code to 1 with every test passed.
+read t e f s < <(sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$HOME/out.txt" | tail -1)
+[ -n "${t:-}" ] || exit 1
+echo "$((t - f - e - s)) passed, $((f + e)) failed, $s skipped"
+[ "$t" -gt 0 ] && [ $((f + e)) -eq 0 ]
