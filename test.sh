@@ -18,10 +18,14 @@ if [ -z "${DISPLAY:-}" ]; then
 fi
 export HOME=$(mktemp -d)
 set +e
-mono "$RUNNER" tests/bin/Debug/net48/Deliclient.Tests.dll -parallel none -noshadow "$@" | tee "$HOME/out.txt"
-# The result is the runner's summary: Mono's WinForms may time out unloading the test domain
-# after the run, which turns the runner's exit code to 1 with every test passed.
-read t e f s < <(sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' "$HOME/out.txt" | tail -1)
-[ -n "${t:-}" ] || exit 1
-echo "$((t - f - e - s)) passed, $((f + e)) failed, $s skipped"
-[ "$t" -gt 0 ] && [ $((f + e)) -eq 0 ]
+mono "$RUNNER" tests/bin/Debug/net48/Deliclient.Tests.dll -parallel none -noshadow -json "$@" > "$HOME/out.txt"
+# The runner's JSON messages are the result: Mono's WinForms may time out unloading the test
+# domain after the run, which can cost the runner's own summary and exit code.
+grep -E '"message":"test(Failed|Skipped)"|errorMessages' "$HOME/out.txt" || true
+started=$(grep -c '"message":"testCollectionStarting"' "$HOME/out.txt")
+finished=$(grep -c '"message":"testCollectionFinished"' "$HOME/out.txt")
+passed=$(grep -c '"message":"testPassed"' "$HOME/out.txt")
+failed=$(grep -c '"message":"testFailed"' "$HOME/out.txt")
+skipped=$(grep -c '"message":"testSkipped"' "$HOME/out.txt")
+echo "$passed passed, $failed failed, $skipped skipped"
+[ "$started" -gt 0 ] && [ "$started" -eq "$finished" ] && [ "$passed" -gt 0 ] && [ "$failed" -eq 0 ]

@@ -60,7 +60,17 @@ Public Class DbFixture
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        OnUi(Sub() Application.ExitThread())
+        ' 画面を閉じずに捨てる (閉じると frmMDI が End する)。閉じたダイアログも含め、残すと Mono ではドメインの後始末で止まる
+        OnUi(Sub()
+                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                     f.Dispose()
+                 Next
+                 For Each fld As Reflection.FieldInfo In GetType(Deliclient.My.MyProject.MyForms).GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+                     Dim f As Form = TryCast(fld.GetValue(Forms), Form)
+                     If f IsNot Nothing Then f.Dispose()
+                 Next
+                 Application.ExitThread()
+             End Sub)
         pConnect.Close()
         If Not server.HasExited Then server.Kill()
     End Sub

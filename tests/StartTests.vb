@@ -58,6 +58,7 @@ Public Class StartTests
                  frm.cboUse.SelectedIndex = 2
                  frm.txtPath.Text = db.DataDir
                  frm.btnOK.PerformClick()
+                 frm.Dispose()
              End Sub)
         Assert.Equal("2", GetSetting("Deli_taro", "CTI", "USE"))
         Assert.Equal("2", CtiData.Use)
