@@ -14,7 +14,13 @@ pgrep -x cupsd >/dev/null || { service cups start >/dev/null 2>&1 || cupsd || tr
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd || true
 lpadmin -d PDF || true
 if [ -z "${DISPLAY:-}" ]; then
-  exec xvfb-run -a -s "-screen 0 1280x1024x24" "$0" "$@"
+  # Xvfb writes its display number once it takes connections.
+  dfile=$(mktemp)
+  Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$dfile" >/dev/null 2>&1 &
+  XVFB=$!
+  trap 'kill $XVFB' EXIT
+  for i in $(seq 100); do [ -s "$dfile" ] && break; sleep 0.1; done
+  export DISPLAY=:$(cat "$dfile")
 fi
 export HOME=$(mktemp -d)
 set +e
