@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Starts the program here: builds it, starts the stand-ins it needs (the SQL Server stand-in on
 # 127.0.0.1:14330, CUPS with the cups-pdf printer), points the program's server settings at the
-# stand-in, and runs it under Mono (on $DISPLAY, or on a new Xvfb display :1 when none is set).
+# stand-in, and runs it under Mono (on $DISPLAY, or on a new Xvfb display when none is set).
 set -eu
 cd "$(dirname "$0")"
 PORT=${DELI_SQL_PORT:-14330}
@@ -28,8 +28,11 @@ mkdir -p "$REG"
 printf '<values>\n<value name="SQLNIN" type="string">1</value>\n<value name="SQLNAME" type="string">127.0.0.1,%s</value>\n<value name="PCNAME" type="string">%s</value>\n</values>\n' "$PORT" "$(hostname)" > "$REG/values.xml"
 
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :1 -screen 0 1280x1024x24 >/dev/null 2>&1 &
-  export DISPLAY=:1
-  sleep 1
+  # Xvfb writes its display number once it takes connections.
+  dfile=$(mktemp)
+  Xvfb -displayfd 3 -screen 0 1280x1024x24 3>"$dfile" >/dev/null 2>&1 &
+  for i in $(seq 100); do [ -s "$dfile" ] && break; sleep 0.1; done
+  export DISPLAY=:$(cat "$dfile")
+  echo "DISPLAY=$DISPLAY"
 fi
 exec mono src/bin/Debug/net48/Deliclient.exe
