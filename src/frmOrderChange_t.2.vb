@@ -421,7 +421,7 @@ Partial Friend Class frmOrderChange_t
 		Dim tempKin As Decimal
 
 		Dim intI As Short
-		Dim sngPar As Single
+		Dim sngPar As Decimal
 		Dim strWari As String
 
 		If lsvMenu.Items.Count = 0 Then
@@ -456,9 +456,9 @@ Partial Friend Class frmOrderChange_t
 			If SalesData.WariPar > 0 Then
 				sngPar = SalesData.WariPar / 100
 				If ShopData.TaxView = 0 Then
-					tempWari = -1 * System.Math.Floor(CSng(tempSyo + tempTax) * sngPar)
+					tempWari = -1 * System.Math.Floor((tempSyo + tempTax) * sngPar)
 				Else
-					tempWari = (-1) * System.Math.Floor(CSng(tempSyo) * sngPar)
+					tempWari = (-1) * System.Math.Floor(tempSyo * sngPar)
 				End If
             Else
                 If Not strWari = Nothing Then
@@ -467,9 +467,9 @@ Partial Friend Class frmOrderChange_t
                     If Strings.Right(strWari, 1) = "%" Then
                         sngPar = Mid(strWari, 2, Len(strWari) - 2) / 100
                         If ShopData.TaxView = 0 Then
-                            tempWari = -1 * System.Math.Floor(CSng(tempSyo + tempTax) * sngPar)
+                            tempWari = -1 * System.Math.Floor((tempSyo + tempTax) * sngPar)
                         Else
-                            tempWari = -1 * System.Math.Floor(CSng(tempSyo) * sngPar)
+                            tempWari = -1 * System.Math.Floor(tempSyo * sngPar)
                         End If
                     Else
                         ' Any other non-empty label text is taken as a fixed negative yen amount.
