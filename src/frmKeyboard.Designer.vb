@@ -935,7 +935,7 @@ Partial Class frmKeyboard
         Me._cmd50_222.Size = New System.Drawing.Size(50, 50)
         Me._cmd50_222.TabIndex = 86
         Me._cmd50_222.Tag = "222"
-        Me._cmd50_222.Text = "゛"
+        Me._cmd50_222.Text = "ﾞ"
         Me._cmd50_222.UseVisualStyleBackColor = False
         '
         '_cmd50_223
@@ -950,7 +950,7 @@ Partial Class frmKeyboard
         Me._cmd50_223.Size = New System.Drawing.Size(50, 50)
         Me._cmd50_223.TabIndex = 85
         Me._cmd50_223.Tag = "223"
-        Me._cmd50_223.Text = "゜"
+        Me._cmd50_223.Text = "ﾟ"
         Me._cmd50_223.UseVisualStyleBackColor = False
         '
         '_cmd50_166

@@ -930,7 +930,7 @@ Partial Class frmOrder50_t
 		Me._cmd50_222.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me._cmd50_222.Size = New System.Drawing.Size(36, 36)
 		Me._cmd50_222.TabIndex = 16
-		Me._cmd50_222.Text = "゛"
+		Me._cmd50_222.Text = "ﾞ"
 		Me._cmd50_222.UseVisualStyleBackColor = False
 		'
 		'_cmd50_223
@@ -944,7 +944,7 @@ Partial Class frmOrder50_t
 		Me._cmd50_223.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me._cmd50_223.Size = New System.Drawing.Size(36, 36)
 		Me._cmd50_223.TabIndex = 15
-		Me._cmd50_223.Text = "゜"
+		Me._cmd50_223.Text = "ﾟ"
 		Me._cmd50_223.UseVisualStyleBackColor = False
 		'
 		'_cmd50_166
