@@ -79,7 +79,8 @@ Partial Friend Class frmOrder
                 End If
             End If
 Wari_OK:
-            curMizu = curSho + curWari
+            ' frmWariPo が _lblPoi_0 に入れたポイント割引 (円、マイナス) も税の前に引く
+            curMizu = curSho + curWari + Val(_lblPoi_0.Text)
             If ShopData.TaxView = 0 Then
                 ' Mode 0 adds tax on top, truncated: 1,000 at 8% gives 80 and 1,080. Other modes
                 ' treat prices as tax-included and only extract the tax.
@@ -110,7 +111,7 @@ Wari_OK:
                 _lblKei_2.Text = "税："
             Else
                 lblTax.Text = Format(curTax, "(\\#,0)")   '消費税
-                curTen = CDec(curSho + curWari - lngTax)
+                curTen = CDec(curMizu - lngTax)
                 _lblKei_2.Text = "（税）："
             End If
             lblTotal.Text = Format(curTen, "\\#,0")   '合計

@@ -419,6 +419,7 @@ Partial Friend Class frmOrderChange_t
 		Dim tempKei As Decimal
 		Dim tempHasu As Decimal
 		Dim tempKin As Decimal
+		Dim tempPoi As Decimal
 
 		Dim intI As Short
 		Dim sngPar As Decimal
@@ -479,6 +480,7 @@ Partial Friend Class frmOrderChange_t
             End If
 
             If Me._lblPoi_0.Text <> Nothing And ShopData.S_P_Use = "1" Then
+                tempPoi = CDec(Me._lblPoi_0.Text)
             End If
 
             ' With HASU 1, discounts smaller than 10 yen are dropped. With HASU 2, those smaller
@@ -495,10 +497,10 @@ Partial Friend Class frmOrderChange_t
                 End If
             End If
             If blnHasuApply Then
-                tempKin = tempSyo
+                tempKin = tempSyo + tempPoi
                 tempWari = 0
             Else
-                tempKin = tempSyo + tempWari
+                tempKin = tempSyo + tempWari + tempPoi
             End If
             ' With tax added on top, 1,800 at 8% gives Int(144) tax and 1,944 in total. Otherwise
             ' the amount already includes tax, and 1,944 at 8% gives 144 as the tax portion.
@@ -525,7 +527,7 @@ Partial Friend Class frmOrderChange_t
                 Me._lblKei_2.Text = "税："
             Else
                 Me.lblTax.Text = Format(tempTax, "(\\#,0)")
-				tempKei = tempSyo + tempWari - tempHasu
+				tempKei = tempKin - tempHasu
                 Me._lblKei_2.Text = "（税）："
             End If
             Me.lblTotal.Text = Format(tempKei, "\\#,0")

@@ -74,7 +74,10 @@ Public Class OrderChangeTests
              Dim f As frmOrderChange_t = Open(100, -200)
              Assert.Equal("-20P", f._lblPoi_1.Text)
              f._cmdMai_1.PerformClick()
+             Assert.Equal("\1,430", f.lblTotal.Text)   ' (1,500 - 200) + 税 130
+             f.chkKake.Checked = True
              f.cmdGo.PerformClick()
+             Assert.Equal(1430D, CDec(Row("Kake", "Money")))
              ' 1,500円で 15P: 100 - 10 + 15 (使った 20P はそのまま)
              Assert.Equal(105, CInt(DbFixture.Scalar("select Poi from Cust where ID = 9701")))
              Assert.Equal(-200, CInt(Row("Sales", "WariPo")))

@@ -5,6 +5,7 @@ Public Class OrderTests
         DbFixture.Reset()
         DbFixture.Exec("delete from Menu where ItemNo in ('9901','9902','9903')")
         DbFixture.Exec("delete from Sales where Day = '" & Today.ToString("yyyyMMdd") & "'")
+        DbFixture.Exec("delete from Kake where Day = '" & Today.ToString("yyyyMMdd") & "'")
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','から揚げ弁当',455,'ｶﾗｱｹﾞ','9901')")
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','のり弁当',380,'ﾉﾘﾍﾞﾝ','9902')")
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','幕の内弁当',900,'ﾏｸﾉｳﾁ','9903')")
@@ -102,10 +103,13 @@ Public Class OrderTests
              Forms.frmWariPo.cmdOK.PerformClick()
              Assert.Equal("-200", Forms.frmOrder._lblPoi_0.Text)
              Assert.Equal("-20P", Forms.frmOrder._lblPoi_1.Text)
+             Assert.Equal("\700", Forms.frmOrder.lblTotal.Text)   ' 900 - 200 (内税)
 
              Forms.frmOrder.chkPoi.Checked = True
+             Forms.frmOrder.chkKake.Checked = True
              Forms.frmOrder.btnGo.PerformClick()
              Assert.Equal(-200, CInt(Sales("WariPo")))
+             Assert.Equal(700D, CDec(DbFixture.Scalar("select Money from Kake where Day='" & Today.ToString("yyyyMMdd") & "' and SKey=" & CStr(Sales("SKey")))))
              Assert.True(CBool(Sales("Poi")))
              ' 35 - 20 (使用) + 8 (税抜き 819 円の分)
              Assert.Equal(23, CInt(DbFixture.Scalar("select Poi from Cust where ID = 9101")))
