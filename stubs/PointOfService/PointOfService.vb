@@ -11,33 +11,23 @@ Namespace Microsoft.PointOfService
     Public Enum PowerReporting
         None
         Standard
-        Advanced
     End Enum
 
     Public Enum PowerNotification
-        Disabled
         Enabled
     End Enum
 
     Public Enum DisplayMarqueeFormat
         Walk
-        Place
     End Enum
 
     Public Enum DisplayMarqueeType
-        None
-        Up
-        Down
         Left
-        Right
         Init
     End Enum
 
     Public Enum DisplayTextMode
         Normal
-        Blink
-        Reverse
-        BlinkReverse
     End Enum
 
     Public Class PosControlException

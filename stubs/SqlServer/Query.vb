@@ -47,7 +47,6 @@ Public Class Query
         verb = Lw(0)
         FindTables()
         Functions()
-        Top()
         Concat()
         Comparisons()
         Assignments()
@@ -184,56 +183,29 @@ Public Class Query
             If t(i).Kd = "w" AndAlso Not t(i).Quoted AndAlso IsO(i + 1, "(") Then
                 Dim name = Lw(i)
                 Select Case name
-                    Case "left", "right", "len", "getdate" : t(i).T = "tsql_" & name
-                    Case "isnull" : t(i).T = "ifnull"
-                    Case "substring" : t(i).T = "substr"
-                    Case "scope_identity" : t(i).T = "last_insert_rowid"
-                    Case "datepart", "dateadd", "datediff"
+                    Case "left", "right" : t(i).T = "tsql_" & name
+                    Case "datepart"
                         t(i).T = "tsql_" & name
                         If Lw(i + 2) <> "" Then t(i + 2) = S(Lw(i + 2))
-                    Case "year", "month", "day"
-                        t(i).T = "tsql_datepart"
-                        t.InsertRange(i + 2, {S(name), O(",")})
-                    Case "cast", "convert"
-                        ' CAST(x AS type) and CONVERT(type, x[, style]) become tsql_conv(x, 'type')
+                    Case "cast"
+                        ' CAST(x AS type) becomes tsql_conv(x, 'type')
                         Dim e = CloseOf(i + 1)
-                        Dim args = Items(i + 2, e)
-                        Dim a As Integer = -1, typ As Integer
-                        If name = "cast" Then
-                            For j = i + 2 To e - 1
-                                If IsW(j, "as") Then a = j
-                            Next
-                            typ = a + 1
-                        Else
-                            typ = i + 2
-                        End If
+                        Dim a As Integer = -1
+                        For j = i + 2 To e - 1
+                            If IsW(j, "as") Then a = j
+                        Next
+                        Dim typ = a + 1
                         Dim tn = Lw(typ) & If(IsO(typ + 1, "("), "(" & t(typ + 2).T & ")", "")
-                        Dim value = If(name = "cast", t.GetRange(i + 2, a - i - 2), t.GetRange(args(1)(0), args(1)(1) - args(1)(0)))
+                        Dim value = t.GetRange(i + 2, a - i - 2)
                         t.RemoveRange(i, e - i + 1)
                         value.Insert(0, O("("))
                         value.Insert(0, W("tsql_conv"))
                         value.AddRange({O(","), S(tn), O(")")})
                         t.InsertRange(i, value)
                 End Select
-            ElseIf t(i).Kd = "p" AndAlso t(i).T.ToLower() = "@@identity" Then
-                t(i) = W("last_insert_rowid")
-                t.InsertRange(i + 1, {O("("), O(")")})
             End If
             i += 1
         End While
-    End Sub
-
-    Private Sub Top()
-        Dim i = If(IsW(1, "distinct"), 2, 1)
-        If verb <> "select" OrElse Not IsW(i, "top") Then Return
-        Dim n As String
-        If IsO(i + 1, "(") Then
-            n = t(i + 2).T : t.RemoveRange(i, 4)
-        Else
-            n = t(i + 1).T : t.RemoveRange(i, 2)
-        End If
-        t.Add(W("LIMIT"))
-        t.Add(New Tok("n", n))
     End Sub
 
     ' + joins strings when either side is a string (and the other is no number), else it adds.
@@ -281,12 +253,12 @@ Public Class Query
 
     Private Function ClassFunc(i As Integer) As String
         Select Case Lw(i)
-            Case "tsql_left", "tsql_right", "substr", "ltrim", "rtrim", "upper", "lower", "replace" : Return "s"
-            Case "tsql_len", "tsql_datepart", "tsql_datediff", "count", "abs", "floor", "round", "last_insert_rowid" : Return "n"
+            Case "tsql_left", "tsql_right" : Return "s"
+            Case "tsql_datepart", "count" : Return "n"
             Case "tsql_conv"
                 Dim kind = KindOf(Unq(t(CloseOf(i + 1) - 1).T))
                 Return If(kind = K.Str, "s", If(kind = K.DateTime, "", "n"))
-            Case "max", "min", "sum", "ifnull", "coalesce" : Return ClassRight(i + 2)
+            Case "max", "min" : Return ClassRight(i + 2)
         End Select
         Return ""
     End Function
@@ -450,12 +422,11 @@ Public Class Query
                     Dim name = rd.GetName(i), expr = False
                     types(i) = TypeOfDecl(If(rd.GetDataTypeName(i), ""))
                     If types(i) Is Nothing Then
-                        ' an expression: unnamed unless aliased; max/min/sum of a column keep its type
+                        ' an expression: unnamed unless aliased; max/min of a column keep its type
                         expr = Not aliases.Contains(name)
-                        Dim m = Regex.Match(name, "^(max|min|sum)\s*\(\s*(?:(\w+)\s*\.\s*)?""?(\w+)""?\s*\)$", RegexOptions.IgnoreCase)
+                        Dim m = Regex.Match(name, "^(max|min)\s*\(\s*(?:(\w+)\s*\.\s*)?""?(\w+)""?\s*\)$", RegexOptions.IgnoreCase)
                         If m.Success Then
                             types(i) = ColType(If(m.Groups(2).Success, m.Groups(2).Value, Nothing), m.Groups(3).Value)
-                            If m.Groups(1).Value.ToLower() = "sum" AndAlso types(i) IsNot Nothing AndAlso KindOf(types(i)) < K.BigInt Then types(i) = "int"
                         ElseIf Regex.IsMatch(name, "^count\s*\(", RegexOptions.IgnoreCase) Then
                             types(i) = "int"
                         End If
@@ -491,9 +462,7 @@ Public Class Query
             Dim v = row(i), tv As String
             If v Is DBNull.Value Then Continue For
             If TypeOf v Is Long Then
-                tv = If(CLng(v) >= Integer.MinValue AndAlso CLng(v) <= Integer.MaxValue, "int", "bigint")
-            ElseIf TypeOf v Is Double Then
-                tv = "float"
+                tv = "int"
             ElseIf TypeOf v Is String AndAlso Regex.IsMatch(CStr(v), "^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$") Then
                 tv = "datetime"
             Else
@@ -501,8 +470,6 @@ Public Class Query
             End If
             If typ Is Nothing OrElse typ = tv Then
                 typ = tv
-            ElseIf "int bigint float".Contains(typ) AndAlso "int bigint float".Contains(tv) Then
-                typ = If(typ = "float" OrElse tv = "float", "float", "bigint")
             Else
                 typ = "nvarchar"
             End If

@@ -4,12 +4,9 @@
 Public Enum K
     Int
     SmallInt
-    TinyInt
-    BigInt
     Bit
     Money
     Real
-    Float
     DateTime
     Str
 End Enum
@@ -47,8 +44,7 @@ Module Store
     Private Const RO As RegexOptions = RegexOptions.IgnoreCase Or RegexOptions.Singleline
 
     Sub Init()
-        For Each f In {GetType(CollTsql), GetType(FnLeft), GetType(FnRight), GetType(FnLen), GetType(FnGetDate),
-                       GetType(FnDatePart), GetType(FnDateAdd), GetType(FnDateDiff), GetType(FnConv)}
+        For Each f In {GetType(CollTsql), GetType(FnLeft), GetType(FnRight), GetType(FnDatePart), GetType(FnConv)}
             SqliteFunction.RegisterFunction(f)
         Next
         If FileOf("deli") Is Nothing Then File.Create(Path.Combine(DataDir, "deli.db")).Close()
@@ -278,15 +274,12 @@ Module Store
 
     Function KindOf(typ As String) As K
         Select Case Regex.Replace(If(typ, ""), "\(.*$", "").Trim().ToLower()
-            Case "int", "integer" : Return K.Int
+            Case "int" : Return K.Int
             Case "smallint" : Return K.SmallInt
-            Case "tinyint" : Return K.TinyInt
-            Case "bigint" : Return K.BigInt
             Case "bit" : Return K.Bit
-            Case "money", "smallmoney", "decimal", "numeric" : Return K.Money
+            Case "money", "smallmoney" : Return K.Money
             Case "real" : Return K.Real
-            Case "float" : Return K.Float
-            Case "datetime", "smalldatetime", "date", "datetime2" : Return K.DateTime
+            Case "datetime" : Return K.DateTime
         End Select
         Return K.Str
     End Function
@@ -335,7 +328,7 @@ Module Store
         Return New DateTime(1900, 1, 1).AddDays(Convert.ToDouble(v, Inv)) ' a number: days after 1900-01-01
     End Function
 
-    ' Converts a value to what a column (or CAST/CONVERT) of the given T-SQL type holds in SQLite.
+    ' Converts a value to what a column (or CAST) of the given T-SQL type holds in SQLite.
     Function ConvertTo(v As Object, typ As String) As Object
         If v Is Nothing OrElse v Is DBNull.Value Then Return DBNull.Value
         Dim kind = KindOf(typ)
@@ -365,7 +358,7 @@ Module Store
                 Return CDate(ToDate(v)).ToString(DtFmt, Inv)
             Case K.Bit
                 Return If(Convert.ToDouble(v, Inv) <> 0, 1L, 0L)
-            Case K.Money, K.Real, K.Float
+            Case K.Money, K.Real
                 If TypeOf v Is DateTime Then v = (CDate(v) - New DateTime(1900, 1, 1)).TotalDays
                 Return Convert.ToDouble(v, Inv)
         End Select
@@ -386,12 +379,9 @@ Module Store
                 Case K.Bit : Return CLng(ConvertTo(v, "bit")) <> 0
                 Case K.Money : Return Decimal.Round(CDec(ConvertTo(v, "money")), 4)
                 Case K.Real : Return CSng(ConvertTo(v, "real"))
-                Case K.Float : Return CDbl(ConvertTo(v, "float"))
                 Case K.Int : Return CInt(ConvertTo(v, "int"))
-                Case K.SmallInt : Return CShort(ConvertTo(v, "smallint"))
-                Case K.TinyInt : Return CByte(ConvertTo(v, "tinyint"))
             End Select
-            Return CLng(ConvertTo(v, "bigint"))
+            Return CShort(ConvertTo(v, "smallint"))
         Catch ex As Exception
             Return DBNull.Value
         End Try
@@ -409,16 +399,8 @@ Module Store
 
     Function DatePart(part As String, d As DateTime) As Long
         Select Case part.ToLower()
-            Case "yy", "yyyy", "year" : Return d.Year
-            Case "qq", "q", "quarter" : Return (d.Month + 2) \ 3
-            Case "mm", "m", "month" : Return d.Month
-            Case "dy", "y", "dayofyear" : Return d.DayOfYear
-            Case "dd", "d", "day" : Return d.Day
-            Case "dw", "weekday" : Return d.DayOfWeek + 1
-            Case "hh", "hour" : Return d.Hour
-            Case "mi", "n", "minute" : Return d.Minute
-            Case "ss", "s", "second" : Return d.Second
-            Case "ms", "millisecond" : Return d.Millisecond
+            Case "yy" : Return d.Year
+            Case "mm" : Return d.Month
         End Select
         Throw New TsqlError(155, "'" & part & "' is not a recognized datepart option.")
     End Function
@@ -469,22 +451,6 @@ Public Class FnRight
     End Function
 End Class
 
-<SqliteFunction(Name:="tsql_len", Arguments:=1, FuncType:=FunctionType.Scalar)>
-Public Class FnLen
-    Inherits Fn
-    Protected Overrides Function Calc(a As Object()) As Object
-        Return CLng(CStr(ConvertTo(a(0), "varchar")).TrimEnd(" "c).Length)
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_getdate", Arguments:=0, FuncType:=FunctionType.Scalar)>
-Public Class FnGetDate
-    Inherits Fn
-    Protected Overrides Function Calc(a As Object()) As Object
-        Return Now.ToString(DtFmt, Inv)
-    End Function
-End Class
-
 <SqliteFunction(Name:="tsql_datepart", Arguments:=2, FuncType:=FunctionType.Scalar)>
 Public Class FnDatePart
     Inherits Fn
@@ -493,43 +459,7 @@ Public Class FnDatePart
     End Function
 End Class
 
-<SqliteFunction(Name:="tsql_dateadd", Arguments:=3, FuncType:=FunctionType.Scalar)>
-Public Class FnDateAdd
-    Inherits Fn
-    Protected Overrides Function Calc(a As Object()) As Object
-        Dim d = CDate(ToDate(a(2))), n = Convert.ToInt32(a(1))
-        Select Case CStr(a(0)).ToLower()
-            Case "yy", "yyyy", "year" : d = d.AddYears(n)
-            Case "qq", "q", "quarter" : d = d.AddMonths(3 * n)
-            Case "mm", "m", "month" : d = d.AddMonths(n)
-            Case "hh", "hour" : d = d.AddHours(n)
-            Case "mi", "n", "minute" : d = d.AddMinutes(n)
-            Case "ss", "s", "second" : d = d.AddSeconds(n)
-            Case "ms", "millisecond" : d = d.AddMilliseconds(n)
-            Case Else : d = d.AddDays(n)
-        End Select
-        Return d.ToString(DtFmt, Inv)
-    End Function
-End Class
-
-<SqliteFunction(Name:="tsql_datediff", Arguments:=3, FuncType:=FunctionType.Scalar)>
-Public Class FnDateDiff
-    Inherits Fn
-    Protected Overrides Function Calc(a As Object()) As Object
-        ' counts the boundaries crossed, as SQL Server does
-        Dim d1 = CDate(ToDate(a(1))), d2 = CDate(ToDate(a(2)))
-        Select Case CStr(a(0)).ToLower()
-            Case "yy", "yyyy", "year" : Return CLng(d2.Year - d1.Year)
-            Case "mm", "m", "month" : Return CLng((d2.Year - d1.Year) * 12 + d2.Month - d1.Month)
-            Case "hh", "hour" : Return CLng((d2.Ticks \ TimeSpan.TicksPerHour) - (d1.Ticks \ TimeSpan.TicksPerHour))
-            Case "mi", "n", "minute" : Return CLng((d2.Ticks \ TimeSpan.TicksPerMinute) - (d1.Ticks \ TimeSpan.TicksPerMinute))
-            Case "ss", "s", "second" : Return CLng((d2.Ticks \ TimeSpan.TicksPerSecond) - (d1.Ticks \ TimeSpan.TicksPerSecond))
-        End Select
-        Return CLng((d2.Date - d1.Date).TotalDays)
-    End Function
-End Class
-
-' tsql_conv(value, 'type'): CAST/CONVERT, and values written to or compared with typed columns.
+' tsql_conv(value, 'type'): CAST, and values written to or compared with typed columns.
 <SqliteFunction(Name:="tsql_conv", Arguments:=2, FuncType:=FunctionType.Scalar)>
 Public Class FnConv
     Inherits Fn

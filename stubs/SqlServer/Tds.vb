@@ -190,37 +190,20 @@ Public Class Session
     ' One parameter's TYPE_INFO and value.
     Private Function ReadValue(m As Byte(), ByRef p As Integer) As Object
         Dim t = m(p) : p += 1
-        Dim fixedLen = FixedLength(t)
-        If fixedLen > 0 Then
-            p += fixedLen
-            Return Fixed(NullableOf(t), fixedLen, m, p - fixedLen)
-        End If
         Dim l As Integer
         Select Case t
-            Case &H26, &H68, &H6D, &H6E, &H6F ' INTN BITN FLTN MONEYN DATETIMN
+            Case &H26, &H68, &H6D, &H6F ' INTN BITN FLTN DATETIMN
                 l = m(p + 1) : p += 2 + l
                 Return If(l = 0, DBNull.Value, Fixed(t, l, m, p - l))
-            Case &H6A, &H6C ' DECIMALN NUMERICN
+            Case &H6C ' NUMERICN
                 Dim scale = m(p + 2)
                 l = m(p + 3) : p += 4 + l
                 If l = 0 Then Return DBNull.Value
                 Dim b(11) As Byte
                 Buffer.BlockCopy(m, p - l + 1, b, 0, Math.Min(12, l - 1))
                 Return New Decimal(BitConverter.ToInt32(b, 0), BitConverter.ToInt32(b, 4), BitConverter.ToInt32(b, 8), m(p - l) = 0, scale)
-            Case &H2A, &H28 ' DATETIME2N DATEN
-                Dim scale = 7
-                If t = &H2A Then scale = m(p) : p += 1
-                l = m(p) : p += 1 + l
-                If l = 0 Then Return DBNull.Value
-                Dim q = p - l, time As Long = 0
-                For i = l - 4 To 0 Step -1
-                    time = time * 256 + m(q + i)
-                Next
-                Dim days = m(p - 3) + m(p - 2) * 256 + m(p - 1) * 65536
-                Return New DateTime(1, 1, 1).AddDays(days).AddTicks(If(t = &H28, 0, time * CLng(10 ^ (7 - scale))))
-            Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD ' NVARCHAR NCHAR VARCHAR CHAR VARBINARY BINARY
-                Dim maxLen = BitConverter.ToUInt16(m, p) : p += 2
-                If t <> &HA5 AndAlso t <> &HAD Then p += 5
+            Case &HE7 ' NVARCHAR
+                Dim maxLen = BitConverter.ToUInt16(m, p) : p += 7 ' and the collation
                 Dim data As Byte()
                 If maxLen = &HFFFF Then
                     data = ReadPlp(m, p)
@@ -231,50 +214,15 @@ Public Class Session
                     Buffer.BlockCopy(m, p, data, 0, l) : p += l
                 End If
                 If data Is Nothing Then Return DBNull.Value
-                If t = &HE7 OrElse t = &HEF Then Return Encoding.Unicode.GetString(data)
-                If t = &HA7 OrElse t = &HAF Then Return Encoding.GetEncoding(932).GetString(data)
-                Return data
-            Case &H63, &H23 ' NTEXT TEXT
-                p += 9
-                l = BitConverter.ToInt32(m, p) : p += 4
-                If l < 0 Then Return DBNull.Value
-                p += l
-                Return If(t = &H63, Encoding.Unicode, Encoding.GetEncoding(932)).GetString(m, p - l, l)
-            Case &H24 ' GUID
-                l = m(p + 1) : p += 2 + l
-                If l = 0 Then Return DBNull.Value
-                Return New Guid(m.Skip(p - l).Take(16).ToArray()).ToString()
+                Return Encoding.Unicode.GetString(data)
         End Select
         Throw New NotSupportedException("parameter type 0x" & Hex(t))
-    End Function
-
-    Private Shared Function FixedLength(t As Byte) As Integer
-        Select Case t
-            Case &H30, &H32 : Return 1
-            Case &H34 : Return 2
-            Case &H38, &H3A, &H3B, &H7A : Return 4
-            Case &H3C, &H3D, &H3E, &H7F : Return 8
-        End Select
-        Return 0
-    End Function
-
-    Private Shared Function NullableOf(t As Byte) As Byte
-        Select Case t
-            Case &H32 : Return &H68
-            Case &H3A, &H3D : Return &H6F
-            Case &H3B, &H3E : Return &H6D
-            Case &H3C, &H7A : Return &H6E
-        End Select
-        Return &H26
     End Function
 
     Private Shared Function Fixed(t As Byte, l As Integer, m As Byte(), p As Integer) As Object
         Select Case t
             Case &H68 : Return m(p) <> 0
             Case &H6D : Return If(l = 4, CObj(BitConverter.ToSingle(m, p)), BitConverter.ToDouble(m, p))
-            Case &H6E
-                If l = 4 Then Return BitConverter.ToInt32(m, p) / 10000D
-                Return ((CLng(BitConverter.ToInt32(m, p)) << 32) Or BitConverter.ToUInt32(m, p + 4)) / 10000D
             Case &H6F
                 If l = 4 Then Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(m, p)).AddMinutes(BitConverter.ToUInt16(m, p + 2))
                 Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(m, p)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(m, p + 4) * 10 / 3.0))
@@ -339,21 +287,16 @@ Public Class Session
         For Each c In cols
             w.Write(0) : w.Write(CUShort(1)) ' user type, nullable
             Select Case c.Kind
-                Case K.Int, K.SmallInt, K.TinyInt, K.BigInt : w.Write(CByte(&H26)) : w.Write(CByte(IntSize(c.Kind)))
+                Case K.Int, K.SmallInt : w.Write(CByte(&H26)) : w.Write(CByte(If(c.Kind = K.Int, 4, 2)))
                 Case K.Bit : w.Write(CByte(&H68)) : w.Write(CByte(1))
                 Case K.Money : w.Write(CByte(&H6E)) : w.Write(CByte(8))
                 Case K.Real : w.Write(CByte(&H6D)) : w.Write(CByte(4))
-                Case K.Float : w.Write(CByte(&H6D)) : w.Write(CByte(8))
                 Case K.DateTime : w.Write(CByte(&H6F)) : w.Write(CByte(8))
                 Case Else : w.Write(CByte(&HE7)) : w.Write(CUShort(If(c.Max, &HFFFF, 8000))) : w.Write(Collation)
             End Select
             BVar(c.Name)
         Next
     End Sub
-
-    Private Shared Function IntSize(kind As K) As Integer
-        Return If(kind = K.Int, 4, If(kind = K.SmallInt, 2, If(kind = K.TinyInt, 1, 8)))
-    End Function
 
     Private Sub WriteValue(c As Col, v As Object)
         If c.Kind = K.Str Then
@@ -375,11 +318,8 @@ Public Class Session
         Select Case c.Kind
             Case K.Int : w.Write(CByte(4)) : w.Write(CInt(v))
             Case K.SmallInt : w.Write(CByte(2)) : w.Write(CShort(v))
-            Case K.TinyInt : w.Write(CByte(1)) : w.Write(CByte(v))
-            Case K.BigInt : w.Write(CByte(8)) : w.Write(CLng(v))
             Case K.Bit : w.Write(CByte(1)) : w.Write(CByte(If(CBool(v), 1, 0)))
             Case K.Real : w.Write(CByte(4)) : w.Write(CSng(v))
-            Case K.Float : w.Write(CByte(8)) : w.Write(CDbl(v))
             Case K.Money
                 Dim n = CLng(Decimal.Round(CDec(v) * 10000D))
                 w.Write(CByte(8)) : w.Write(CInt(n >> 32)) : w.Write(CUInt(n And &HFFFFFFFFL))
