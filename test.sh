@@ -2,11 +2,12 @@
 # Builds the program, its stand-ins and the tests, and runs the tests under Mono (on $DISPLAY,
 # or on a new Xvfb display when none is set). Mono's registry (GetSetting/SaveSetting) goes to a
 # fresh home folder, so the tests leave the user's settings alone.
-set -eu
+set -eu -o pipefail
 cd "$(dirname "$0")"
 export LANG=ja_JP.UTF-8 MONO_IOMAP=all FONTCONFIG_FILE="$PWD/fonts.conf"
-dotnet build stubs/SqlServer/SqlServer.vbproj -v q -nologo | grep -E "error|rror\(s\)" || true
-dotnet build tests/Deliclient.Tests.vbproj -v q -nologo | grep -E "error|rror\(s\)" || true
+# pipefail: a failed build fails the script (grep only keeps the output short)
+dotnet build stubs/SqlServer/SqlServer.vbproj -v q -nologo | { grep -E "error|rror\(s\)" || true; }
+dotnet build tests/Deliclient.Tests.vbproj -v q -nologo | { grep -E "error|rror\(s\)" || true; }
 test -f tests/bin/Debug/net48/Deliclient.Tests.dll
 RUNNER="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 
