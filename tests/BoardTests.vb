@@ -1,4 +1,4 @@
-''' <summary>出前状況 (frmTop): 一覧の条件、進行状況入力 (frmTopSub)、注文の取消</summary>
+''' <summary>出前状況 (frmTop): 一覧 (Re_View)、注文の明細 (DetailView)、進行状況入力 (frmTopSub)、注文の取消</summary>
 <Collection("DB")>
 Public Class BoardTests
     Public Sub New(ByVal fx As DbFixture)
@@ -28,25 +28,43 @@ Public Class BoardTests
         CustomerData.GetData(931)
     End Sub
 
+    ''' <summary>一覧を作り直し (frmTop.Re_View)、その行の状態の欄 (注文 day & key の行が無ければ Nothing)。pick なら行を選ぶ</summary>
+    Private Shared Function Row(ByVal day As Date, ByVal key As Short, Optional ByVal pick As Boolean = False) As String
+        Forms.frmTop.Re_View()
+        With Forms.frmTop.dgvMain
+            For i As Integer = 0 To .Rows.Count - 1
+                If CStr(.Item(0, i).Value) = Format(day, "yyyyMMdd") & key Then
+                    If pick Then .CurrentCell = .Item(3, i)
+                    Return CStr(.Item(3, i).Value)
+                End If
+            Next
+        End With
+        Return Nothing
+    End Function
+
     <Fact>
     Public Sub List_OpenAndTodaysFinished_NotOlderFinished()
         OnUi(Sub()
              AddOrder(931, 1, Now.AddDays(-2))
              AddOrder(932, 0, Now)
              AddOrder(933, 0, Now.AddDays(-2))
-             ' frmTop.Re_View の条件
-             Dim keys As New List(Of String)
-             Dim strWk As String = "select Cust.Num , *  from Sales LEFT OUTER JOIN Cust ON Sales.ID=Cust.ID " &
-                                   " where (Sales.Status > 0)or(" & GetEiTimeSQL() & ")"
-             sqlCom.CommandText = strWk
-             pRS = sqlCom.ExecuteReader
-             Do While pRS.Read
-                 keys.Add(pRS("Day") & CStr(pRS("SKey")))
-             Loop
-             pRS.Close()
-             Assert.Contains(Format(Now.AddDays(-2), "yyyyMMdd") & "931", keys)
-             Assert.Contains(Format(Now, "yyyyMMdd") & "932", keys)
-             Assert.DoesNotContain(Format(Now.AddDays(-2), "yyyyMMdd") & "933", keys)
+             Assert.Equal("1:受付-掛売", Row(Now.AddDays(-2), 931))
+             Assert.Equal("4:完了-掛売", Row(Now, 932))
+             Assert.Null(Row(Now.AddDays(-2), 933))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Detail_ItemsDiscountTotalAndCustomer()
+        OnUi(Sub()
+             AddOrder(937, 2, Now)
+             Row(Now, 937, True)
+             With Forms.frmTop
+                 Assert.Equal({"弁当", "ポイント割引"}, .lsvOrder.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray())
+                 Assert.Equal("\995", .lblTotal.Text)
+                 Assert.Equal("板橋", .lblName.Text)
+                 Assert.Equal("0311110931", .lblTel.Text)
+             End With
              End Sub)
     End Sub
 
@@ -92,13 +110,11 @@ Public Class BoardTests
              ShopData.S_Point_Back = 1 : ShopData.S_En_back = 1
              AddOrder(936, 1, Now)
              DbFixture.Exec("insert into Kake(Day,SKey,Money) values('" & SalesData.Day & "',936,995)")
-             ' frmTop.btnDel_Click の「はい」の後
-             Point_Wari_Clear()
-             Point_Del()
-             SalesData.DelData(SalesData.Day, "936")
-             SalesDel()
-             Dim w As String = " where Day='" & SalesData.Day & "' and SKey=936"
-             Assert.Equal(0, CInt(DbFixture.Scalar("select count(*) from Sales" & w)))
+             ' 取消のボタンで確かめて「はい」
+             Row(Now, 936, True)
+             Assert.Contains("「板橋」様の注文を取り消しますか？", Answer(AddressOf Forms.frmTop.btnDel.PerformClick))
+             Dim w As String = " where Day='" & Format(Now, "yyyyMMdd") & "' and SKey=936"
+             Assert.Null(Row(Now, 936))
              Assert.Equal(0, CInt(DbFixture.Scalar("select count(*) from Kake" & w)))
              ' 50 + 使った 5 - 付いた 10
              Assert.Equal(45, CInt(DbFixture.Scalar("select Poi from Cust where ID=931")))

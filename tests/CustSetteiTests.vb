@@ -1,4 +1,4 @@
-''' <summary>顧客情報 (frmCust) と詳細設定 (frmSettei)</summary>
+''' <summary>顧客情報 (frmCust: 保存、履歴、DM、画像、ポイント変更) と詳細設定 (frmSettei)</summary>
 <Collection("DB")>
 Public Class CustSetteiTests
     Private Shared ReadOnly Forms As Deliclient.My.MyProject.MyForms = Deliclient.My.MyProject.Forms
@@ -96,6 +96,38 @@ Public Class CustSetteiTests
                  Assert.Equal("夏", f.dgvDM.Item(2, 0).Value)
                  Assert.Equal("メール送信", f.dgvDM.Item(3, 0).Value)
                  Assert.Equal("郵送", f.dgvDM.Item(3, 1).Value)
+             Finally
+                 f.Dispose()
+             End Try
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cust_PictureFolderShowDelete()
+        OnUi(Sub()
+             NewCust(905, "0311110905")
+             Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "deli-pic-" & Process.GetCurrentProcess().Id)
+             Dim file As String = IO.Path.Combine(dir, "00000905.bmp")
+             Dim f As frmCust = OpenCust(905)
+             Try
+                 ' 画像タブの「設定」で保存先フォルダを決めると、フォルダができる
+                 f.sstMain.SelectedIndex = 3
+                 Answer(AddressOf f.btnSet.PerformClick, Sub(d)
+                                                             CType(d, frmCustPicSet).txtPath.Text = dir
+                                                             CType(d, frmCustPicSet).cmdOk.PerformClick()
+                                                         End Sub)
+                 Assert.True(IO.Directory.Exists(dir))
+                 ' そのフォルダの顧客番号の画像をタブに出す
+                 Using b As New Bitmap(30, 20)
+                     b.Save(file, Imaging.ImageFormat.Bmp)
+                 End Using
+                 f.sstMain.SelectedIndex = 0
+                 f.sstMain.SelectedIndex = 3
+                 Assert.Equal(New Size(30, 20), f.picDraw.Image.Size)
+                 ' 削除して保存するとファイルも消える
+                 f.btnDel.PerformClick()
+                 f._cmdOk_1.PerformClick()
+                 Assert.False(IO.File.Exists(file))
              Finally
                  f.Dispose()
              End Try

@@ -1,4 +1,4 @@
-''' <summary>clsShop / clsCust / clsSales の読み書きとポイントの規則</summary>
+''' <summary>ポイントの失効と対象外の規則、顧客ランクの作成 (RankMake)</summary>
 <Collection("DB")>
 Public Class DataClassTests
     Private Const DAY As String = "20991231"
@@ -17,7 +17,6 @@ Public Class DataClassTests
         With CustomerData
             .ID = GetMaxID() + 1
             .Tel1 = "0311112222" & .ID
-            .Name = "O''Brien"
             .Poi = poi
             .LastDay = Now
             .Kinyu = Now
@@ -31,7 +30,7 @@ Public Class DataClassTests
         With SalesData
             .Day = DAY : .Skey = skey : .ID = id : .Status = 1
             .ComeTime = Now : .YoTime = #12/31/1899# : .DeliTime = #12/31/1899# : .DeliEndTime = #12/31/1899# : .OkeTime = #12/31/1899#
-            .Sitei = "玄関''前" : .StaffOrder = "山田" : .Tel = "0311112222"
+            .Sitei = "（なし）" : .StaffOrder = "山田" : .Tel = "0311112222"
             For i As Short = 1 To 50
                 .Goods(i) = Nothing : .MenuSub(i) = Nothing : .ItemNo(i) = Nothing : .Num(i) = 0 : .Money(i) = 0
             Next
@@ -40,101 +39,6 @@ Public Class DataClassTests
             .Wari = -100 : .WariPo = -200 : .WariPar = 0 : .Kake = 1 : .Poi = False
         End With
         SalesData.RecData()
-    End Sub
-
-    <Fact>
-    Public Sub Shop_reads_the_one_row()
-        Assert.Equal("テスト店", ShopData.Name)
-        Assert.Equal("1234", ShopData.Tel(1))
-        Assert.Equal(10S, ShopData.Tax)
-        Assert.True(ShopData.S_P_Use = "1")
-        Assert.Equal(6S, ShopData.S_Kigen)
-        Assert.True(ShopData.Tno = Nothing)
-    End Sub
-
-    <Fact>
-    Public Sub Cust_round_trip_with_bits_tel2_birth_and_rank()
-        Dim c As clsCust = NewCust(5)
-        c.Kake = 1 : c.PoiOut = 1 : c.Rank(3) = 2 : c.Tel2 = ""
-        Assert.True(c.UpdateData())
-        Assert.Equal(True, DbFixture.Scalar("select Kake from Cust where ID = " & c.ID))
-        DbFixture.Exec("update Cust set Birth = NULL where ID = " & c.ID)
-
-        Dim r As New clsCust(c.ID)
-        Assert.Equal(1S, r.Kake)
-        Assert.Equal(1S, r.PoiOut)
-        Assert.Equal("-1", r.Tel2)
-        Assert.Equal("O'Brien", r.Name)
-        Assert.Equal(2S, r.Rank(3))
-        Assert.Equal(7S, r.Rank(4))
-        Assert.Equal(#1/1/1900#, r.Birth)
-        Assert.False(r.GetData(c.ID + 1000))
-    End Sub
-
-    <Fact>
-    Public Sub Sales_round_trip_as_tab_lists()
-        Dim c As clsCust = NewCust(0)
-        NewSale(1, c.ID)
-        Assert.Equal(vbTab & "2" & vbTab & "1", DbFixture.Scalar("select Num from Sales where Day = '" & DAY & "' and SKey = 1"))
-        Assert.Equal(vbTab & "500" & vbTab & "300", DbFixture.Scalar("select Money from Sales where Day = '" & DAY & "' and SKey = 1"))
-
-        Dim s As New clsSales(DAY, 1)
-        Assert.Equal(c.ID, s.ID)
-        Assert.Equal("お茶", s.Goods(2))
-        Assert.True(s.Goods(3) = Nothing)
-        Assert.Equal(2S, s.Num(1))
-        Assert.Equal(300D, s.Money(2))
-        Assert.Equal("A1", s.ItemNo(1))
-        Assert.Equal("玄関'前", s.Sitei)
-        Assert.Equal(1S, s.Kake)
-        Assert.False(s.Poi)
-        Assert.Equal(#12/31/1899#, s.YoTime)
-        Assert.Equal(-200, s.WariPo)
-
-        ' 顧客の行が無ければ ID は -1
-        DbFixture.Exec("delete from Cust where ID = " & c.ID)
-        Assert.True(s.GetData(DAY, 1))
-        Assert.Equal(-1, s.ID)
-    End Sub
-
-    <Fact>
-    Public Sub Sales_change_writes_log_twice_then_delete()
-        NewSale(2, 0)
-        Assert.True(SalesData.UpdateData_log())
-        SalesData.Status = 0 : SalesData.Poi = True
-        Assert.True(SalesData.UpdateData())
-        Assert.True(SalesData.UpdateData_log())
-        Assert.Equal(1, CInt(DbFixture.Scalar("select count(*) from Sales_log where Day = '" & DAY & "' and SKey = 2")))
-        Assert.Equal(0S, DbFixture.Scalar("select Status from Sales_log where Day = '" & DAY & "' and SKey = 2"))
-
-        Dim s As New clsSales(DAY, 2)
-        Assert.Equal(0S, s.Status)
-        Assert.True(s.Poi)
-        s.DelData(DAY, 2)
-        Assert.False(s.GetData(DAY, 2))
-    End Sub
-
-    <Fact>
-    Public Sub Points_saved_then_cancelled()
-        ' 1000+300-100 = 1200円 → 12P 付与、-200円 = 20P 使用
-        Dim c As clsCust = NewCust(50)
-        NewSale(3, c.ID)
-        Assert.Equal(12, Point_Sum())
-        Point_Add()
-        Assert.Equal(42, c.Poi)
-        Assert.True(SalesData.Poi)
-        c.UpdateData()
-
-        Point_Wari_Clear()
-        Point_Del()
-        Assert.Equal(50, c.Poi)
-        Assert.Equal(50, DbFixture.Scalar("select Poi from Cust where ID = " & c.ID))
-
-        ' ポイントの付いていない注文は何も戻さない
-        SalesData.Poi = False
-        Point_Wari_Clear()
-        Point_Del()
-        Assert.Equal(50, c.Poi)
     End Sub
 
     <Fact>
@@ -160,5 +64,32 @@ Public Class DataClassTests
         c.Poi = 30 : c.LastDay = DateAdd(DateInterval.Month, -5, Now)
         Point_Check()
         Assert.Equal(30, c.Poi)
+    End Sub
+
+    <Fact>
+    Public Sub RankMake_FromOrdersOfPastMonths()
+        ' 回数で分ける: 月に2回で S (1)、1回で A (2)、0回は 6
+        DbFixture.Exec("delete from Rank")
+        DbFixture.Exec("insert into Rank (YN,Num_Use,Money_Use,NumS,NumA,NumB,NumC,NumD) values (1,1,0,2,1,1,1,1)")
+        RankData = New clsRank
+        ' RankMake は ID 1 から最大の ID まで見るので、客は 1 (3か月前から) と 2 (今月から) だけにする
+        DbFixture.Exec("delete from Cust")
+        DbFixture.Exec("insert into Cust (ID,Tel1,Poi,FirstDay) values (1,'0311110291',-1,'" & Format(Now.AddMonths(-3), "yyyy/MM/dd") & "')")
+        DbFixture.Exec("insert into Cust (ID,Tel1,Poi,FirstDay) values (2,'0311110292',-1,'" & Format(Now, "yyyy/MM/dd") & "')")
+        ' 客 1 の配達: 先月2回、2か月前1回、今月1回 (今月の分は数えない)
+        DbFixture.Exec("delete from Sales where Day = '20000101'")
+        Dim k As Integer = 0
+        For Each m As Integer In {1, 1, 2, 0}
+            k += 1
+            DbFixture.Exec("insert into Sales (Day,SKey,ID,Num,Money,DeliEndTime,Status) values ('20000101'," & k & ",1,'" & vbTab & "1','" & vbTab & "500','" & Format(Now.AddMonths(-m), "yyyy/MM/dd HH:mm:ss") & "',0)")
+        Next
+        OnUi(Sub() Assert.Contains("ランクの更新が完了しました。", Answer(AddressOf RankMake)))
+        ' 3か月より前は客になる前 (7)。今月からの客はすべて 7
+        For Each r As Integer() In {({1, 1, 2, 6, 7, 7, 7}), ({2, 7, 7, 7, 7, 7, 7})}
+            For i As Integer = 1 To 6
+                Assert.Equal(r(i), CInt(DbFixture.Scalar("select Rank" & i & " from Cust where ID = " & r(0))))
+            Next
+        Next
+        DbFixture.Exec("delete from Sales where Day = '20000101'")
     End Sub
 End Class

@@ -1,4 +1,4 @@
-''' <summary>注文入力 (frmOrder): 合計 (外税・内税、割引、端数)、ポイント、確定 (売上・売掛)</summary>
+''' <summary>注文入力 (frmOrder): 合計 (外税・内税、割引、端数)、ポイント、お届け時間とお釣り、確定 (売上・売掛)</summary>
 <Collection("DB")>
 Public Class OrderTests
     Public Sub New(ByVal fx As DbFixture)
@@ -8,27 +8,24 @@ Public Class OrderTests
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','から揚げ弁当',455,'ｶﾗｱｹﾞ','9901')")
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','のり弁当',380,'ﾉﾘﾍﾞﾝ','9902')")
         DbFixture.Exec("insert into Menu (Big,Small,Money,Kana,ItemNo) values ('弁当','幕の内弁当',900,'ﾏｸﾉｳﾁ','9903')")
-        For Each kv As String() In {({"MENU", "1"}), ({"SEARCH", "3"}), ({"HASU", "0"}), ({"DMENU", "0"}), ({"ORDER", "0"}), ({"SHINKO", "0"}), ({"SORT", "0"})}
+        For Each kv As String() In {({"MENU", "1"}), ({"SEARCH", "3"}), ({"HASU", "0"}), ({"DMENU", "0"}), ({"ORDER", "0"}), ({"SHINKO", "0"}), ({"SORT", "0"}), ({"REGI", "0"})}
             SaveSetting("Deli_taro", "SET", kv(0), kv(1))
         Next
         SaveSetting("Deli_taro", "RP", "REGITYPE", "0")
     End Sub
 
-    ''' <summary>顧客 9101 (ポイント poi) の注文画面を開き、品番 items を順に入れる</summary>
+    ''' <summary>電話注文で顧客 9101 (ポイント poi) の番号を確認し、「次へ」で注文画面を開いて、品番 items を順に入れる</summary>
     Private Shared Sub Open(ByVal poi As Integer, ByVal taxView As Short, ByVal ParamArray items() As String)
         DbFixture.Exec("delete from Cust where ID = 9101")
         DbFixture.Exec("insert into Cust (ID,Tel1,Name,NameKana,Poi,Num) values (9101,'0311119101','注文太郎','ﾁｭｳﾓﾝﾀﾛｳ'," & poi & ",0)")
-        Forms.frmMDI.Show()
-        CustomerData.GetData(9101)
-        CurrentID = 9101
-        SalesData.WariPar = 0
         With ShopData
             .Tax = 10 : .TaxView = taxView : .S_P_Use = 1 : .S_per_En = 100 : .S_Point = 1
             .S_Point_Back = 10 : .S_En_back = 100 : .S_Kigen = 0
         End With
+        Answer(AddressOf Forms.frmMDI.btnOrder.PerformClick)
         Forms.frmOrder_t.txtTel.Text = "0311119101"
-        Forms.frmOrder = Nothing
-        Forms.frmOrder.Show()
+        Forms.frmOrder_t.btnCheck.PerformClick()
+        Forms.frmOrder_t._btnNext_1.PerformClick()
         For Each no As String In items
             Forms.frmOrder.txtItemNo.Text = no
             Forms.frmOrder.cmdNoGo_Click(Nothing, EventArgs.Empty)
@@ -118,16 +115,14 @@ Public Class OrderTests
              Open(0, 0, "9902")
              ShopData.S_P_Use = 0
              SalesData.Poi = True   ' 出前状況で最後に見た注文にはポイントが付いていた
-             formPreMenu = Forms.frmOrder
-             Forms.frmMenuIn.Tag = "Add"
-             Forms.frmMenuIn.lblName.Text = "幕の内弁当"
-             Forms.frmMenuIn.lblMoney.Text = "900"
-             Forms.frmMenuIn.lblItemNo.Text = "9903"
-             Forms.frmMenuIn.Show()
-             Forms.frmMenuIn.nudNum.Value = 2
-             Forms.frmMenuIn.cmdOK.PerformClick()
-             Assert.Equal("幕の内弁当", Forms.frmOrder.lsvMenu.Items(1).Text)
-             Assert.Equal("幕の内弁当" & vbTab & "（なし）" & vbTab & "900" & vbTab & "2" & vbTab & "9903", Forms.frmOrder.lsvMenu.Items(1).Tag)
+             ' 品番から数量とオプションの画面 (frmMenuIn) を通して 2 個
+             SaveSetting("Deli_taro", "SET", "MENU", "0")
+             Forms.frmOrder.txtItemNo.Text = "9903"
+             Answer(Sub() Forms.frmOrder.cmdNoGo_Click(Nothing, EventArgs.Empty),
+                    Sub(f)
+                        CType(f, frmMenuIn).nudNum.Value = 2
+                        CType(f, frmMenuIn).cmdOK.PerformClick()
+                    End Sub)
              Forms.frmOrder.chkKake.Checked = True
              Forms.frmOrder.cboSitei.Text = "裏口へ"
 
@@ -141,6 +136,30 @@ Public Class OrderTests
              Assert.Equal(2398D, CDec(DbFixture.Scalar("select Money from Kake where Day='" & Today.ToString("yyyyMMdd") & "' and SKey=" & CStr(Sales("SKey")))))
              Assert.Equal(1, CInt(DbFixture.Scalar("select count(*) from Sitei where Name = '裏口へ'")))
              Assert.Equal(Today, CDate(DbFixture.Scalar("select LastDay from Cust where ID = 9101")).Date)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeliveryTime_AndChangeOnF12()
+        OnUi(Sub()
+             Open(0, 0, "9903")   ' 900 + 税 90
+             Answer(Sub() Forms.frmOrder.chkTime.Checked = True,
+                    Sub(f)
+                        CType(f, frmOrderTime).nudHour.Value = 18
+                        CType(f, frmOrderTime).nudMin.Value = 30
+                        CType(f, frmOrderTime).cmdOK.PerformClick()
+                    End Sub)
+             Dim otsuri As String = Nothing
+             Answer(Sub() Press(Forms.frmOrder, Keys.F12),
+                    Sub(f)
+                        CType(f, frmRegi).txtAzukari.Text = "1000"
+                        CType(f, frmRegi).cmdEqual.PerformClick()
+                        otsuri = CType(f, frmRegi).lblOtsuri.Text
+                        CType(f, frmRegi).cmdClose.PerformClick()
+                    End Sub)
+             Assert.Equal("\10", otsuri)
+             Forms.frmOrder.btnGo.PerformClick()
+             Assert.Equal(Today.AddHours(18.5), CDate(Sales("YoTime")))
              End Sub)
     End Sub
 End Class

@@ -1,5 +1,5 @@
 ''' <summary>
-''' 電話注文 (frmOrder_t): 番号の検索、顧客の登録・変更、お持ち帰り、読み、郵便番号、着信 (cti.dat)、注文ファイル。
+''' 電話注文 (frmOrder_t): 番号の検索、顧客の登録・変更、お持ち帰り、読み (読みボタン・かなキーボード・F10)、住所と建物、郵便番号、着信 (cti.dat) と履歴、注文ファイル。
 ''' 画面はプログラムの既定インスタンスを1つのスレッドで動かす (既定インスタンスはスレッドごとに別)。
 ''' </summary>
 <Collection("DB")>
@@ -119,12 +119,83 @@ Public Class PhoneOrderTests
     End Sub
 
     <Fact>
-    Public Sub FuriganaReadsNameThroughImeStandIn()
+    Public Sub ReadingButtonFillsHalfWidthKatakana()
         OnUi(Sub()
                  Check("0311119999")
-                 Forms.frmOrder_t.txtName.Text = "山田太郎"
+                 ' 読み (ひらがな) を半角カタカナにして読みの欄へ
+                 Forms.frmOrder_t.txtName.Text = "すずき"
                  Forms.frmOrder_t.btnFuri.PerformClick()
-                 Assert.Equal("ﾔﾏﾀﾞﾀﾛｳ", Forms.frmOrder_t.txtNameKana.Text)
+                 Assert.Equal("ｽｽﾞｷ", Forms.frmOrder_t.txtNameKana.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KanaKeyboardEntersReading()
+        OnUi(Sub()
+                 Check("0311119999")
+                 Answer(AddressOf Forms.frmOrder_t.btnName50.PerformClick,
+                        Sub(f)
+                            With CType(f, frmKeyboard)
+                                .cmdMojiAllClear.PerformClick()
+                                For Each b As Button In {._cmd50_189, ._cmd50_189, ._cmd50_222, ._cmd50_183}   ' ス ス ゛ キ
+                                    b.PerformClick()
+                                Next
+                                .cmdOK.PerformClick()
+                            End With
+                        End Sub)
+                 Assert.Equal("ｽｽﾞｷ", Forms.frmOrder_t.txtNameKana.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub F10NamePadThenNextOpensOrder()
+        DbFixture.Exec("delete from Cust where ID = 9008 or Tel1 = '0311110008'")
+        DbFixture.Exec("insert into Cust (ID,Tel1,Name,NameKana,Poi) values (9008,'0311110008','','ｳｴ',-1)")
+        OnUi(Sub()
+                 Check("0311110008")
+                 Answer(Sub() Press(Forms.frmOrder_t, Keys.F10),
+                        Sub(f)
+                            With CType(f, frmOrder50_t)
+                                .cmdMojiAllClear.PerformClick()
+                                ._cmd50_192.PerformClick()   ' タ
+                                ._cmd50_197.PerformClick()   ' ナ
+                                ._cmd50_182.PerformClick()   ' カ
+                                .cmdGo.PerformClick()
+                            End With
+                        End Sub)
+                 Assert.Equal("ﾀﾅｶ", Forms.frmOrder_t.txtNameKana.Text)
+                 ' 次へ: 変えた読みを保存して注文画面へ
+                 Answer(AddressOf Forms.frmOrder_t._btnNext_1.PerformClick)
+                 Assert.True(Forms.frmOrder.Visible)
+                 Assert.Equal("ﾀﾅｶ", DbFixture.Scalar("select NameKana from Cust where ID = 9008"))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddressByReadingAndBuildingByBanchi()
+        DbFixture.Exec("delete from Address")
+        DbFixture.Exec("insert into Address (ShikuName,Zip,Shiku) values ('ﾁﾖﾀﾞｸﾁﾖﾀﾞ','1000001','東京都千代田区千代田')")
+        DbFixture.Exec("insert into Address (ShikuName,Zip,Shiku) values ('ﾁﾕｳｵｳｸｷﾞﾝｻﾞ','1040061','東京都中央区銀座')")
+        DbFixture.Exec("delete from Building")
+        DbFixture.Exec("insert into Building (Banchi,Banchi2,Name,DelCh) values ('1-1','','Ａビル',0)")
+        DbFixture.Exec("insert into Building (Banchi,Banchi2,Name,DelCh) values ('2-2','','Ｂハイツ',0)")
+        OnUi(Sub()
+                 Check("0311119999")
+                 ' 読みを チ ユ と押すと銀座の1件に絞られる
+                 Answer(AddressOf Forms.frmOrder_t.btnAddress.PerformClick,
+                        Sub(f)
+                            With CType(f, frmOrderAddress_t)
+                                ._cmd50_193.PerformClick()
+                                ._cmd50_213.PerformClick()
+                                .cmdGo.PerformClick()
+                            End With
+                        End Sub)
+                 Assert.Equal("1040061", Forms.frmOrder_t.txtZip.Text)
+                 Assert.Equal("東京都中央区銀座", Forms.frmOrder_t.txtShiku.Text)
+                 ' 番地の合う建物が先頭に出て選ばれている
+                 Forms.frmOrder_t.txtBanchi.Text = "2-2"
+                 Answer(AddressOf Forms.frmOrder_t.btnBuilding.PerformClick, Sub(f) CType(f, frmOrderBuilding).cmdGo.PerformClick())
+                 Assert.Equal("Ｂハイツ", Forms.frmOrder_t.txtBuilding.Text)
              End Sub)
     End Sub
 
@@ -170,6 +241,30 @@ Public Class PhoneOrderTests
                  IO.File.Delete(IO.Path.Combine(dir, "cti.dat"))
                  Assert.Contains("着信番号参照フォルダの設定が間違っています。", Answer(AddressOf Forms.frmOrder_t.btnCTI.PerformClick))
                  Assert.Equal("", Forms.frmOrder_t.txtTel.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CallHistoryPicksANumber()
+        DbFixture.Exec("delete from CTI")
+        DbFixture.Exec("delete from Cust where ID = 9009 or Tel1 in ('0311110009','0311110010')")
+        DbFixture.Exec("insert into Cust (ID,Tel1,Name,NameKana,Poi) values (9009,'0311110009','履歴一郎','ﾘﾚｷ',-1)")
+        DbFixture.Exec("insert into CTI (Time,Tel) values ('2025/01/01 10:00:00','0311110009')")
+        DbFixture.Exec("insert into CTI (Time,Tel) values ('2025/01/01 11:00:00','0311110010')")
+        OnUi(Sub()
+                 Dim names() As String = Nothing
+                 Answer(AddressOf Forms.frmOrder_t.cmdRireki.PerformClick,
+                        Sub(f)
+                            With CType(f, frmTelIn_t)
+                                names = .lsvTel.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text).ToArray()
+                                .lsvTel.Items(1).Focused = True
+                                .cmdGo.PerformClick()
+                            End With
+                        End Sub)
+                 ' 新しい着信が先、登録の無い番号は「新規」
+                 Assert.Equal({"新規", "履歴一郎"}, names)
+                 Assert.Equal("0311110009", Forms.frmOrder_t.txtTel.Text)
+                 Assert.Equal("履歴一郎", Forms.frmOrder_t.txtName.Text)
              End Sub)
     End Sub
 

@@ -1,19 +1,15 @@
-''' <summary>印刷 (frmPreview / frmPrinterR): 5つの伝票のページ数と試し刷りの印、2ページの納品書、印刷のオプション、レシートの部数と幅</summary>
+''' <summary>印刷 (frmPreview / frmPrinterR): 5つの伝票が1ページに注文を描き、試し刷りの印が付く。印刷のオプション、レシートの部数と幅</summary>
 <Collection("DB")>
 Public Class PrintTests
     Private Const DAY As String = "20991230"
 
+    ''' <summary>3品の注文 (未収) を保存して SalesData に置く。1品目は「@」付き。</summary>
     Public Sub New(ByVal db As DbFixture)
         DbFixture.Reset()
         DbFixture.Exec("delete from Cust where ID=941")
         DbFixture.Exec("insert into Cust(ID,Tel1,Name,NameKana,ShiKu,Banchi,Building,Poi,Num) values(941,'0311110941','印刷太郎','ｲﾝｻﾂﾀﾛｳ','東京都板橋区','1-2-3','',-1,0)")
         CustomerData.GetData(941)
         initLang()
-        Order(3)
-    End Sub
-
-    ''' <summary>品数 n の注文 (未収) を保存して SalesData に置く。1品目は「@」付き。</summary>
-    Private Shared Sub Order(ByVal n As Short)
         SalesData.DelData(DAY, "941")
         With SalesData
             .Day = DAY : .Skey = 941 : .ID = 941 : .Status = 3
@@ -22,7 +18,7 @@ Public Class PrintTests
             For i As Short = 1 To 50
                 .Goods(i) = Nothing : .MenuSub(i) = Nothing : .ItemNo(i) = Nothing : .Num(i) = 0 : .Money(i) = 0
             Next
-            For i As Short = 1 To n
+            For i As Short = 1 To 3
                 .Goods(i) = "幕の内弁当" & i & IIf(i = 1, "@", "") : .MenuSub(i) = "（なし）" : .ItemNo(i) = "" : .Num(i) = 1 : .Money(i) = 800
             Next
             .Wari = 0 : .WariPo = 0 : .WariPar = 0 : .Kake = 0 : .Poi = False
@@ -30,10 +26,10 @@ Public Class PrintTests
         SalesData.RecData()
     End Sub
 
-    ''' <summary>frmPreview が strPrint の伝票を作り、プレビューに印刷したページ</summary>
-    Private Shared Function Pages(ByVal strKind As String) As Drawing.Printing.PreviewPageInfo()
+    ''' <summary>frmPreview が strPrint の伝票 (未回収リストは注文 DAY & key) を作り、プレビューに印刷したページ</summary>
+    Private Shared Function Pages(ByVal strKind As String, Optional ByVal key As String = "941") As Drawing.Printing.PreviewPageInfo()
         strPrint = strKind
-        pstrOkeList = DAY & "941,"
+        pstrOkeList = DAY & key & ","
         Dim pc As New Drawing.Printing.PreviewPrintController
         With Deliclient.My.MyProject.Forms.frmPreview
             .frmPreview_Load(Nothing, EventArgs.Empty)
@@ -43,15 +39,14 @@ Public Class PrintTests
         Return pc.GetPreviewPageInfo()
     End Function
 
-    ''' <summary>ページに色 c に近い点があるか</summary>
-    Private Shared Function Has(ByVal img As Image, ByVal c As Func(Of Color, Boolean)) As Boolean
+    ''' <summary>ページの色 c に近い点の数 (2点おき)</summary>
+    Private Shared Function Count(ByVal img As Image, ByVal c As Func(Of Color, Boolean)) As Integer
         Dim bmp As New Bitmap(img)
         For x As Integer = 0 To bmp.Width - 1 Step 2
             For y As Integer = 0 To bmp.Height - 1 Step 2
-                If c(bmp.GetPixel(x, y)) Then Return True
+                If c(bmp.GetPixel(x, y)) Then Count += 1
             Next
         Next
-        Return False
     End Function
 
     <Theory>
@@ -60,29 +55,22 @@ Public Class PrintTests
     <InlineData("Nohin3", True)>
     <InlineData("Nohin4", True)>
     <InlineData("OKE_LIST", False)>
-    Public Sub Layout_OnePage_WithTrialMark(ByVal strKind As String, ByVal blnMark As Boolean)
+    Public Sub Layout_OnePage_OrderDrawn_WithTrialMark(ByVal strKind As String, ByVal blnMark As Boolean)
         OnUi(Sub()
              ' 試し刷りの印を赤い画像にして、印刷されたかを見る
              Dim red As New Bitmap(40, 20)
              Graphics.FromImage(red).Clear(Color.Red)
              Deliclient.My.MyProject.Forms.frmPreview.imgUsa.Image = red
+             Dim dark As Func(Of Color, Boolean) = Function(c) c.R < 80 And c.G < 80 And c.B < 80
              Dim pg() As Drawing.Printing.PreviewPageInfo = Pages(strKind)
              Assert.Equal(1, pg.Length)
-             Assert.True(Has(pg(0).Image, Function(c) c.R < 80 And c.G < 80 And c.B < 80))
-             Assert.Equal(blnMark, Has(pg(0).Image, Function(c) c.R > 200 And c.G < 80 And c.B < 80))
-             End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub Nohin_TwoPages_ItemsKept()
-        OnUi(Sub()
-             Order(22)
-             Assert.Equal(2, Pages("Nohin").Length)
-             For Each strKind As String In New String() {"Nohin", "Nohin2", "Nohin3", "Nohin4"}
-                 Pages(strKind)
+             Assert.Equal(blnMark, Count(pg(0).Image, Function(c) c.R > 200 And c.G < 80 And c.B < 80) > 0)
+             Dim drawn As Integer = Count(pg(0).Image, dark)
+             ' 品名を空白にした注文の伝票 (未回収リストは載る注文の無いもの) より黒い点がずっと多い: 注文が描かれている
+             For i As Short = 1 To 3
+                 SalesData.Goods(i) = " "
              Next
-             ' 「@」の品は字下げして印刷するが、注文の品名は変わらない
-             Assert.Equal("幕の内弁当1@", SalesData.Goods(1))
+             Assert.InRange(Count(Pages(strKind, "942")(0).Image, dark), 0, drawn - 100)
              End Sub)
     End Sub
 

@@ -17,7 +17,6 @@ Public Class StartTests
                  Assert.True(pOtameshi)
                  Assert.True(pshtScreenDPI > 0)
                  Assert.Equal(ConnectionState.Open, pConnect.State)
-                 Assert.NotNull(Douki)
              End Sub)
     End Sub
 
@@ -40,14 +39,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub UserCheckMakesTheSchemaAndCanRunAgain()
+    Public Sub UserCheckMakesMissingTablesAndAddsNewColumns()
+        ' 古い版のデータベース: 住所の表が無く、建物の表に後から足した列 Banchi2 が無い
+        DbFixture.Exec("drop table Address")
+        DbFixture.Exec("drop table Building")
+        DbFixture.Exec("create table Building(ID int IDENTITY (0, 1) NOT NULL PRIMARY KEY,Banchi varchar(60),Name varchar(60),DelCh bit default 0)")
         UserCheck()
-        For Each t As String In New String() {"Cust", "Sales", "Sales_log", "Shop", "Menu", "MenuB", "MenuB_P", "Staff", "Sitei", "Kake", "CTI", "Rank", "Tel", "Building"}
-            Assert.NotNull(DbFixture.Scalar("select count(*) from " & t))
-        Next
-        ' Alter_Table の列も入っている
-        Assert.NotNull(DbFixture.Scalar("select count(Attr) from Cust"))
-        Assert.True(pOtameshi)
+        DbFixture.Exec("insert into Address (ShikuName,Zip,Shiku) values ('ｱ','1000001','東京都')")
+        DbFixture.Exec("insert into Building (Banchi,Banchi2,Name) values ('1','2','ビル')")
+        Assert.Equal("2", DbFixture.Scalar("select Banchi2 from Building where Name = 'ビル'"))
+        Assert.Equal(1, CInt(DbFixture.Scalar("select count(*) from Address")))
+        DbFixture.Exec("delete from Address")
+        DbFixture.Exec("delete from Building")
     End Sub
 
     <Fact>

@@ -53,10 +53,11 @@ Friend Module UiThread
 
     ''' <summary>
     ''' act の間に開くメッセージは既定のボタン (OK・はい) で閉じ、本文を返す。
-    ''' ほかのモーダル画面は dlg で操作する (dlg が無ければ閉じる)。
+    ''' ほかのモーダル画面は dlg で操作する (dlg が無ければ閉じる)。dlg の失敗はここで返る。
     ''' </summary>
     Public Function Answer(ByVal act As Action, Optional ByVal dlg As Action(Of Form) = Nothing) As String
         Dim msgs As String = ""
+        Dim err As Exception = Nothing
         Dim busy As New List(Of Form)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
@@ -68,7 +69,15 @@ Friend Module UiThread
                                        msgs &= CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)) & vbLf
                                        f.BeginInvoke(New Action(Sub() f.AcceptButton.PerformClick()))
                                    ElseIf dlg IsNot Nothing Then
-                                       f.BeginInvoke(New Action(Sub() dlg(f)))
+                                       ' dlg が失敗しても、画面を閉じなくても、止まらずにテストへ返る
+                                       f.BeginInvoke(New Action(Sub()
+                                                                    Try
+                                                                        dlg(f)
+                                                                    Catch ex As Exception
+                                                                        err = ex
+                                                                    End Try
+                                                                    If f.Visible Then f.Close()
+                                                                End Sub))
                                    Else
                                        f.BeginInvoke(New Action(AddressOf f.Close))
                                    End If
@@ -80,7 +89,13 @@ Friend Module UiThread
         Finally
             t.Dispose()
         End Try
+        If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
         Return msgs
     End Function
+
+    ''' <summary>画面 f でキー key を押す (画面の KeyDown が受ける)</summary>
+    Public Sub Press(ByVal f As Form, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, New Object() {New KeyEventArgs(key)})
+    End Sub
 
 End Module
