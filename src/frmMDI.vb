@@ -27,6 +27,7 @@ Friend Class frmMDI
         'スプラッシュスクリーン
         frmSplash_t.Show()
         frmSplash_t.Refresh()
+        Application.DoEvents()
 
         '２重起動チェック & LoginID のセット
         StartUp()

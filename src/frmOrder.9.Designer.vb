@@ -520,7 +520,7 @@ Partial Class frmOrder
         Me.cmdMojiClear.Location = New System.Drawing.Point(248, 8)
         Me.cmdMojiClear.Name = "cmdMojiClear"
         Me.cmdMojiClear.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.cmdMojiClear.Size = New System.Drawing.Size(57, 24)
+        Me.cmdMojiClear.Size = New System.Drawing.Size(57, 25)
         Me.cmdMojiClear.TabIndex = 168
         Me.cmdMojiClear.Text = "<"
         Me.cmdMojiClear.UseVisualStyleBackColor = False
@@ -652,7 +652,7 @@ Partial Class frmOrder
         Me.cmdMojiAllClear.Location = New System.Drawing.Point(320, 8)
         Me.cmdMojiAllClear.Name = "cmdMojiAllClear"
         Me.cmdMojiAllClear.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.cmdMojiAllClear.Size = New System.Drawing.Size(57, 24)
+        Me.cmdMojiAllClear.Size = New System.Drawing.Size(57, 25)
         Me.cmdMojiAllClear.TabIndex = 157
         Me.cmdMojiAllClear.Text = "<<"
         Me.cmdMojiAllClear.UseVisualStyleBackColor = False

@@ -1343,7 +1343,7 @@ Partial Class frmOrderAddress_t
 		Me.dgvPick.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
 		Me.dgvPick.Location = New System.Drawing.Point(12, 9)
 		Me.dgvPick.Name = "dgvPick"
-		Me.dgvPick.RowTemplate.Height = 21
+		Me.dgvPick.RowTemplate.Height = 30
 		Me.dgvPick.Size = New System.Drawing.Size(917, 217)
 		Me.dgvPick.TabIndex = 77
 		'

@@ -629,7 +629,7 @@ Partial Class frmOrderChange_t
         Me.cmdMojiAllClear.Location = New System.Drawing.Point(320, 8)
         Me.cmdMojiAllClear.Name = "cmdMojiAllClear"
         Me.cmdMojiAllClear.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.cmdMojiAllClear.Size = New System.Drawing.Size(57, 24)
+        Me.cmdMojiAllClear.Size = New System.Drawing.Size(57, 25)
         Me.cmdMojiAllClear.TabIndex = 2
         Me.cmdMojiAllClear.Text = "<<"
         Me.cmdMojiAllClear.UseVisualStyleBackColor = False
@@ -653,7 +653,7 @@ Partial Class frmOrderChange_t
         Me.cmdMojiClear.Location = New System.Drawing.Point(248, 8)
         Me.cmdMojiClear.Name = "cmdMojiClear"
         Me.cmdMojiClear.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.cmdMojiClear.Size = New System.Drawing.Size(57, 24)
+        Me.cmdMojiClear.Size = New System.Drawing.Size(57, 25)
         Me.cmdMojiClear.TabIndex = 1
         Me.cmdMojiClear.Text = "<"
         Me.cmdMojiClear.UseVisualStyleBackColor = False

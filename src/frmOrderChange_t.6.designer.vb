@@ -233,7 +233,7 @@ Partial Class frmOrderChange_t
         Me.lblWari.Location = New System.Drawing.Point(57, 59)
         Me.lblWari.Name = "lblWari"
         Me.lblWari.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblWari.Size = New System.Drawing.Size(74, 15)
+        Me.lblWari.Size = New System.Drawing.Size(74, 17)
         Me.lblWari.TabIndex = 236
         Me.lblWari.Text = "\0"
         Me.lblWari.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -255,7 +255,7 @@ Partial Class frmOrderChange_t
         Me._lblKei_1.Location = New System.Drawing.Point(3, 38)
         Me._lblKei_1.Name = "_lblKei_1"
         Me._lblKei_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._lblKei_1.Size = New System.Drawing.Size(54, 16)
+        Me._lblKei_1.Size = New System.Drawing.Size(54, 17)
         Me._lblKei_1.TabIndex = 234
         Me._lblKei_1.Text = "小計："
         Me._lblKei_1.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -266,7 +266,7 @@ Partial Class frmOrderChange_t
         Me._lblKei_3.Location = New System.Drawing.Point(3, 59)
         Me._lblKei_3.Name = "_lblKei_3"
         Me._lblKei_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._lblKei_3.Size = New System.Drawing.Size(54, 16)
+        Me._lblKei_3.Size = New System.Drawing.Size(54, 17)
         Me._lblKei_3.TabIndex = 233
         Me._lblKei_3.Text = "割引："
         Me._lblKei_3.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -277,7 +277,7 @@ Partial Class frmOrderChange_t
         Me.lblNum.Location = New System.Drawing.Point(60, 16)
         Me.lblNum.Name = "lblNum"
         Me.lblNum.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblNum.Size = New System.Drawing.Size(71, 14)
+        Me.lblNum.Size = New System.Drawing.Size(71, 17)
         Me.lblNum.TabIndex = 232
         Me.lblNum.Text = "0"
         Me.lblNum.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -288,7 +288,7 @@ Partial Class frmOrderChange_t
         Me._lblKei_0.Location = New System.Drawing.Point(3, 16)
         Me._lblKei_0.Name = "_lblKei_0"
         Me._lblKei_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._lblKei_0.Size = New System.Drawing.Size(54, 16)
+        Me._lblKei_0.Size = New System.Drawing.Size(54, 17)
         Me._lblKei_0.TabIndex = 231
         Me._lblKei_0.Text = "数量："
         Me._lblKei_0.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -299,7 +299,7 @@ Partial Class frmOrderChange_t
         Me._lblKei_2.Location = New System.Drawing.Point(3, 81)
         Me._lblKei_2.Name = "_lblKei_2"
         Me._lblKei_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._lblKei_2.Size = New System.Drawing.Size(54, 16)
+        Me._lblKei_2.Size = New System.Drawing.Size(54, 17)
         Me._lblKei_2.TabIndex = 230
         Me._lblKei_2.Text = "（税）："
         Me._lblKei_2.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -310,7 +310,7 @@ Partial Class frmOrderChange_t
         Me.lblTax.Location = New System.Drawing.Point(57, 81)
         Me.lblTax.Name = "lblTax"
         Me.lblTax.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblTax.Size = New System.Drawing.Size(75, 15)
+        Me.lblTax.Size = New System.Drawing.Size(75, 17)
         Me.lblTax.TabIndex = 229
         Me.lblTax.Text = "(\0)"
         Me.lblTax.TextAlign = System.Drawing.ContentAlignment.TopRight
@@ -321,7 +321,7 @@ Partial Class frmOrderChange_t
         Me.lblSyo.Location = New System.Drawing.Point(57, 38)
         Me.lblSyo.Name = "lblSyo"
         Me.lblSyo.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblSyo.Size = New System.Drawing.Size(74, 15)
+        Me.lblSyo.Size = New System.Drawing.Size(74, 17)
         Me.lblSyo.TabIndex = 228
         Me.lblSyo.Text = "\0"
         Me.lblSyo.TextAlign = System.Drawing.ContentAlignment.TopRight

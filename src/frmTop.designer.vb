@@ -469,7 +469,7 @@ Partial Class frmTop
         Me.lblName.Location = New System.Drawing.Point(40, 61)
         Me.lblName.Name = "lblName"
         Me.lblName.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblName.Size = New System.Drawing.Size(358, 16)
+        Me.lblName.Size = New System.Drawing.Size(358, 17)
         Me.lblName.TabIndex = 8
         Me.lblName.Text = "名前"
         '
@@ -509,7 +509,7 @@ Partial Class frmTop
         Me.lblBuilding.Location = New System.Drawing.Point(48, 40)
         Me.lblBuilding.Name = "lblBuilding"
         Me.lblBuilding.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblBuilding.Size = New System.Drawing.Size(353, 16)
+        Me.lblBuilding.Size = New System.Drawing.Size(353, 17)
         Me.lblBuilding.TabIndex = 11
         Me.lblBuilding.Text = "マンション名"
         '
@@ -550,7 +550,7 @@ Partial Class frmTop
         Me.lblSitei.Location = New System.Drawing.Point(40, 108)
         Me.lblSitei.Name = "lblSitei"
         Me.lblSitei.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblSitei.Size = New System.Drawing.Size(275, 16)
+        Me.lblSitei.Size = New System.Drawing.Size(275, 17)
         Me.lblSitei.TabIndex = 16
         Me.lblSitei.Text = "指定場所"
         '
@@ -620,7 +620,7 @@ Partial Class frmTop
         Me.lblEtc.Location = New System.Drawing.Point(40, 132)
         Me.lblEtc.Name = "lblEtc"
         Me.lblEtc.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblEtc.Size = New System.Drawing.Size(275, 16)
+        Me.lblEtc.Size = New System.Drawing.Size(275, 17)
         Me.lblEtc.TabIndex = 18
         Me.lblEtc.Text = "備考"
         '
@@ -647,7 +647,7 @@ Partial Class frmTop
         Me.lblTel.Location = New System.Drawing.Point(40, 83)
         Me.lblTel.Name = "lblTel"
         Me.lblTel.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.lblTel.Size = New System.Drawing.Size(179, 16)
+        Me.lblTel.Size = New System.Drawing.Size(179, 17)
         Me.lblTel.TabIndex = 13
         Me.lblTel.Text = "TEL"
         '
