@@ -466,7 +466,7 @@ Partial Friend Class frmOrder
         Call RegiKeisan()
 	End Sub
 	
-    Private Sub _lblKei_10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _lblKei_10.TextChanged
+    Private Sub _lblKei_10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _lblKei_10.TextChanged, _lblPoi_0.TextChanged
 	    Call RegiKeisan()
 	End Sub
 	

@@ -35,7 +35,6 @@ Friend Class frmWariPo
             formPreMenu._lblPoi_0.Text = -lngPoi / ShopData.S_Point_Back * ShopData.S_En_back
             formPreMenu._lblPoi_1.Text = -lngPoi & "P"
         End If
-        formPreMenu.RegiKeisan()
         Me.Close()
     End Sub
 
