@@ -68,7 +68,7 @@ Public Class clsRank
             ' StackFrame(1) adds the calling method's name to the logged message.
             DB_Error(ex.Message & New System.Diagnostics.StackFrame(1).GetMethod().Name)
         Finally
-            pRS.Close()
+            If pRS IsNot Nothing AndAlso Not pRS.IsClosed Then pRS.Close()
         End Try
     End Function
 
@@ -77,7 +77,8 @@ Public Class clsRank
 
         Dim nRS As Short
         Dim pSQL As String = "update Rank set YN ='" & Me.YN & "',Num_Use = '" & Me.Num_Use & "',Money_Use = '" & Me.Money_Use & "',NumS = '" & Me.NumS & "',NumA = '" & Me.NumA & "',NumB = '" & Me.NumB _
-            & "',NumC = '" & Me.NumC & "',NumD = '" & Me.NumD & "',MoneyS = '" & Me.MoneyS & "',MoneyA = '" & Me.MoneyA & "',MoneyB = '" & Me.MoneyB & "',MoneyC = '" & Me.MoneyC & "',MoneyD = '" & Me.MoneyD & "'"
+            & "',NumC = '" & Me.NumC & "',NumD = '" & Me.NumD & "',MoneyS = '" & Me.MoneyS.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',MoneyA = '" & Me.MoneyA.ToString(System.Globalization.CultureInfo.InvariantCulture) _
+            & "',MoneyB = '" & Me.MoneyB.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',MoneyC = '" & Me.MoneyC.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',MoneyD = '" & Me.MoneyD.ToString(System.Globalization.CultureInfo.InvariantCulture) & "'"
 
         sqlCom.CommandText = pSQL
         Try
@@ -88,12 +89,13 @@ Public Class clsRank
         ' The update has no WHERE clause, so it changes every stored row. Zero rows changed means
         ' no row exists yet, so one is inserted. If the update throws, nRS stays 0 and the insert
         ' is tried too.
-        If nRS = 1 Then
+        If nRS >= 1 Then
             UpdateData = True
         Else
             Dim nRS2 As Short
             pSQL = "insert into Rank (YN,Num_Use,Money_Use,NumS,NumA,NumB,NumC,NumD,MoneyS,MoneyA,MoneyB,MoneyC,MoneyD)values('" & Me.YN & "'," & Me.Num_Use & "," & Me.Money_Use & ",'" & Me.NumS & "','" & Me.NumA _
-                & "','" & Me.NumB & "','" & Me.NumC & "','" & Me.NumD & "'," & Me.MoneyS & "," & Me.MoneyA & "," & Me.MoneyB & "," & Me.MoneyC & "," & Me.MoneyD & ")"
+                & "','" & Me.NumB & "','" & Me.NumC & "','" & Me.NumD & "'," & Me.MoneyS.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Me.MoneyA.ToString(System.Globalization.CultureInfo.InvariantCulture) _
+                & "," & Me.MoneyB.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Me.MoneyC.ToString(System.Globalization.CultureInfo.InvariantCulture) & "," & Me.MoneyD.ToString(System.Globalization.CultureInfo.InvariantCulture) & ")"
             sqlCom.CommandText = pSQL
             Try
                 nRS2 = sqlCom.ExecuteNonQuery
