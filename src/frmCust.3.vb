@@ -337,17 +337,17 @@ Partial Friend Class frmCust
 
         With CustomerData
             .ID = lblID.Text
-            ' Limits are applied after addSlashes, so escape characters count toward the 14, 20,
-            ' 25 or 7 characters.
-            .Tel1 = Microsoft.VisualBasic.Left(addSlashes(strTel), 14)
-            .Tel2 = Microsoft.VisualBasic.Left(addSlashes(strTel2), 14)
-            .Name = Microsoft.VisualBasic.Left(addSlashes(txtName.Text), 20)
-            .NameKana = Microsoft.VisualBasic.Left(addSlashes(strNameKana), 20)
+            ' Limits are applied before addSlashes, so escape characters do not count toward the
+            ' 14, 20, 25 or 7 characters.
+            .Tel1 = addSlashes(Microsoft.VisualBasic.Left(strTel, 14))
+            .Tel2 = addSlashes(Microsoft.VisualBasic.Left(strTel2, 14))
+            .Name = addSlashes(Microsoft.VisualBasic.Left(txtName.Text, 20))
+            .NameKana = addSlashes(Microsoft.VisualBasic.Left(strNameKana, 20))
             ' Hyphens are removed first, so "123-4567" fits the 7-character limit.
-            .Zip = Microsoft.VisualBasic.Left(addSlashes(Replace(txtZip.Text, "-", "")), 7)
-            .ShiKu = Microsoft.VisualBasic.Left(addSlashes(txtShiku.Text), 25)
-            .Banchi = Microsoft.VisualBasic.Left(addSlashes(txtBanchi.Text), 25)
-            .Building = Microsoft.VisualBasic.Left(addSlashes(txtBuilding.Text), 25)
+            .Zip = addSlashes(Microsoft.VisualBasic.Left(Replace(txtZip.Text, "-", ""), 7))
+            .ShiKu = addSlashes(Microsoft.VisualBasic.Left(txtShiku.Text, 25))
+            .Banchi = addSlashes(Microsoft.VisualBasic.Left(txtBanchi.Text, 25))
+            .Building = addSlashes(Microsoft.VisualBasic.Left(txtBuilding.Text, 25))
             .Birth = IIf(dtpBirth.Checked, dtpBirth.Value, CDate("1900/1/1"))
 
 
@@ -360,7 +360,7 @@ Partial Friend Class frmCust
                 .Sex = 0
             End If
 
-            .Mail = Microsoft.VisualBasic.Left(txtMail.Text, 50)
+            .Mail = addSlashes(Microsoft.VisualBasic.Left(txtMail.Text, 50))
             ' SelectedIndex is -1 when nothing is chosen.
             .Douki = cboDouki.SelectedIndex
             .DM = IIf(_optDM_0.Checked, 0, 1)
