@@ -442,7 +442,10 @@ Partial Friend Class frmOrder
 
         End Try
 
-        ' An item must be selected; SelectedItems(0) throws when none is.
+        ' An item must be selected; with none, nothing changes.
+        If lsvMenu.SelectedItems.Count = 0 Then
+            Exit Sub
+        End If
         Item = lsvMenu.SelectedItems(0)
 
         ' 数量が1の時、「数量-」は何もしない
