@@ -258,6 +258,8 @@ Wari_OK:
             End If
         Catch ex As Exception
             Call DB_Error(ex.Message & New System.Diagnostics.StackFrame(1).GetMethod().Name)
+            pbleMailOrderItem = False
+            Exit Sub
         Finally
             pRS.Close()
             sqlCom.Parameters.Clear()
