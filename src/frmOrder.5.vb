@@ -50,6 +50,7 @@ Partial Friend Class frmOrder
 
         Catch ex As Exception
             DB_Error(ex.Message & New Diagnostics.StackFrame(1).GetMethod.Name)
+            Exit Sub
         Finally
             pRS.Close()
         End Try
