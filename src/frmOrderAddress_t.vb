@@ -15,6 +15,10 @@ Friend Class frmOrderAddress_t
     ''' _cmd50(Asc(c)) is the key for c.
     ''' </summary>
     Private _cmd50 As New List(Of Button)
+    ''' <summary>
+    ''' Cell font shared by all grid columns, so rebuilding the columns creates no new fonts.
+    ''' </summary>
+    Private fntPick As New Font("ＭＳ Ｐゴシック", 18)
 
 
 	Private Sub cmdCancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
@@ -361,9 +365,9 @@ Friend Class frmOrderAddress_t
             .Columns(1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
             .Columns(2).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
 
-            .Columns(0).DefaultCellStyle.Font = New Font("ＭＳ Ｐゴシック", 18)
-            .Columns(1).DefaultCellStyle.Font = New Font("ＭＳ Ｐゴシック", 18)
-            .Columns(2).DefaultCellStyle.Font = New Font("ＭＳ Ｐゴシック", 18)
+            .Columns(0).DefaultCellStyle.Font = fntPick
+            .Columns(1).DefaultCellStyle.Font = fntPick
+            .Columns(2).DefaultCellStyle.Font = fntPick
         End With
 
     End Sub
@@ -371,6 +375,10 @@ Friend Class frmOrderAddress_t
     Private Sub dgvPick_CellDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvPick.CellDoubleClick
         ' The current cell is used, not the clicked one, so this acts on whatever row is selected.
         Call Me.cmdGo_Click(Me.cmdGo, New System.EventArgs())
+    End Sub
+
+    Private Sub frmOrderAddress_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        fntPick.Dispose()
     End Sub
 
     Private Sub pic50_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pic50.Paint
