@@ -275,8 +275,8 @@ Partial Friend Class frmOrderChange_t
             ' number.
             lvi.Tag = strMenu & vbTab & SalesData.MenuSub(intI) & vbTab & SalesData.Money(intI) & vbTab & SalesData.Num(intI) & vbTab & SalesData.ItemNo(intI)
         Next
-        ' At least one item is required here. With none, Items(0) raises an exception.
-        lsvMenu.Items(0).Selected = True
+        ' The first item is selected when the list has any items.
+        If lsvMenu.Items.Count > 0 Then lsvMenu.Items(0).Selected = True
 
         strSQL = "SELECT Name from Staff"
         sqlCom.CommandText = strSQL
@@ -564,8 +564,9 @@ Partial Friend Class frmOrderChange_t
 			otsuwake(2) = "5千：" & Format(otsusyu(2) - tempKei, "\\#,#")
 		End If
 
-		' Change suggestions are shown only for the walk-in customer number "000".
-		If CustomerData.Tel1 = "000" Then
+		' Change suggestions are shown only for the walk-in customer number "000", and not for a
+		' total of an exact multiple of 10,000, as on the order screen.
+		If CustomerData.Tel1 = "000" And otsusyu(1) <> 0 Then
 			Me.lblOtu.Text = "お釣り： " & otsuwake(1) & otsuwake(2)
 		Else
 			Me.lblOtu.Text = ""
