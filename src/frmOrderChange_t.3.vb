@@ -146,7 +146,7 @@ Partial Friend Class frmOrderChange_t
                         Me._cmdMenu.Item(i).Text = pRS.Item("Caption")
                         _cmdMenu.Item(i).Visible = True
                         strBoardItemNo(i) = pRS.Item("ItemNo")
-                        If IsDBNull(pRS.Item("Color")) Or pRS.Item("Color") = 0 Then
+                        If IsDBNull(pRS.Item("Color")) OrElse pRS.Item("Color") = 0 Then
                             _cmdMenu.Item(i).BackColor = System.Drawing.SystemColors.Control
                         Else
                             Try
@@ -384,7 +384,7 @@ Partial Friend Class frmOrderChange_t
                     Exit For
                 End If
             Next
-            If blnChk = False Then
+            If blnChk = False AndAlso cboSitei.Text <> Nothing Then
                 strSQL = "insert into Sitei (Name) values(@Name)"
                 sqlCom.CommandText = strSQL
                 sqlCom.Parameters.Clear()
@@ -455,6 +455,10 @@ Partial Friend Class frmOrderChange_t
             txtHai.Focus()
             Exit Sub
         End If
+        If lsvMenu.Items.Count >= 50 Then
+            MsgBox("50品目以上は登録できません。", MsgBoxStyle.Exclamation, "注文商品の上限に達しています")
+            Exit Sub
+        End If
         itmE = lsvMenu.Items.Add("配達料", 4)
         itmE.SubItems.Insert(1, New ListViewItem.ListViewSubItem(Nothing, "1"))
         itmE.SubItems.Insert(2, New ListViewItem.ListViewSubItem(Nothing, Format(CInt(txtHai.Text), "\\#,0")))
@@ -465,6 +469,7 @@ Partial Friend Class frmOrderChange_t
         itmE.EnsureVisible()
         cmdDel.Enabled = True
         cmdReset.Enabled = True
+        cmdGo.Enabled = True
         cmdNumChange.Enabled = True
         _cmdMai_0.Enabled = True
         _cmdMai_1.Enabled = True

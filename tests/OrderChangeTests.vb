@@ -64,6 +64,17 @@ Public Class OrderChangeTests
              Assert.Equal(vbTab & "3", Row("Sales", "Num"))
              Assert.Equal(vbTab & "3" & vbTab & "1", Row("Sales_log", "Num"))
              Assert.Equal(-100, CInt(Row("Sales_log", "Wari")))
+
+             ' 全品を消してから配達料を足しても保存できる
+             SalesData.GetData(DAY, 1)
+             f = Forms.frmOrderChange_t
+             f.Show()
+             f.lsvMenu.Items(0).Selected = True
+             f.cmdDel.PerformClick()
+             f.txtHai.Text = "300"
+             f.cmdHai.PerformClick()
+             f.cmdGo.PerformClick()
+             Assert.Equal(vbTab & "配達料", Row("Sales", "Goods"))
              End Sub)
     End Sub
 
