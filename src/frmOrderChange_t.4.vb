@@ -50,16 +50,19 @@ Partial Class frmOrderChange_t
         Try
             pRS = sqlCom.ExecuteReader
             If pRS.HasRows Then
-                ' If several rows match, the last one read wins. If none match, strMenu, strMoney
-                ' and strItemNo keep the values from the previous lookup.
+                ' If several rows match, the last one read wins. If none match, nothing is
+                ' added.
                 While pRS.Read
                     strMenu = pRS("Name")
                     strMoney = CInt(pRS("Money"))
                     strItemNo = strBoardItemNo(Idx)
                 End While
+            Else
+                Exit Sub
             End If
         Catch ex As Exception
             DB_Error(ex.Message & New StackFrame(1).GetMethod().Name)
+            Exit Sub
         Finally
             pRS.Close()
         End Try
@@ -215,6 +218,7 @@ Partial Class frmOrderChange_t
         Catch ex As Exception
             ' StackFrame(1) names the method that called this handler, not the handler itself.
             DB_Error(ex.Message & New StackFrame(1).GetMethod().Name)
+            Exit Sub
         Finally
             pRS.Close()
         End Try
