@@ -48,13 +48,15 @@ Partial Friend Class frmOrderChange_t
         Try
             pRS = sqlCom.ExecuteReader
             If pRS.HasRows = True Then
-                ' If several rows match, the last one wins. If none match, the fields keep the
-                ' previous click's values.
+                ' If several rows match, the last one wins. If none match, the click is
+                ' ignored.
                 Do While pRS.Read = True
                     strMenu = CType(pRS("Small"), String)
                     strMoney = CType(pRS("Money"), String)
                     strItemNo = CType(pRS("ItemNo"), String)
                 Loop
+            Else
+                Exit Sub
             End If
 
         Catch ex As Exception
