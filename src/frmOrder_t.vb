@@ -15,7 +15,7 @@ Friend Class frmOrder_t
     '　　　フォームロード
     '**********************************************************
     Private Sub frmOrder_t_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        If IsNumeric(txtTel.Text) And Len(txtTel.Text) > 6 Then btnCheck_Click(btnCheck, New System.EventArgs())
+        If Not blnDataChange And IsNumeric(txtTel.Text) And Len(txtTel.Text) > 6 Then btnCheck_Click(btnCheck, New System.EventArgs())
     End Sub
     Private Sub frmOrder_t_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'ヘルプの設定
@@ -390,7 +390,7 @@ DispStatus:
             Do While Timer1.Enabled = True
 
                 System.Windows.Forms.Application.DoEvents() '他の処理の実行を許可する
-                If SerialPort1.ReceivedBytesThreshold > 0 Then
+                If SerialPort1.BytesToRead > 0 Then
                     Try
                         strBuff = strBuff & SerialPort1.ReadLine()
                     Catch ex As System.TimeoutException
@@ -754,7 +754,7 @@ EndProcess:
         Dim iEnum As MSIME.IFELanguage = Nothing
 
         Dim pstrCstNameKana As String
-        Dim objExcel As Object
+        Dim objExcel As Object = Nothing
         Dim getName As String
         Dim setName As String
 
@@ -781,6 +781,12 @@ EndProcess:
             Catch ex1 As Exception
                 MsgBox("何らかの原因でフリガナ機能を利用できません。", MsgBoxStyle.Exclamation)
 
+            Finally
+                If Not objExcel Is Nothing Then
+                    objExcel.Quit()
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(objExcel)
+                    objExcel = Nothing
+                End If
             End Try
         Finally
             iEnum = Nothing
