@@ -10,7 +10,7 @@ Friend Class frmTelIn_t
 
     Private Sub cmdGo_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGo.Click
         Dim t1 As String = Nothing
-        Dim frm As New frmOrder_t
+        Dim frm As frmOrder_t
         ' Uses the default frmOrder_t instance, so the fields set below belong to the order form
         ' reached through that instance.
         frm = frmOrder_t
@@ -97,7 +97,7 @@ Friend Class frmTelIn_t
         Try
             pRS = sqlCom.ExecuteReader() '抽出
             If pRS.HasRows() Then
-                Do While pRS.Read()
+                Do While i < 30 AndAlso pRS.Read()
                     ' Rows fill from index 1 to match the 1-to-i loop below, so index 0 stays
                     ' unused.
                     i = i + 1

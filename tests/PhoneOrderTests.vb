@@ -251,6 +251,9 @@ Public Class PhoneOrderTests
         DbFixture.Exec("insert into Cust (ID,Tel1,Name,NameKana,Poi) values (9009,'0311110009','履歴一郎','ﾘﾚｷ',-1)")
         DbFixture.Exec("insert into CTI (Time,Tel) values ('2025/01/01 10:00:00','0311110009')")
         DbFixture.Exec("insert into CTI (Time,Tel) values ('2025/01/01 11:00:00','0311110010')")
+        For i As Integer = 1 To 30
+            DbFixture.Exec("insert into CTI (Time,Tel) values ('2024/12/01 10:" & Format(i, "00") & ":00','0399990000')")
+        Next
         OnUi(Sub()
                  Dim names() As String = Nothing
                  Answer(AddressOf Forms.frmOrder_t.cmdRireki.PerformClick,
@@ -261,8 +264,9 @@ Public Class PhoneOrderTests
                                 .cmdGo.PerformClick()
                             End With
                         End Sub)
-                 ' 新しい着信が先、登録の無い番号は「新規」
-                 Assert.Equal({"新規", "履歴一郎"}, names)
+                 ' 新しい着信が先、登録の無い番号は「新規」。一覧は新しい30件
+                 Assert.Equal(30, names.Length)
+                 Assert.Equal({"新規", "履歴一郎"}, names.Take(2))
                  Assert.Equal("0311110009", Forms.frmOrder_t.txtTel.Text)
                  Assert.Equal("履歴一郎", Forms.frmOrder_t.txtName.Text)
              End Sub)
