@@ -558,15 +558,14 @@ Module modDB
 
         Cursor.Current = Cursors.Default
         Try
-            ' The message below shows only if DB_Connect throws past its own handler, and
-            ' strErrMsg appears only there. StackFrame(1) names the method that called DB_Error.
+            ' The message below shows after the reconnect attempt, with strErrMsg. StackFrame(1)
+            ' names the method that called DB_Error.
             Call DB_Connect()
         Catch ex As Exception
 
-            If (MsgBox("何らかのエラーが発生しました。" & vbCrLf & vbCrLf & strErrMsg & vbCrLf & vbCrLf & New System.Diagnostics.StackFrame(1).GetMethod().Name, MsgBoxStyle.RetryCancel Or _
-                        MsgBoxStyle.Exclamation)) = MsgBoxResult.Cancel Then End
-
         End Try
+        If (MsgBox("何らかのエラーが発生しました。" & vbCrLf & vbCrLf & strErrMsg & vbCrLf & vbCrLf & New System.Diagnostics.StackFrame(1).GetMethod().Name, MsgBoxStyle.RetryCancel Or _
+                    MsgBoxStyle.Exclamation)) = MsgBoxResult.Cancel Then End
     End Sub
 
     Public Sub RankMake()
@@ -968,9 +967,10 @@ exit_cust_rank:
             pConnect.Open()
         Catch ex As Exception
             MsgBox("コンピュータ名：" & pConName & "上の" & pConNameSQL & " に接続できません。AddressByZip" & vbCrLf & pConName & "の" & My.Application.Info.Title & "を起動させて下さい。" & vbCrLf & Err.Description, MsgBoxStyle.Exclamation)
-            ' On this path the function returns "0" and pConnect stays closed; DB_Connect is not
-            ' called.
+            ' On this path the function returns "0" and pConnect is reopened on deli by
+            ' DB_Connect.
             AddressByZip = 0
+            Call DB_Connect()
             Exit Function
         End Try
 
