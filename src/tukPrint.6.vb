@@ -41,6 +41,7 @@ Partial Module tukPrint
         myText = CStr(pshtPage) & "/" & CStr(shtTotalPage)
         g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 180, sngTopMargin + 10)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 10, FontStyle.Regular)
 
         For i = 0 To 1
@@ -336,6 +337,7 @@ Partial Module tukPrint
         myText = cust.ShiKu & cust.Banchi & vbCrLf & cust.Building
         Call DrawText(g, myText, r, 0)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 14, FontStyle.Regular)
         If cust.Name = Nothing Then
             custName = cust.NameKana
@@ -345,6 +347,7 @@ Partial Module tukPrint
         myText = custName & "　様"
         g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 20, sngTopMargin + 68)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 8, FontStyle.Regular)
         myText = Format(cust.ID, "00000")
         g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 78, sngTopMargin + 76)
@@ -383,6 +386,7 @@ Partial Module tukPrint
         myText = CStr(pPage) & "/" & CStr(shtTotalPage)
         g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 180, sngTopMargin + 10)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 10, FontStyle.Regular)
 
         For j = 0 To 1
@@ -602,6 +606,7 @@ Partial Module tukPrint
         myText = CStr(pPage) & "/" & CStr(shtTotalPage)
         g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 136, sngTopMargin + 8)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 11, FontStyle.Regular)
 
         myText = "スタッフ名"
@@ -619,6 +624,7 @@ Partial Module tukPrint
         myText = "集金合計"
         g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 121, sngTopMargin + 16)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 12, FontStyle.Regular)
 
         shtRow = 0
