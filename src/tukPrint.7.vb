@@ -37,6 +37,7 @@ Partial Module tukPrint
         '
         'レシートの個数で表を作成する
         '
+        MyFont.Dispose()
         MyFont = New Font("ＭＳ Ｐゴシック", 10, FontStyle.Regular)
         'ヘッダー
         For i = 0 To 1
@@ -338,7 +339,7 @@ Partial Module tukPrint
         sales = Nothing
 
         shtPlanes = 92 '１Pageに出す件数を決める
-        shtMaxGyou = CShort(Int(shtGaku / 3) + 5) '3カラム分と表題と合算
+        shtMaxGyou = CShort(shtGaku + 1) '1レシート1ページの最大と終了判定分
         ReDim shtPage(shtMaxGyou)
         ReDim agtPage(shtMaxGyou)
         ' Packs whole receipts into pages. shtPage(i) is the first receipt and agtPage(i) the last
@@ -364,6 +365,7 @@ Partial Module tukPrint
             Next
         Next
 
+        MyFont.Dispose()
         MyFont = New Font("ＭＳ Ｐゴシック", 9, FontStyle.Regular)
         '
         'レシートの個数で表を作成する
@@ -440,9 +442,11 @@ Partial Module tukPrint
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 137, sngTopMargin + 29) '現印刷位置
         myText = "今後ともよろしくお願いいたします。"
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 137, sngTopMargin + 33) '現印刷位置
+        MyFont.Dispose()
         MyFont = New Font("ＭＳ Ｐゴシック", 18, FontStyle.Bold)
         myText = "ご利用明細書"
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 135, sngTopMargin + 20) '現印刷位置
+        MyFont.Dispose()
         MyFont = New Font("ＭＳ Ｐゴシック", 14, FontStyle.Bold)
         ' An empty name falls back to the kana reading.
         If CustomerData.Name <> Nothing Then
@@ -455,6 +459,7 @@ Partial Module tukPrint
         myText = frmKake.lblDay.Text
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 20, sngTopMargin + 22) '現印刷位置
 
+        MyFont.Dispose()
         MyFont = New Font("ＭＳ Ｐゴシック", 10, FontStyle.Regular)
         For i = 0 To 1
             rect.X = sngLeftMargin + 8 + (96 * i)
@@ -505,6 +510,7 @@ Partial Module tukPrint
         myText = "TEL: " & ShopData.Tel(0) & "-" & ShopData.Tel(1) & "-" & ShopData.Tel(2)
         Call DrawText(g, myText, rect, 2)
 
+        MyFont.Dispose()
         MyFont = New Font("ＭＳ Ｐゴシック", 13, FontStyle.Regular)
         rect.X = sngLeftMargin + 100
         rect.Y = sngTopMargin + 269
@@ -517,6 +523,7 @@ Partial Module tukPrint
             curSeikyu += shtGyou(i, 53).curMoney  '総売上の計算
             curSeikyuZei += shtGyou(i, 54).curMoney  '総売上の計算
         Next
+        MyFont.Dispose()
         MyFont = New Font("ＭＳ Ｐゴシック", 13, FontStyle.Bold)
         myText = "ご請求金額"
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 30, sngTopMargin + 265) '現印刷位置
@@ -524,6 +531,7 @@ Partial Module tukPrint
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 64, sngTopMargin + 265) '現印刷位置
 
         '消費税
+        MyFont.Dispose()
         MyFont = New Font("ＭＳ Ｐゴシック", 11, FontStyle.Regular)
         myText = "（うち消費税等 " & Format(curSeikyuZei, "\\#,#-") & "）"
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 46, sngTopMargin + 272.5) '現印刷位置
