@@ -79,7 +79,7 @@ Partial Module tukPrint
 
         ' A page holds 64 rows, so 70 customers give 2 pages. With no customers there is still 1
         ' page.
-        shtTotalPage = CShort(Int(y / (x * 2)) + 1) '総頁数
+        shtTotalPage = CShort(Int((Math.Max(y, 1) - 1) / (x * 2)) + 1) '総頁数
 
         ' Index 0 stays 0, so page 1 starts at row 1.
         ReDim shtpageNo(shtTotalPage)   '行頁
@@ -99,6 +99,7 @@ Partial Module tukPrint
         Next
 
         Dim shtLine As Short
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 11, System.Drawing.FontStyle.Regular)
 
         ' Every page walks the whole dictionary and draws only its own rows, so each call must see
@@ -155,15 +156,18 @@ Partial Module tukPrint
         DrawText(g, myText, rectProperty, DrawTextAlignment.DRAW_RIGHT)
 
         'タイトル
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 18, System.Drawing.FontStyle.Bold)
         myText = "掛売集計表"
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 135S, sngTopMargin + 20S)
 
         '日付
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 14, System.Drawing.FontStyle.Bold)
         myText = frmKake.lblDay.Text
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 20S, sngTopMargin + 20S)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 10, System.Drawing.FontStyle.Regular)
         ' Header cells for both columns, 96 units apart to match the row offset.
         For intX As Integer = 0 To 1
@@ -250,12 +254,13 @@ Partial Module tukPrint
         str_sqlParams = Left(str_sqlParams, Len(str_sqlParams) - 2)
 
         ' For example, 120 slips give 3 pages.
-        shtTotalPage = CShort(Int(shtCount / shtPageMax) + 1) '総頁数
+        shtTotalPage = CShort(Int((Math.Max(shtCount, 1S) - 1) / shtPageMax) + 1) '総頁数
 
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 12, System.Drawing.FontStyle.Bold)
         myText = "未回収リスト  (" & shtCount & "件)"
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 10S, sngTopMargin + 8S)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 11, System.Drawing.FontStyle.Regular)
         myText = Format(Now, "yyyy/MM/dd(ddd) HH:mm") & " 現在           " & pPage & "/" & shtTotalPage
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 125S, sngTopMargin + 8S)
