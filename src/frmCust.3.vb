@@ -366,7 +366,7 @@ Partial Friend Class frmCust
             .DM = IIf(_optDM_0.Checked, 0, 1)
             ' SubstringByte limits by bytes rather than characters, so multibyte text holds fewer
             ' than 50 characters.
-            .Etc = SubstringByte(addSlashes(txtEtc.Text), 0, 50)
+            .Etc = addSlashes(SubstringByte(txtEtc.Text, 0, 50))
 
             ' Converting Now to a string and back drops the fraction of a second.
             .Kinyu = CDate(CStr(Now))
@@ -392,7 +392,7 @@ Partial Friend Class frmCust
                 End If
             End If
 
-            .Attr = SubstringByte(addSlashes(txtAttr.Text), 0, 32)
+            .Attr = addSlashes(SubstringByte(txtAttr.Text, 0, 32))
         End With
         CustomerData.UpdateData()
 

@@ -86,8 +86,8 @@ Partial Friend Class frmOrder
         Dim StaffOrder As String
 
         If Me.cboStaff.SelectedIndex >= 0 Then
-            ' The staff name is escaped first and then cut to 10 characters.
-            StaffOrder = Microsoft.VisualBasic.Left(addSlashes(Me.cboStaff.Items.Item(Me.cboStaff.SelectedIndex)), 10)
+            ' The staff name is cut to 10 characters and then escaped.
+            StaffOrder = addSlashes(Microsoft.VisualBasic.Left(Me.cboStaff.Items.Item(Me.cboStaff.SelectedIndex), 10))
         Else
             StaffOrder = Nothing
         End If
@@ -110,7 +110,7 @@ Partial Friend Class frmOrder
             .ID = CustomerData.ID
             .Skey = GetMaxKey() + 1
             .OkeTime = #12/31/1899#
-            .Sitei = Microsoft.VisualBasic.Left(addSlashes(Me.cboSitei.Text), 20)
+            .Sitei = addSlashes(Microsoft.VisualBasic.Left(Me.cboSitei.Text, 20))
             .StaffDemae = Nothing
             .StaffOke = Nothing
             .StaffOrder = StaffOrder
@@ -194,7 +194,7 @@ Partial Friend Class frmOrder
         End With
 
         ' A designation typed in that is not yet in the list is added to the Sitei table. The
-        ' table keeps 30 characters, while the order keeps the escaped text cut to 20.
+        ' table keeps 30 characters, while the order keeps the text cut to 20.
         Dim flg As Boolean = False
         For FN = 0 To Me.cboSitei.Items.Count - 1
             If Me.cboSitei.Items.Item(FN) = Me.cboSitei.Text Then

@@ -318,9 +318,9 @@ Partial Friend Class frmOrderChange_t
                     .WariPo = 0
                 End If
 
-                ' Instructions are cut to 15 characters after escaping. The same limit is used
+                ' Instructions are cut to 15 characters before escaping. The same limit is used
                 ' when they are stored in Sitei.
-                .Sitei = Strings.Left(addSlashes(cboSitei.Text), 15)
+                .Sitei = addSlashes(Strings.Left(cboSitei.Text, 15))
                 If cboStaff.SelectedIndex >= 0 Then
                     .StaffOrder = addSlashes(CStr(cboStaff.Items(cboStaff.SelectedIndex)))
                 Else

@@ -658,20 +658,20 @@ EndProcess:
             On Error GoTo 0
             .ID = intId
             If blnTel1 = True Then
-                .Tel1 = Microsoft.VisualBasic.Left(addSlashes(pstrTel1), 14)
+                .Tel1 = addSlashes(Microsoft.VisualBasic.Left(pstrTel1, 14))
                 .Tel2 = .Tel2
             Else
                 .Tel1 = .Tel1
-                .Tel2 = Microsoft.VisualBasic.Left(addSlashes(pstrTel1), 14)
+                .Tel2 = addSlashes(Microsoft.VisualBasic.Left(pstrTel1, 14))
             End If
-            .NameKana = Microsoft.VisualBasic.Left(addSlashes(Replace(.NameKana, " ", "")), 30)
-            .Name = Microsoft.VisualBasic.Left(addSlashes(txtName.Text), 20)
-            .Zip = Microsoft.VisualBasic.Left(addSlashes(Replace(txtZip.Text, "-", vbNullString)), 7)
-            .ShiKu = SubstringByte(addSlashes(txtShiku.Text), 0, 50)
-            .Banchi = SubstringByte(addSlashes(txtBanchi.Text), 0, 50)
-            .Building = SubstringByte(addSlashes(txtBuilding.Text), 0, 50)
-            .Etc = SubstringByte(addSlashes(txtEtc.Text), 0, 50)
-            .Attr = SubstringByte(addSlashes(txtAttr.Text), 0, 32)
+            .NameKana = addSlashes(Microsoft.VisualBasic.Left(Replace(.NameKana, " ", ""), 30))
+            .Name = addSlashes(Microsoft.VisualBasic.Left(txtName.Text, 20))
+            .Zip = addSlashes(Microsoft.VisualBasic.Left(Replace(txtZip.Text, "-", vbNullString), 7))
+            .ShiKu = addSlashes(SubstringByte(txtShiku.Text, 0, 50))
+            .Banchi = addSlashes(SubstringByte(txtBanchi.Text, 0, 50))
+            .Building = addSlashes(SubstringByte(txtBuilding.Text, 0, 50))
+            .Etc = addSlashes(SubstringByte(txtEtc.Text, 0, 50))
+            .Attr = addSlashes(SubstringByte(txtAttr.Text, 0, 32))
             .Kinyu = Date.Parse(Now)
 
             If strStatus = "New" Then .Douki = True
