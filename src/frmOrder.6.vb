@@ -202,7 +202,7 @@ Partial Friend Class frmOrder
                 Exit For
             End If
         Next
-        If flg = False Then
+        If flg = False AndAlso Me.cboSitei.Text <> Nothing Then
             sSQL = "insert into Sitei (Name) values(@SiteiName)"
             sqlCom.CommandText = sSQL
             sqlCom.Parameters.Clear()
