@@ -511,6 +511,10 @@ Partial Friend Class frmOrder
             Me.txtHai.Focus()
             Exit Sub
         End If
+        If Me.lsvMenu.Items.Count >= 50 Then
+            MsgBox("50品目以上は登録できません。", MsgBoxStyle.Exclamation, "注文商品の上限に達しています")
+            Exit Sub
+        End If
 
         Dim lsvItem As ListViewItem
         ' The fee row is always appended at the end and is never merged. Its item number field is
