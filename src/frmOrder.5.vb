@@ -46,6 +46,8 @@ Partial Friend Class frmOrder
                     strItemNo = strBoardItemNo(index)
 
                 Loop
+            Else
+                Exit Sub
             End If
 
         Catch ex As Exception
@@ -320,9 +322,12 @@ Partial Friend Class frmOrder
                     strMoney = CStr(pRS("Money"))
                     strItemNo = CStr(pRS("ItemNo"))
                 Loop
+            Else
+                Exit Sub
             End If
         Catch ex As Exception
             DB_Error(ex.Message & New Diagnostics.StackFrame(1).GetMethod.Name)
+            Exit Sub
         Finally
             pRS.Close()
         End Try

@@ -61,6 +61,7 @@ Partial Friend Class frmOrderChange_t
 
         Catch ex As Exception
             DB_Error(ex.Message & New StackFrame(1).GetMethod.Name)
+            Exit Sub
         Finally
             pRS.Close()
         End Try
