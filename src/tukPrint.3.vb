@@ -62,6 +62,7 @@ Partial Module tukPrint
         myText = "納品書"
         g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 140, sngTopMargin + 5)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 10, System.Drawing.FontStyle.Regular)
         ' The kana name stands in when the name is empty.
         If CustomerData.Name <> Nothing Then
@@ -83,6 +84,7 @@ Partial Module tukPrint
         End If
 
         '■配達先【市区・番地】【ビル】
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 8, System.Drawing.FontStyle.Regular)
         ' "（なし）" means no delivery place was given; otherwise Sitei replaces the whole customer
         ' address.
@@ -274,6 +276,7 @@ Partial Module tukPrint
                 g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 50.2 + (65 * x), sngTopMargin + 92.2)
             Next
 
+            MyFont.Dispose()
             MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 9, System.Drawing.FontStyle.Regular)
             For x = 0 To 2
                 myText = Format(Cnt, "#,0")
@@ -296,6 +299,7 @@ Partial Module tukPrint
                 buf.X = sngLeftMargin + 46 + (65 * x) : buf.Y = sngTopMargin + 95.7 : buf.Width = 16.2 : buf.Height = 4.3
                 DrawText(g, myText, buf, DT_RIGHT)
             Next
+            MyFont.Dispose()
             MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 8, System.Drawing.FontStyle.Regular)
 
             For i = 0 To 1
@@ -351,6 +355,7 @@ Partial Module tukPrint
                     DrawText(g, myText, buf, DT_CENTER)
                 Next
             End If
+            MyFont.Dispose()
             MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 8, System.Drawing.FontStyle.Regular)
 
             ' A requested time of today or later puts its date on the receipt; a past one falls
@@ -365,10 +370,12 @@ Partial Module tukPrint
 
             If SalesData.Kake = 0 Then
                 If pPage = CntL2Strt Then
+                    MyFont.Dispose()
                     MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 8, System.Drawing.FontStyle.Regular)
                     myText = "領収証"
                     g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 137, sngTopMargin + 102)
 
+                    MyFont.Dispose()
                     MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 10, System.Drawing.FontStyle.Regular)
                     myText = "様"
                     g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 173, sngTopMargin + 106.5)
@@ -384,6 +391,7 @@ Partial Module tukPrint
                     End If
                 End If
 
+                MyFont.Dispose()
                 MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 8, System.Drawing.FontStyle.Regular)
                 '******************************** 但し書き ***************************
                 myText = "但し"
@@ -398,6 +406,7 @@ Partial Module tukPrint
 
                 myText = "金額"
                 g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 144, sngTopMargin + 112)
+                MyFont.Dispose()
                 MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 8, System.Drawing.FontStyle.Bold)
                 myText = Format(Kei, "\\#,0-") 'ご請求額
                 g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 155, sngTopMargin + 112)
@@ -408,6 +417,7 @@ Partial Module tukPrint
                 myText = "[商品代金は後日、ご清算させていただきます]"
                 g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 137, sngTopMargin + 112)
             End If
+            MyFont.Dispose()
             MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 8, System.Drawing.FontStyle.Regular)
 
             ' Zip is printed as its first three characters, a hyphen, then the next four.
@@ -459,6 +469,7 @@ Partial Module tukPrint
             g.DrawLine(MyLinePen, sngLeftMargin + 6 + (65 * i), sngTopMargin + 100, sngLeftMargin + 64 + (65 * i), sngTopMargin + 100)
         Next
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 7, System.Drawing.FontStyle.Regular)
 
         ' The point-system notice appears only when the sixth item slot is empty, so orders of

@@ -94,6 +94,7 @@ Partial Module tukPrint
 		Next 
 		
 		'■文字６
+		MyFont.Dispose()
 		MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 10, FontStyle.Regular)
 		' Falls back to NameKana when Name is empty.
 		If CustomerData.Name <> Nothing Then
@@ -125,6 +126,7 @@ Partial Module tukPrint
 		End If
 		
 		
+		MyFont.Dispose()
 		MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 9, FontStyle.Regular)
 		'■文字８
 		If Array.IndexOf(v_na, SalesData.Sitei) <> -1 Then
@@ -575,10 +577,12 @@ Partial Module tukPrint
 			If SalesData.Kake = 0 Then
 				If pshtLANG = 0 Then
 					If pPage = Page Then
+						MyFont.Dispose()
 						MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 16, FontStyle.Regular)
 						myText = "領収証"
 						g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 10, sngTopMargin + 137)
 						
+						MyFont.Dispose()
 						MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 9, FontStyle.Regular)
 						myText = "様"
 						g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 59, sngTopMargin + 147)
@@ -598,6 +602,7 @@ Partial Module tukPrint
 						End If
 					End If
 					
+					MyFont.Dispose()
 					MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 9, FontStyle.Regular)
 					myText = "但し"
 					g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 11, sngTopMargin + 160)
@@ -608,6 +613,7 @@ Partial Module tukPrint
 					g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 10, sngTopMargin + 180)
 					myText = "金額"
 					g.DrawString(myText, MyFont, System.Drawing.Brushes.Black, sngLeftMargin + 14, sngTopMargin + 154)
+					MyFont.Dispose()
 					MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 12, FontStyle.Bold)
 					' With "#,#", a zero total prints only the currency prefix and the trailing
 					' dash.
@@ -625,6 +631,7 @@ Partial Module tukPrint
 			
 			'店舗住所
 			
+			MyFont.Dispose()
 			MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 9, FontStyle.Regular)
 			
 			If pshtLANG = 1 Then
@@ -663,6 +670,7 @@ Partial Module tukPrint
 			
 			
 			' This fixed-pitch font stays in effect for the order numbers drawn below.
+			MyFont.Dispose()
 			MyFont = New System.Drawing.Font("ＭＳ ゴシック", 8, FontStyle.Regular)
 			If SalesData.Kake = 0 Then
 				For i = 0 To 2
@@ -711,6 +719,7 @@ Partial Module tukPrint
 		Next 
 		
 		
+		MyFont.Dispose()
 		MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 8, FontStyle.Regular)
 		'ポイントシステム2009
 		If ShopData.S_P_Use = "1" And CustomerData.Poi >= 0 And (SalesData.Goods(6)) = Nothing Then

@@ -585,6 +585,7 @@ SKIP:
 		End If
 
 		'店の情報（店名）
+		MyFont.Dispose()
 		MyFont = New Font("ＭＳ Ｐゴシック", 14, FontStyle.Regular)
 		If pPage = wariMode Then
 			myText = ShopData.Name
@@ -610,6 +611,7 @@ SKIP:
 				myText = CustomerData.NameKana & " 様"
 			End If
 			g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 0 * 5, sngTopMargin + 17.8)
+			MyFont.Dispose()
 			MyFont = New Font("ＭＳ Ｐゴシック", 18, FontStyle.Regular)
 			myText = "納品書"
 			g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 2, sngTopMargin + 2)

@@ -186,6 +186,7 @@ Partial Module tukPrint
         End If
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 12, sngTopMargin + 35)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.5, FontStyle.Regular)
         ' pPage picks this page's item range from the split above, so it must be 1 or 2 and must
         ' not exceed the page count this function returns.
@@ -338,6 +339,7 @@ Partial Module tukPrint
         '領収証領収
         '--------------
         '宛先
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 13, FontStyle.Regular)
         ' The kana name is used when no name is stored.
         If CustomerData.Name = Nothing Then
@@ -347,6 +349,7 @@ Partial Module tukPrint
         End If
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 15, sngTopMargin + 19.5)
         '納品書
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 18, FontStyle.Regular)
         myText = "納品書"
         g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 98, sngTopMargin + 18)
@@ -390,6 +393,7 @@ Partial Module tukPrint
 
         'a)会社名
         '＊領収の下に施設名
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 13, FontStyle.Regular)
         myText = ShopData.Name
         MyRect.X = sngLeftMargin + 50  'X座標設定
@@ -424,6 +428,7 @@ Partial Module tukPrint
         MyRect.Height = 4.5  'ボックスの高さ
         g.FillRectangle(System.Drawing.Brushes.LightGray, MyRect)
         'タイトル文字
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.5, FontStyle.Regular)
         '数量
         myText = "数量"
@@ -476,6 +481,7 @@ Partial Module tukPrint
         DrawText(g, myText, MyRect, 2)
         '----------------------------------------------
         '納期 '---------------------------------納期↓
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 10, FontStyle.Regular)
 
         ' The delivery date prints when it is today or later. Otherwise today's date prints.
@@ -499,16 +505,19 @@ Partial Module tukPrint
         ' notice instead.
         If SalesData.Kake = 0 Then '１（現金以外の場合　ひとまず、全て現金）
             '領収証
+            MyFont.Dispose()
             MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 16, FontStyle.Bold)
             myText = "領収証"
             g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 15, sngTopMargin + 154)
             '＊金額
+            MyFont.Dispose()
             MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 14, FontStyle.Bold)
             ' The trailing dash follows the amount, so 1234 prints as "\1,234-".
             myText = Format(decSeikyu, "\\#,0-")
             g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 66, sngTopMargin + 163)
             '＊様
 
+            MyFont.Dispose()
             MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 13, FontStyle.Regular)
             myText = "様"
             g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 94, sngTopMargin + 155)
@@ -526,6 +535,7 @@ Partial Module tukPrint
                 DrawText(g, myText, MyRect, 0)
             End If
             '但し
+            MyFont.Dispose()
             MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 10, FontStyle.Regular)
             myText = "但し"
             g.DrawString(myText, MyFont, Brushes.Black, sngLeftMargin + 42, sngTopMargin + 170)
@@ -575,6 +585,7 @@ PAGE_SKIP:
         g.DrawLine(MyLinePen, sngLeftMargin + 10, sngTopMargin + 40, sngLeftMargin + 138, sngTopMargin + 40)
         g.DrawLine(MyLinePen, sngLeftMargin + 10, sngTopMargin + 151, sngLeftMargin + 138, sngTopMargin + 151)
 
+        MyFont.Dispose()
         MyFont = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.5, FontStyle.Regular)
         'ポイント制度使用設定かつ、ポイントがある顧客で、商品が14件未満の場合、ポイントシステムの案内を印字
         If ShopData.S_P_Use = "1" And CustomerData.Poi >= 0 And SalesData.Goods(14) = Nothing Then
