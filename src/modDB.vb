@@ -770,17 +770,17 @@ Module modDB
                             End If
                         End If
                         If .Money_Use = 1 Then
-                            Dim FFF As Decimal
-                            FFF = CustRank(c, cc).Money
-                            If FFF >= .MoneyS Then
+                            Dim curMoney As Decimal
+                            curMoney = CustRank(c, cc).Money
+                            If curMoney >= .MoneyS Then
                                 Rank = 1
-                            ElseIf FFF >= .MoneyA Then
+                            ElseIf curMoney >= .MoneyA Then
                                 Rank = 2
-                            ElseIf FFF >= .MoneyB Then
+                            ElseIf curMoney >= .MoneyB Then
                                 Rank = 3
-                            ElseIf FFF >= .MoneyC Then
+                            ElseIf curMoney >= .MoneyC Then
                                 Rank = 4
-                            ElseIf FFF >= .MoneyD Then
+                            ElseIf curMoney >= .MoneyD Then
                                 Rank = 5
                             End If
                         End If
