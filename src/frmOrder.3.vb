@@ -443,9 +443,7 @@ Partial Friend Class frmOrder
         End Try
 
         ' An item must be selected; with none, nothing changes.
-        If lsvMenu.SelectedItems.Count = 0 Then
-            Exit Sub
-        End If
+        If lsvMenu.SelectedItems.Count = 0 Then Exit Sub
         Item = lsvMenu.SelectedItems(0)
 
         ' 数量が1の時、「数量-」は何もしない
